@@ -838,6 +838,33 @@ Module Database
         frmProgress3.PB.PerformStep()
         frmProgress3.PB.Update()
 
+        If bValidFieldValue_MULTI(CONNECTION_STRING, "information_schema.COLUMNS", "TABLE_SCHEMA='" & MySqlHelper.EscapeString(GetSetting(sID, "Database", "Database")) & "' AND TABLE_NAME='MLOGIN'") = False Then
+            sSQL = "CREATE TABLE IF NOT EXISTS `MLOGIN` (" & vbCrLf
+            sSQL = sSQL & "  `UID` VARCHAR(50) CHARACTER SET utf8 NOT NULL," & vbCrLf
+            sSQL = sSQL & "  `PASS` VARCHAR(50) CHARACTER SET utf8 DEFAULT NULL," & vbCrLf
+            sSQL = sSQL & "  `LVL` VARCHAR(50) CHARACTER SET utf8 DEFAULT NULL," & vbCrLf
+            sSQL = sSQL & "  PRIMARY KEY (`UID`)" & vbCrLf
+            sSQL = sSQL & ") ENGINE=InnoDB DEFAULT CHARSET=latin1;" & vbCrLf
+            ExecuteSQL_MULTI(CONNECTION_STRING, sSQL)
+
+            sSQL = "CREATE TABLE IF NOT EXISTS `MLEVEL` (" & vbCrLf
+            sSQL = sSQL & "  `RECNUM` INT(10) NOT NULL AUTO_INCREMENT," & vbCrLf
+            sSQL = sSQL & "  `LVL` VARCHAR(50) CHARACTER SET utf8 DEFAULT NULL," & vbCrLf
+            sSQL = sSQL & "  `ID_MENU` VARCHAR(10) CHARACTER SET utf8 DEFAULT NULL," & vbCrLf
+            sSQL = sSQL & "  `NAMA_MENU` VARCHAR(100) CHARACTER SET utf8 DEFAULT NULL," & vbCrLf
+            sSQL = sSQL & "  `TAMPIL` VARCHAR(1) CHARACTER SET utf8 DEFAULT NULL," & vbCrLf
+            sSQL = sSQL & "  `TAMBAH` VARCHAR(1) CHARACTER SET utf8 DEFAULT NULL," & vbCrLf
+            sSQL = sSQL & "  `UBAH` VARCHAR(1) CHARACTER SET utf8 DEFAULT NULL," & vbCrLf
+            sSQL = sSQL & "  `HAPUS` VARCHAR(1) CHARACTER SET utf8 DEFAULT NULL," & vbCrLf
+            sSQL = sSQL & "  `CETAK` VARCHAR(1) CHARACTER SET utf8 DEFAULT NULL," & vbCrLf
+            sSQL = sSQL & "  PRIMARY KEY (`RECNUM`)," & vbCrLf
+            sSQL = sSQL & "  INDEX `TABEL_INDEX` (`LVL`, `ID_MENU`)" & vbCrLf
+            sSQL = sSQL & ") ENGINE=InnoDB DEFAULT CHARSET=latin1;" & vbCrLf
+            ExecuteSQL_MULTI(CONNECTION_STRING, sSQL)
+        End If
+        frmProgress3.PB.PerformStep()
+        frmProgress3.PB.Update()
+
         If bValidFieldValue_MULTI(CONNECTION_STRING, "information_schema.COLUMNS", "TABLE_SCHEMA='" & MySqlHelper.EscapeString(GetSetting(sID, "Database", "Database")) & "' AND TABLE_NAME='MLOGIN' AND COLUMN_NAME='DAERAH'") = False Then
             ExecuteSQL_MULTI(CONNECTION_STRING, "ALTER TABLE MLOGIN ADD (DAERAH VARCHAR(100) DEFAULT NULL)")
             ExecuteSQL_MULTI(CONNECTION_STRING, "ALTER TABLE MLOGIN ADD (DESA VARCHAR(20) DEFAULT NULL)")
@@ -1025,6 +1052,17 @@ Module Database
         End If
         frmProgress3.PB.PerformStep()
         frmProgress3.PB.Update()
+
+        ' The ages of the categories were chosen here: the program names the labels, not their bounds.
+        If bValidFieldValue_MULTI(CONNECTION_STRING, "information_schema.ROUTINES", "ROUTINE_SCHEMA='" & MySqlHelper.EscapeString(GetSetting(sID, "Database", "Database")) & "' AND ROUTINE_NAME='GET_KATEGORI'") = False Then
+            sSQL = "CREATE FUNCTION GET_KATEGORI(STATUS_PERNIKAHAN VARCHAR(5), UMUR INT) RETURNS VARCHAR(50) DETERMINISTIC" & vbCrLf
+            sSQL = sSQL & "RETURN CASE WHEN STATUS_PERNIKAHAN<>'1' THEN 'ORANG TUA'" & vbCrLf
+            sSQL = sSQL & "  WHEN UMUR<=2 THEN 'USIA DINI' WHEN UMUR<=5 THEN 'PAUD' WHEN UMUR<=11 THEN 'CABE RAWIT'" & vbCrLf
+            sSQL = sSQL & "  WHEN UMUR<=14 THEN 'PRA REMAJA' WHEN UMUR<=17 THEN 'REMAJA' WHEN UMUR<=20 THEN 'PRA NIKAH 1'" & vbCrLf
+            sSQL = sSQL & "  WHEN UMUR<=23 THEN 'PRA NIKAH 2' WHEN UMUR<=26 THEN 'PRA NIKAH 3' WHEN UMUR<=29 THEN 'PRA NIKAH 4'" & vbCrLf
+            sSQL = sSQL & "  ELSE 'USIA NIKAH' END" & vbCrLf
+            ExecuteSQL_MULTI(CONNECTION_STRING, sSQL)
+        End If
 
         spQuery()
         frmProgress3.PB.PerformStep()

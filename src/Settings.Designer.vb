@@ -32,3 +32,14 @@ Friend NotInheritable Class Settings
         End Get
     End Property
 End Class
+
+Namespace My
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
+    Friend Module MySettingsProperty
+        Friend ReadOnly Property Settings() As Global.SelleLin.Settings
+            Get
+                Return Global.SelleLin.Settings.Default
+            End Get
+        End Property
+    End Module
+End Namespace
