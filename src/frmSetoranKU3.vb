@@ -43,7 +43,7 @@ Partial Public Class frmSetoranKU3
     Dim daRetail As MySqlDataAdapter
     Dim cbRetail As MySqlCommandBuilder
 
-    Private Sub frmSetoranKU3_Load_1(sender As Object, e As EventArgs)
+    Private Sub frmSetoranKU3_Load_1(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
 
             ' Both combos must be set before the template queries, because GetTemplateDataSet
@@ -133,7 +133,7 @@ Partial Public Class frmSetoranKU3
         Return ds
     End Function
 
-    Private Sub frmSetoranKU3_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub frmSetoranKU3_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then
             Close()
         End If
