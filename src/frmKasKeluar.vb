@@ -242,6 +242,52 @@ Public Class frmKasKeluar
     Private Sub cmdSimpan_Click(sender As Object, e As EventArgs) Handles cmdSimpan.Click
         SimpanData()
     End Sub
+    ''' <summary>
+    ''' Saves the voucher. A new one is inserted under the number TambahAutoNumber gives for its date; an edited one
+    ''' gets its date, Keterangan and Nilai. A new voucher with detail lines stays open with its grid, for the lines
+    ''' that HitungTotalGrid adds up into it; otherwise the form goes back to browse mode.
+    ''' </summary>
+    Private Sub SimpanData()
+        If DataIsValid() = False Then Exit Sub
+        Try
+            Dim bBaru As Boolean = Not bEdit
+            If bBaru Then
+                txtFaktur.Text = TambahAutoNumber(eJTrans.KAS_KELUAR, dtTgl.DateTime)
+                sSQL = "INSERT INTO TKAS_KELUARA(TINGKATAN_USER,DESA,NDESA,KLP,NKLP,NO_KAS,TGL,TIPE_KAS,NAMA,ADA_DETAIL,KETERANGAN,NILAI) " &
+                    "VALUES (@TINGKATAN_USER,@DESA,@NDESA,@KLP,@NKLP,@NO_KAS,@TGL,@TIPE_KAS,@NAMA,@ADA_DETAIL,@KETERANGAN,@NILAI)"
+            Else
+                sSQL = "UPDATE TKAS_KELUARA SET TGL=@TGL,KETERANGAN=@KETERANGAN,NILAI=@NILAI WHERE NO_KAS=@NO_KAS"
+            End If
+            Using cn As New MySqlConnection(CONNECTION_STRING)
+                cn.Open()
+                Dim cmd As New MySqlCommand(sSQL, cn)
+                cmd.Parameters.AddWithValue("@TINGKATAN_USER", iTingkatUser)
+                cmd.Parameters.AddWithValue("@DESA", sLOGIN_DESA)
+                cmd.Parameters.AddWithValue("@NDESA", sLOGIN_NDESA)
+                cmd.Parameters.AddWithValue("@KLP", sLOGIN_KLP)
+                cmd.Parameters.AddWithValue("@NKLP", sLOGIN_NKLP)
+                cmd.Parameters.AddWithValue("@NO_KAS", txtFaktur.Text)
+                cmd.Parameters.AddWithValue("@TGL", dtTgl.DateTime)
+                cmd.Parameters.AddWithValue("@TIPE_KAS", txtTipeKas.Text)
+                cmd.Parameters.AddWithValue("@NAMA", txtNamaTipeKas.Text)
+                cmd.Parameters.AddWithValue("@ADA_DETAIL", cboAdaDetail.SelectedIndex)
+                cmd.Parameters.AddWithValue("@KETERANGAN", txtKeterangan.Text)
+                cmd.Parameters.AddWithValue("@NILAI", txtNilai.Value)
+                cmd.ExecuteNonQuery()
+            End Using
+            If bBaru And cboAdaDetail.SelectedIndex = 0 Then
+                bEdit = True
+                RefreshGrid(txtFaktur.Text)
+                grdGrid.Focus()
+            Else
+                setTombol(True)
+                RefreshData(txtFaktur.Text)
+                cmdTambah.Focus()
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
+        End Try
+    End Sub
     Private Sub cmdTabel_Click(sender As Object, e As EventArgs) Handles cmdTabel.Click
         sSQL = "SELECT A.NO_KAS,DATE_FORMAT(A.TGL,'%d/%m/%Y') AS TGL,A.KETERANGAN,A.NILAI FROM TKAS_KELUARA A " + vbCrLf
         ' Level 3 users see only their own DESA and KLP. Other levels see records of their own
@@ -308,7 +354,7 @@ Public Class frmKasKeluar
     Private Sub HitungTotalGrid()
         ' The total is summed from TKAS_KELUARB in the database rather than the grid, then written
         ' to the header and shown. Example: lines of 150000 and 25000.50 give 175000.5.
-        Dim dTotal As Double = CDbl(GetFieldValue_MULTI(CONNECTION_STRING, "TKAS_KELUARB", "NO_KAS='" + MySqlHelper.EscapeString(txtFaktur.Text) + "'", "SUM(NILAI)", ""))
+        Dim dTotal As Double = CDbl(GetFieldValue_MULTI(CONNECTION_STRING, "TKAS_KELUARB", "NO_KAS='" + MySqlHelper.EscapeString(txtFaktur.Text) + "'", "IFNULL(SUM(NILAI),0)", ""))
         sSQL = "UPDATE TKAS_KELUARA SET NILAI='" + CStr(dTotal) + "' WHERE NO_KAS='" + MySqlHelper.EscapeString(txtFaktur.Text) + "'"
         Call ExecuteSQL_MULTI(CONNECTION_STRING, sSQL)
         txtNilai.Value = dTotal

@@ -63,12 +63,12 @@ Public Class frmLMutasiKas
                 sSQL &= ") T1 WHERE DATE(T1.TGL) < '" & dtTgl_d.DateTime.ToString("yyyy/MM/dd") & "'" & vbCrLf
 
                 sSQL &= "UNION ALL" & vbCrLf
-                sSQL &= "SELECT 'K' AS DK,KODE AS TIPE_KAS,NAMA AS NTIPE_KAS,CONCAT('Setoran KU 2 : ',BULAN,'-',TAHUN) AS REF,TGL_INPUT AS TGL,KETERANGAN,0 AS DEBET,NILAI AS KREDIT FROM TSETORAN_KU2 WHERE DESA='" & sLOGIN_DESA & "' AND KLP='" & sLOGIN_KLP & "' AND KODE='" & sTipeKas & "' AND DATE(TGL_INPUT) < '" & dtTgl_d.DateTime.ToString("yyyy/MM/dd") & "' AND LINK_KE='1'" & vbCrLf
+                sSQL &= "SELECT 'K' AS DK,KODE AS TIPE_KAS,NAMA AS NTIPE_KAS,CONCAT('Setoran KU 2 : ',BULAN,'-',TAHUN) AS REF,TGL_INPUT AS TGL,KETERANGAN,0 AS DEBET,NILAI AS KREDIT FROM TSETORAN_KU2 WHERE DESA='" & sLOGIN_DESA & "' AND KLP='" & sLOGIN_KLP & "' AND KODE='" & sTipeKas & "' AND DATE(TGL_INPUT) < '" & dtTgl_d.DateTime.ToString("yyyy/MM/dd") & "' AND LINK_KE='2'" & vbCrLf
 
                 sSQL &= "UNION ALL" & vbCrLf
                 ' This follows the same sign rule as the period query, so the opening balance
                 ' matches the rows listed after it.
-                sSQL &= "SELECT CASE WHEN NILAI_TALANGAN<0 THEN 'D' ELSE 'K' END AS DK,TIPE_KAS,NTIPE_KAS,CONCAT('Setoran KU 2 : ',BULAN,'-',TAHUN) AS REF,TGL_INPUT AS TGL,KET_TALANGAN AS KETERANGAN,CASE WHEN NILAI_TALANGAN<0 THEN NILAI_TALANGAN*-1 ELSE 0 END AS DEBET,CASE WHEN NILAI_TALANGAN>0 THEN NILAI_TALANGAN ELSE 0 END AS KREDIT FROM TSETORAN_KU2 WHERE DESA='" & sLOGIN_DESA & "' AND KLP='" & sLOGIN_KLP & "' AND TIPE_KAS='" & sTipeKas & "' AND DATE(TGL_INPUT) < '" & dtTgl_d.DateTime.ToString("yyyy/MM/dd") & "' AND LINK_KE='0'" & vbCrLf
+                sSQL &= "SELECT CASE WHEN NILAI_TALANGAN<0 THEN 'D' ELSE 'K' END AS DK,TIPE_KAS,NTIPE_KAS,CONCAT('Setoran KU 2 : ',BULAN,'-',TAHUN) AS REF,TGL_INPUT AS TGL,KET_TALANGAN AS KETERANGAN,CASE WHEN NILAI_TALANGAN<0 THEN NILAI_TALANGAN*-1 ELSE 0 END AS DEBET,CASE WHEN NILAI_TALANGAN>0 THEN NILAI_TALANGAN ELSE 0 END AS KREDIT FROM TSETORAN_KU2 WHERE DESA='" & sLOGIN_DESA & "' AND KLP='" & sLOGIN_KLP & "' AND TIPE_KAS='" & sTipeKas & "' AND DATE(TGL_INPUT) < '" & dtTgl_d.DateTime.ToString("yyyy/MM/dd") & "' AND LINK_KE='1'" & vbCrLf
             ElseIf iTingkatUser = 2 Then
                 ' At user level 2, only cash type "1" receives the village-wide remittances from
                 ' every group, as cash in.
@@ -163,13 +163,13 @@ Public Class frmLMutasiKas
                     End If
 
                     sSQL &= "UNION ALL" & vbCrLf
-                    sSQL &= "SELECT 'K' AS DK,KODE AS TIPE_KAS,NAMA AS NTIPE_KAS,CONCAT('Setoran KU 2 : ',BULAN,'/',RIGHT(TAHUN,2)) AS REF,TGL_INPUT AS TGL,KETERANGAN,0 AS DEBET,NILAI AS KREDIT FROM TSETORAN_KU2 WHERE DESA='" & sLOGIN_DESA & "' AND KLP='" & sLOGIN_KLP & "' AND KODE='" & sTPKAS & "' AND DATE(TGL_INPUT) BETWEEN '" & dtTgl_d.DateTime.ToString("yyyy/MM/dd") & "' AND '" & dtTgl_s.DateTime.ToString("yyyy/MM/dd") & "' AND LINK_KE='1' AND NILAI<>0" & vbCrLf
+                    sSQL &= "SELECT 'K' AS DK,KODE AS TIPE_KAS,NAMA AS NTIPE_KAS,CONCAT('Setoran KU 2 : ',BULAN,'/',RIGHT(TAHUN,2)) AS REF,TGL_INPUT AS TGL,KETERANGAN,0 AS DEBET,NILAI AS KREDIT FROM TSETORAN_KU2 WHERE DESA='" & sLOGIN_DESA & "' AND KLP='" & sLOGIN_KLP & "' AND KODE='" & sTPKAS & "' AND DATE(TGL_INPUT) BETWEEN '" & dtTgl_d.DateTime.ToString("yyyy/MM/dd") & "' AND '" & dtTgl_s.DateTime.ToString("yyyy/MM/dd") & "' AND LINK_KE='2' AND NILAI<>0" & vbCrLf
 
                     sSQL &= "UNION ALL" & vbCrLf
                     ' The sign of NILAI_TALANGAN decides the direction. A negative value becomes a
                     ' debit of its absolute value, a positive value becomes a credit, and zero
                     ' gives 'K' with 0 in both columns.
-                    sSQL &= "SELECT CASE WHEN NILAI_TALANGAN<0 THEN 'D' ELSE 'K' END AS DK,TIPE_KAS,NTIPE_KAS,CONCAT('Setoran KU 2 : ',BULAN,'/',RIGHT(TAHUN,2)) AS REF,TGL_INPUT AS TGL,KET_TALANGAN AS KETERANGAN,CASE WHEN NILAI_TALANGAN<0 THEN NILAI_TALANGAN*-1 ELSE 0 END AS DEBET,CASE WHEN NILAI_TALANGAN>0 THEN NILAI_TALANGAN ELSE 0 END AS KREDIT FROM TSETORAN_KU2 WHERE DESA='" & sLOGIN_DESA & "' AND KLP='" & sLOGIN_KLP & "' AND TIPE_KAS='" & sTPKAS & "' AND DATE(TGL_INPUT) BETWEEN '" & dtTgl_d.DateTime.ToString("yyyy/MM/dd") & "' AND '" & dtTgl_s.DateTime.ToString("yyyy/MM/dd") & "' AND LINK_KE='0'" & vbCrLf
+                    sSQL &= "SELECT CASE WHEN NILAI_TALANGAN<0 THEN 'D' ELSE 'K' END AS DK,TIPE_KAS,NTIPE_KAS,CONCAT('Setoran KU 2 : ',BULAN,'/',RIGHT(TAHUN,2)) AS REF,TGL_INPUT AS TGL,KET_TALANGAN AS KETERANGAN,CASE WHEN NILAI_TALANGAN<0 THEN NILAI_TALANGAN*-1 ELSE 0 END AS DEBET,CASE WHEN NILAI_TALANGAN>0 THEN NILAI_TALANGAN ELSE 0 END AS KREDIT FROM TSETORAN_KU2 WHERE DESA='" & sLOGIN_DESA & "' AND KLP='" & sLOGIN_KLP & "' AND TIPE_KAS='" & sTPKAS & "' AND DATE(TGL_INPUT) BETWEEN '" & dtTgl_d.DateTime.ToString("yyyy/MM/dd") & "' AND '" & dtTgl_s.DateTime.ToString("yyyy/MM/dd") & "' AND LINK_KE='1'" & vbCrLf
 
                 ElseIf iTingkatUser = 2 Then
                     If sTPKAS = "1" Then

@@ -82,8 +82,8 @@ Public Class frmSetoranKU2Input
             iNomor = CInt(GetFieldValue_MULTI(CONNECTION_STRING, "TSETORAN_KU2", "DESA='" & sLOGIN_DESA & "' AND KLP='" & sLOGIN_KLP & "' AND BULAN='" & Me.txtBulan.Text & "' AND TAHUN='" & Me.txtTahun.Text & "' AND KOLOM='" & Me.cboKolom.SelectedIndex & "'", "IFNULL(MAX(NOMOR),0)", "")) + 1
             sSQL = "INSERT INTO TSETORAN_KU2(DESA,NDESA,KLP,NKLP,NOMOR,BULAN,TAHUN,TGL_INPUT,KOLOM,KETERANGAN,LINK_KE,KODE,NAMA,NILAI,TOTAL_NILAI) VALUES (" & vbCrLf
             ' Quotes in the description become backticks before escaping, so stored text never
-            ' holds an apostrophe. NILAI and TOTAL_NILAI start equal; the update below changes
-            ' only NILAI.
+            ' holds an apostrophe. NILAI and TOTAL_NILAI start equal; the update below keeps
+            ' TOTAL_NILAI at NILAI plus the talangan.
             sSQL = sSQL & "'" & sLOGIN_DESA & "','" & sLOGIN_NDESA & "','" & sLOGIN_KLP & "','" & sLOGIN_NKLP & "','" & iNomor & "','" & Me.txtBulan.Text & "','" & Me.txtTahun.Text & "',NOW(),'" & Me.cboKolom.SelectedIndex & "','" & SqlText(Me.txtKeterangan.Text.Replace("'", "`")) & "','" & Me.cboLinkKe.SelectedIndex & "','" & SqlText(txtTipe.Text) & "','" & SqlText(txtNamaTipe.Text) & "','" & Me.txtNilai.Value & "','" & Me.txtNilai.Value & "')" & vbCrLf
             ExecuteSQL_MULTI(CONNECTION_STRING, sSQL)
 
@@ -98,7 +98,7 @@ Public Class frmSetoranKU2Input
         Else
             ' KOLOM, NOMOR, BULAN and TAHUN are left out, so an edited line keeps its number and
             ' column even if the column choice changed.
-            sSQL = "UPDATE TSETORAN_KU2 SET KETERANGAN='" & SqlText(Me.txtKeterangan.Text.Replace("'", "`")) & "',LINK_KE='" & Me.cboLinkKe.SelectedIndex & "',KODE='" & SqlText(txtTipe.Text) & "',NAMA='" & SqlText(txtNamaTipe.Text) & "',NILAI='" & Me.txtNilai.Value & "' WHERE RECNUM='" & SqlText(txtRecnum.Text) & "'"
+            sSQL = "UPDATE TSETORAN_KU2 SET KETERANGAN='" & SqlText(Me.txtKeterangan.Text.Replace("'", "`")) & "',LINK_KE='" & Me.cboLinkKe.SelectedIndex & "',KODE='" & SqlText(txtTipe.Text) & "',NAMA='" & SqlText(txtNamaTipe.Text) & "',NILAI='" & Me.txtNilai.Value & "',TOTAL_NILAI=NILAI+NILAI_TALANGAN WHERE RECNUM='" & SqlText(txtRecnum.Text) & "'"
             ExecuteSQL_MULTI(CONNECTION_STRING, sSQL)
             frmSetoranKU2.RefreshGrid()
 
@@ -118,7 +118,7 @@ Public Class frmSetoranKU2Input
         If Me.cboLinkKe.SelectedIndex = 1 Then
             ' Sums every recorded amount for this village, group, deposit month and year under the
             ' chosen code.
-            Me.txtNilai.Value = CDec(CDbl(GetFieldValue_MULTI(CONNECTION_STRING, "TBULANAN_IR", "DESA='" & sLOGIN_DESA & "' AND KLP='" & sLOGIN_KLP & "' AND SETOR_BULAN='" & Me.txtBulan.Text & "' AND SETOR_TAHUN='" & Me.txtTahun.Text & "' AND KODE='" & SqlText(Me.txtTipe.Text) & "'", "SUM(NILAI)", "")))
+            Me.txtNilai.Value = CDec(CDbl(GetFieldValue_MULTI(CONNECTION_STRING, "TBULANAN_IR", "DESA='" & sLOGIN_DESA & "' AND KLP='" & sLOGIN_KLP & "' AND SETOR_BULAN='" & Me.txtBulan.Text & "' AND SETOR_TAHUN='" & Me.txtTahun.Text & "' AND KODE='" & SqlText(Me.txtTipe.Text) & "'", "IFNULL(SUM(NILAI),0)", "")))
         End If
     End Sub
 
