@@ -22,7 +22,8 @@ runner=${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools
 
 # The saved settings (~/.mono/registry) and the report's ODBC data source PROGRAM_FR live in a home of the run's own.
 export HOME=$(mktemp -d)
-cat > "$HOME/.odbc.ini" <<INI
+export ODBCINI=$HOME/.odbc.ini
+cat > "$ODBCINI" <<INI
 [PROGRAM_FR]
 Driver=MariaDB Unicode
 Server=127.0.0.1
