@@ -8,15 +8,15 @@ Public Class StartTests
     Public Sub AdministratorReachesMainWindowAndWrongPasswordIsRefused()
         Login("administrator", "salah")
         Assert.Equal("Password salah", Ui.LastMessage)
-        Assert.True(Ui.Run(Function() frmLogin.Visible))
+        Assert.True(Ui.Run(Function() F.frmLogin.Visible))
 
         Ui.Run(Sub()
-                   frmLogin.PasswordTextBox.Text = TestDb.AdminPassword
-                   frmLogin.OK.PerformClick()
+                   F.frmLogin.PasswordTextBox.Text = TestDb.AdminPassword
+                   F.frmLogin.OK.PerformClick()
                End Sub)
-        Assert.True(Ui.Run(Function() Form1.Visible))
+        Assert.True(Ui.Run(Function() F.Form1.Visible))
         Assert.Equal("Administrator", sUserName)
-        Assert.Equal(DevExpress.XtraBars.BarItemVisibility.Always, Ui.Run(Function() Form1.barHapusData.Visibility))
+        Assert.Equal(DevExpress.XtraBars.BarItemVisibility.Always, Ui.Run(Function() F.Form1.barHapusData.Visibility))
     End Sub
 
     <Fact>
@@ -26,11 +26,11 @@ Public Class StartTests
 
         AddUser("BUDI", "rahasia", "KASIR", 3, "4", "DESA EMPAT", "7", "KLP TUJUH")
         Ui.Run(Sub()
-                   frmLogin.UsernameTextBox.Text = "BUDI"
-                   frmLogin.PasswordTextBox.Text = "rahasia"
-                   frmLogin.OK.PerformClick()
+                   F.frmLogin.UsernameTextBox.Text = "BUDI"
+                   F.frmLogin.PasswordTextBox.Text = "rahasia"
+                   F.frmLogin.OK.PerformClick()
                End Sub)
-        Assert.True(Ui.Run(Function() Form1.Visible))
+        Assert.True(Ui.Run(Function() F.Form1.Visible))
         Assert.Equal("BUDI", sUserName)
         Assert.Equal("KASIR", iLevelUser)
         Assert.Equal("4", sLOGIN_DESA)
@@ -41,16 +41,16 @@ Public Class StartTests
     <Fact>
     Public Sub RememberMeFillsTheUserNameOnTheNextStart()
         Ui.Run(Sub()
-                   frmLogin.Show()
-                   frmLogin.chkRemember.Checked = True
-                   frmLogin.UsernameTextBox.Text = "administrator"
-                   frmLogin.PasswordTextBox.Text = TestDb.AdminPassword
-                   frmLogin.OK.PerformClick()
+                   F.frmLogin.Show()
+                   F.frmLogin.chkRemember.Checked = True
+                   F.frmLogin.UsernameTextBox.Text = "administrator"
+                   F.frmLogin.PasswordTextBox.Text = TestDb.AdminPassword
+                   F.frmLogin.OK.PerformClick()
                End Sub)
         Ui.Reset()
-        Ui.Run(Sub() frmLogin.Show())
-        Assert.Equal("administrator", Ui.Run(Function() frmLogin.UsernameTextBox.Text))
-        Assert.True(Ui.Run(Function() frmLogin.chkRemember.Checked))
+        Ui.Run(Sub() F.frmLogin.Show())
+        Assert.Equal("administrator", Ui.Run(Function() F.frmLogin.UsernameTextBox.Text))
+        Assert.True(Ui.Run(Function() F.frmLogin.chkRemember.Checked))
     End Sub
 
     <Fact>
@@ -82,15 +82,15 @@ Public Class StartTests
         Exec("INSERT INTO MLEVEL(LVL,ID_MENU,NAMA_MENU,TAMPIL,TAMBAH,UBAH,HAPUS,CETAK) VALUES ('OPERATOR','M1','DATA JAMAAH','1','1','1','1','1')")
         Login("SITI", "s")
         Ui.Run(Sub()
-                   Assert.True(Form1.Visible)
-                   Assert.NotEqual(DevExpress.XtraBars.BarItemVisibility.Never, Form1.M1.Visibility)
-                   For Each item In {Form1.M2, Form1.M3, Form1.M4, Form1.M5, Form1.M6, Form1.M8, Form1.M9, Form1.L1, Form1.L2, Form1.L3, Form1.U1, Form1.barHapusData}
+                   Assert.True(F.Form1.Visible)
+                   Assert.NotEqual(DevExpress.XtraBars.BarItemVisibility.Never, F.Form1.M1.Visibility)
+                   For Each item In {F.Form1.M2, F.Form1.M3, F.Form1.M4, F.Form1.M5, F.Form1.M6, F.Form1.M8, F.Form1.M9, F.Form1.L1, F.Form1.L2, F.Form1.L3, F.Form1.U1, F.Form1.barHapusData}
                        Assert.Equal(DevExpress.XtraBars.BarItemVisibility.Never, item.Visibility)
                    Next
-                   Assert.True(Form1.FR_MASTER.Visible)
-                   Assert.False(Form1.FR_INPUT_DATA.Visible)
-                   Assert.False(Form1.FR_KAS.Visible)
-                   Assert.False(Form1.UTILITI_SYSTEM.Visible)
+                   Assert.True(F.Form1.FR_MASTER.Visible)
+                   Assert.False(F.Form1.FR_INPUT_DATA.Visible)
+                   Assert.False(F.Form1.FR_KAS.Visible)
+                   Assert.False(F.Form1.UTILITI_SYSTEM.Visible)
                End Sub)
     End Sub
 End Class

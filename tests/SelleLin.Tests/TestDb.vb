@@ -81,10 +81,10 @@ Public Module TestDb
     ''' <summary>Logs in through frmLogin as a user would, on the UI thread.</summary>
     Public Sub Login(uid As String, pass As String)
         Ui.Run(Sub()
-                   frmLogin.Show()
-                   frmLogin.UsernameTextBox.Text = uid
-                   frmLogin.PasswordTextBox.Text = pass
-                   frmLogin.OK.PerformClick()
+                   F.frmLogin.Show()
+                   F.frmLogin.UsernameTextBox.Text = uid
+                   F.frmLogin.PasswordTextBox.Text = pass
+                   F.frmLogin.OK.PerformClick()
                End Sub)
     End Sub
 

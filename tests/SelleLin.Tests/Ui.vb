@@ -107,3 +107,12 @@ Public Module Ui
         Next
     End Sub
 End Module
+
+''' <summary>The program's default form instances (My.Forms), as its own code reaches them.</summary>
+Friend Module ProgramForms
+    Friend ReadOnly Property F As Global.SelleLin.My.MyProject.MyForms
+        Get
+            Return Global.SelleLin.My.MyProject.Forms
+        End Get
+    End Property
+End Module
