@@ -18,7 +18,9 @@ SQL
 
 dotnet build tests/SelleLin.Tests/SelleLin.Tests.vbproj -nologo -v q
 out=tests/SelleLin.Tests/bin/Debug/net48
-runner=${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
+# The runner runs from the test output, so that the program's Application.StartupPath holds its Report folder.
+cp -n "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net48/* "$out"/
+runner=$out/xunit.console.exe
 
 # The saved settings (~/.mono/registry) and the report's ODBC data source PROGRAM_FR live in a home of the run's own.
 export HOME=$(mktemp -d)

@@ -20,6 +20,10 @@ Public Module Ui
         If host IsNot Nothing Then Return
         Dim ready As New ManualResetEvent(False)
         Dim t As New Thread(Sub()
+                                ' Mono may still paint a control of a form the test just closed; such an error of
+                                ' the message loop is written out instead of ending the UI thread.
+                                Application.SetUnhandledExceptionMode(UnhandledExceptionMode.CatchException)
+                                AddHandler Application.ThreadException, Sub(s, e) Console.WriteLine("UI thread: " & e.Exception.Message)
                                 host = New Control()
                                 Dim h = host.Handle
                                 timer = New Windows.Forms.Timer With {.Interval = 40}
@@ -83,6 +87,7 @@ Public Module Ui
     End Property
 
     Private Sub Tick(sender As Object, e As EventArgs)
+        handled.RemoveWhere(Function(x) Not x.Visible)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If Not f.Visible OrElse handled.Contains(f) Then Continue For
             If f.GetType().Name = "MessageBoxForm" Then
