@@ -194,18 +194,15 @@ End Namespace
 
 Namespace DevExpress.XtraPrinting.Control
 
-    ''' <summary>Shows the pages of the document of its PrintingSystem, with a Print button.</summary>
+    ''' <summary>Shows the pages of the document of its PrintingSystem.</summary>
     Public Class PrintControl
         Inherits UserControl
 
         Private ReadOnly _pages As New Panel With {.Dock = DockStyle.Fill, .AutoScroll = True, .BackColor = Color.DimGray}
-        Private ReadOnly _tools As New ToolStrip With {.GripStyle = ToolStripGripStyle.Hidden}
         Private _ps As PrintingSystem
 
         Public Sub New()
-            _tools.Items.Add("Print", Nothing, AddressOf PrintClick)
             Controls.Add(_pages)
-            Controls.Add(_tools)
         End Sub
 
         Public Property PrintingSystem As PrintingSystem
@@ -239,14 +236,6 @@ Namespace DevExpress.XtraPrinting.Control
                 _pages.Controls.Add(New PictureBox With {.Image = bmp, .Size = size, .Location = New Point(10 + _pages.AutoScrollPosition.X, y + _pages.AutoScrollPosition.Y)})
                 y += size.Height + 10
             Loop While nextRow >= 0 AndAlso pageNo < 500
-        End Sub
-
-        Private Sub PrintClick(sender As Object, e As EventArgs)
-            Try
-                If _ps IsNot Nothing Then _ps.Print()
-            Catch ex As Exception
-                MessageBox.Show(ex.Message, "Print")
-            End Try
         End Sub
     End Class
 End Namespace
