@@ -35,7 +35,7 @@ User=$DB_USER
 Password=$DB_PASS
 INI
 status=0
-xvfb-run -a mono "$runner" "$out/SelleLin.Tests.dll" -parallel none -noshadow "$@" | tee "$HOME/xunit.log" || status=$?
+xvfb-run -a -n $((100 + RANDOM % 800)) -s "-screen 0 1280x1024x24" mono "$runner" "$out/SelleLin.Tests.dll" -parallel none -noshadow "$@" | tee "$HOME/xunit.log" || status=$?
 # The closing line in the plain form: N passed, N failed
 awk '/Total: [0-9]+/ { gsub(/,/, ""); for (i = 1; i <= NF; i++) { if ($i == "Total:") t = $(i+1); if ($i == "Failed:") f = $(i+1); if ($i == "Errors:") e = $(i+1) } }
      END { if (t != "") print (t - f - e) " passed, " (f + e) " failed" }' "$HOME/xunit.log"

@@ -5,13 +5,6 @@ Imports ReportDocument = DevExpress.XtraPrinting.ReportDocument
 Public Class ReportTests
     Public Sub New()
         TestDb.Fresh()
-        ' The program opens its layouts from Application.StartupPath\Report, which under the test runner is the
-        ' runner's folder: the layouts built next to the tests are put there.
-        Dim dir = IO.Path.Combine(Application.StartupPath, "Report")
-        IO.Directory.CreateDirectory(dir)
-        For Each repx As String In IO.Directory.GetFiles(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Report"))
-            IO.File.Copy(repx, IO.Path.Combine(dir, IO.Path.GetFileName(repx)), True)
-        Next
     End Sub
 
     ''' <summary>The document ShowReportRibbon put into the preview window.</summary>
