@@ -30,6 +30,7 @@ Public Class frmPrompt
                 If Prompts.sHeader IsNot Nothing AndAlso i <= UBound(Prompts.sHeader) Then .Caption = Prompts.sHeader(i)
                 If Prompts.iWidth IsNot Nothing AndAlso i <= UBound(Prompts.iWidth) Then .Width = Prompts.iWidth(i)
                 If Prompts.bVisible IsNot Nothing AndAlso i <= UBound(Prompts.bVisible) Then .Visible = Prompts.bVisible(i)
+                .OptionsColumn.AllowEdit = False
             End With
         Next
         GridView1.FocusedRowHandle = 0
