@@ -843,7 +843,18 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Do
                 col += 1
                 If col >= VisibleCols.Count Then col = 0 : row += 1
-                If row >= g.Rows.Count Then Return True
+                If row >= g.Rows.Count Then
+                    ' Past the new-item row at the bottom: the row is posted and the fresh new-item row gets the focus.
+                    If _editNew AndAlso CommitRow() Then
+                        g.BeginInvoke(New Action(Sub()
+                                                     Try
+                                                         g.CurrentCell = g.Rows(_display.IndexOf(NewItemHandle)).Cells(VisibleCols.FindIndex(Function(c) c.CanEdit))
+                                                     Catch
+                                                     End Try
+                                                 End Sub))
+                    End If
+                    Return True
+                End If
             Loop Until VisibleCols(col).CanEdit
             Try
                 g.CurrentCell = g.Rows(row).Cells(col)
