@@ -264,7 +264,7 @@ Public Class frmKasKeluar
                 cmd.Parameters.AddWithValue("@TINGKATAN_USER", iTingkatUser)
                 cmd.Parameters.AddWithValue("@DESA", sLOGIN_DESA)
                 cmd.Parameters.AddWithValue("@NDESA", sLOGIN_NDESA)
-                cmd.Parameters.AddWithValue("@KLP", sLOGIN_KLP)
+                cmd.Parameters.AddWithValue("@KLP", Val(sLOGIN_KLP))
                 cmd.Parameters.AddWithValue("@NKLP", sLOGIN_NKLP)
                 cmd.Parameters.AddWithValue("@NO_KAS", txtFaktur.Text)
                 cmd.Parameters.AddWithValue("@TGL", dtTgl.DateTime)
@@ -349,6 +349,8 @@ Public Class frmKasKeluar
         ' The header total is recalculated only after the detail row has been written. A failed
         ' save leaves the total as it was.
         If SaveGridData() = False Then Exit Sub
+        ' Reloads the lines, so that a new one has its RECNUM for the delete button.
+        RefreshGrid(txtFaktur.Text)
         HitungTotalGrid()
     End Sub
     Private Sub HitungTotalGrid()

@@ -273,7 +273,7 @@ Public Class frmKasMasuk
                 cmd.Parameters.AddWithValue("@TINGKATAN_USER", iTingkatUser)
                 cmd.Parameters.AddWithValue("@DESA", sLOGIN_DESA)
                 cmd.Parameters.AddWithValue("@NDESA", sLOGIN_NDESA)
-                cmd.Parameters.AddWithValue("@KLP", sLOGIN_KLP)
+                cmd.Parameters.AddWithValue("@KLP", Val(sLOGIN_KLP))
                 cmd.Parameters.AddWithValue("@NKLP", sLOGIN_NKLP)
                 cmd.Parameters.AddWithValue("@NO_KAS", txtFaktur.Text)
                 cmd.Parameters.AddWithValue("@TGL", dtTgl.DateTime)
@@ -353,6 +353,7 @@ Public Class frmKasMasuk
             Exit Sub
         End If
 
+        Call RefreshGrid(txtFaktur.Text)
         Call HitungTotalGrid()
     End Sub
     Private Sub HitungTotalGrid()
