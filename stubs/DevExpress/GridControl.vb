@@ -66,6 +66,12 @@ Namespace DevExpress.XtraGrid
             If _init = 0 AndAlso _mainView IsNot Nothing Then _mainView.OnDataSourceChanged()
         End Sub
 
+        ''' <summary>Focusing the grid focuses its rows.</summary>
+        Protected Overrides Sub OnGotFocus(e As EventArgs)
+            MyBase.OnGotFocus(e)
+            Canvas.Focus()
+        End Sub
+
         Protected Overrides Sub OnLeave(e As EventArgs)
             If _mainView IsNot Nothing Then _mainView.PostEdits()
             MyBase.OnLeave(e)

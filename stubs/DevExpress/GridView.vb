@@ -593,10 +593,13 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Dim g As GridCanvas = Grid.Canvas
             Dim i As Integer = _display.IndexOf(_focused)
             If i < 0 OrElse i >= g.Rows.Count OrElse g.ColumnCount = 0 Then Return
-            If g.CurrentCell IsNot Nothing AndAlso g.CurrentCell.RowIndex = i Then Return
+            ' A column that does not allow focus (OptionsColumn.AllowFocus) hands it to the first one that does.
+            Dim col As Integer = If(g.CurrentCell IsNot Nothing, g.CurrentCell.ColumnIndex, 0)
+            If col < VisibleCols.Count AndAlso Not VisibleCols(col).OptionsColumn.AllowFocus Then col = Math.Max(0, VisibleCols.FindIndex(Function(c) c.OptionsColumn.AllowFocus))
+            If g.CurrentCell IsNot Nothing AndAlso g.CurrentCell.RowIndex = i AndAlso g.CurrentCell.ColumnIndex = col Then Return
             _syncing = True
             Try
-                g.CurrentCell = g.Rows(i).Cells(If(g.CurrentCell IsNot Nothing, g.CurrentCell.ColumnIndex, 0))
+                g.CurrentCell = g.Rows(i).Cells(col)
             Catch
             Finally
                 _syncing = False
