@@ -18,10 +18,10 @@ Public Class KasTests
         Return CType(frm.grdGrid, Control).Controls.OfType(Of DataGridView)().First()
     End Function
 
-    ''' <summary>Types a line into the grid's new-item row as a user does: Keterangan, Enter, Nilai, Enter.</summary>
+    ''' <summary>Types a line where the grid stands, its new-item row's Keterangan, as a user does: Keterangan, Enter, Nilai, Enter.</summary>
     Private Shared Sub TypeLine(frm As Object, ket As String, nilai As String)
         Dim g = Canvas(frm)
-        g.CurrentCell = g.Rows(g.Rows.Count - 1).Cells(1)
+        Assert.Equal((g.Rows.Count - 1) & ",1", g.CurrentCell.RowIndex & "," & g.CurrentCell.ColumnIndex)
         For Each t In {ket, nilai}
             g.BeginEdit(True)
             g.EditingControl.Text = t
