@@ -76,7 +76,7 @@ Public Class KasTests
         Assert.Equal("3|1|DESA SATU|2|KLP DUA|2|KAS DESA|1|Infaq|50000|" & Now.ToString("yyyy-MM-dd"),
                      String.Join("|", r!TINGKATAN_USER, r!DESA, r!NDESA, r!KLP, r!NKLP, r!TIPE_KAS, r!NAMA, r!ADA_DETAIL, r!KETERANGAN, r!NILAI, CDate(r!TGL).ToString("yyyy-MM-dd")))
 
-        ' F4 and F12, with Enter on Nilai: the next voucher of the month is one more.
+        ' F4, then Enter on Nilai saves: the next voucher of the month is one more.
         Ui.Run(Sub()
                    Press(F.frmKasMasuk, Keys.F4)
                    F.frmKasMasuk.txtTipeKas.Text = "1"
