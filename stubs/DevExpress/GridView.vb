@@ -593,10 +593,13 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Dim g As GridCanvas = Grid.Canvas
             Dim i As Integer = _display.IndexOf(_focused)
             If i < 0 OrElse i >= g.Rows.Count OrElse g.ColumnCount = 0 Then Return
-            If g.CurrentCell IsNot Nothing AndAlso g.CurrentCell.RowIndex = i Then Return
+            ' A column that does not allow focus (OptionsColumn.AllowFocus) hands it to the first one that does.
+            Dim col As Integer = If(g.CurrentCell IsNot Nothing, g.CurrentCell.ColumnIndex, 0)
+            If col < VisibleCols.Count AndAlso Not VisibleCols(col).OptionsColumn.AllowFocus Then col = Math.Max(0, VisibleCols.FindIndex(Function(c) c.OptionsColumn.AllowFocus))
+            If g.CurrentCell IsNot Nothing AndAlso g.CurrentCell.RowIndex = i AndAlso g.CurrentCell.ColumnIndex = col Then Return
             _syncing = True
             Try
-                g.CurrentCell = g.Rows(i).Cells(If(g.CurrentCell IsNot Nothing, g.CurrentCell.ColumnIndex, 0))
+                g.CurrentCell = g.Rows(i).Cells(col)
             Catch
             Finally
                 _syncing = False
@@ -843,7 +846,18 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Do
                 col += 1
                 If col >= VisibleCols.Count Then col = 0 : row += 1
-                If row >= g.Rows.Count Then Return True
+                If row >= g.Rows.Count Then
+                    ' Past the new-item row at the bottom: the row is posted and the fresh new-item row gets the focus.
+                    If _editNew AndAlso CommitRow() Then
+                        g.BeginInvoke(New Action(Sub()
+                                                     Try
+                                                         g.CurrentCell = g.Rows(_display.IndexOf(NewItemHandle)).Cells(VisibleCols.FindIndex(Function(c) c.CanEdit))
+                                                     Catch
+                                                     End Try
+                                                 End Sub))
+                    End If
+                    Return True
+                End If
             Loop Until VisibleCols(col).CanEdit
             Try
                 g.CurrentCell = g.Rows(row).Cells(col)
