@@ -8,9 +8,16 @@ Imports DevExpress.XtraGrid.Views.Grid
 Public Class SetoranTests
     Private ReadOnly m As Integer = Now.Month, y As Integer = Now.Year
     Private ReadOnly prev As Date = Now.AddMonths(-1)
+    Private failure As Exception
 
     Public Sub New()
         TestDb.Fresh()
+        ' The dialogs are shown modally and so kept after closing; each test starts them anew, as a new start would.
+        Ui.Run(Sub()
+                   F.frmDaftarNamaSetoranInput = Nothing
+                   F.frmSetoranKU2Input = Nothing
+                   F.frmSetoranKU2Talangan = Nothing
+               End Sub)
     End Sub
 
     ''' <summary>Focuses the grid row with this KETERANGAN.</summary>
@@ -20,8 +27,6 @@ Public Class SetoranTests
         Next
         Throw New Exception("no row " & keterangan)
     End Sub
-
-    Private failure As Exception
 
     ''' <summary>
     ''' The next dialog of type T is worked by the steps from its own message loop (not from inside the timer tick
@@ -85,20 +90,21 @@ Public Class SetoranTests
         AddDaftar(m, y, 1, 1, "DAERAH SATU")
         LoginVillageUser()
         OnDialog(Of frmDaftarNamaSetoranInput)(Sub(d)
-                                                       d.txtKeterangan.Text = "TENDER"
-                                                       d.cboLinkKe.SelectedIndex = 1
-                                                       d.txtTipe.Text = "7"
-                                                       d.SimpleButton1.PerformClick()
-                                                       d.cboKolom.SelectedIndex = 1
-                                                       d.cboLinkKe.SelectedIndex = 0
-                                                       d.txtKeterangan.Text = "DAERAH DUA"
-                                                       d.SimpleButton1.PerformClick()
-                                                       End Sub)
+                                                   d.txtKeterangan.Text = "TENDER"
+                                                   d.cboLinkKe.SelectedIndex = 1
+                                                   d.txtTipe.Text = "7"
+                                                   d.SimpleButton1.PerformClick()
+                                                   d.cboKolom.SelectedIndex = 1
+                                                   d.cboLinkKe.SelectedIndex = 0
+                                                   d.txtKeterangan.Text = "DAERAH DUA"
+                                                   d.SimpleButton1.PerformClick()
+                                                   d.cmdKeluar.PerformClick()
+                                               End Sub)
         Run(Sub()
-                   F.frmDaftarNamaSetoran.Show()
-                   F.frmDaftarNamaSetoran.SimpleButton3.PerformClick()
-                   Assert.Equal(3, Count(F.frmDaftarNamaSetoran.grdGrid))
-               End Sub)
+                F.frmDaftarNamaSetoran.Show()
+                F.frmDaftarNamaSetoran.SimpleButton3.PerformClick()
+                Assert.Equal(3, Count(F.frmDaftarNamaSetoran.grdGrid))
+            End Sub)
         Assert.Equal("1,0,TENDER,1,7,TENDER PUSAT;1,1,DAERAH SATU,0,,;2,1,DAERAH DUA,0,,", Rows("SELECT NOMOR,KOLOM,KETERANGAN,LINK_KE,KODE,IF(LINK_KE='1',NAMA,'') FROM MDAFTAR_SETORAN WHERE DESA='1' AND BULAN=@p0 AND TAHUN=@p1 ORDER BY KOLOM,NOMOR", m, y))
     End Sub
 
@@ -108,20 +114,20 @@ Public Class SetoranTests
         AddDaftar(m, y, 1, 1, "LAMA")
         LoginVillageUser()
         OnDialog(Of frmDaftarNamaSetoranInput)(Sub(d)
-                                                       Assert.Equal("LAMA", d.txtKeterangan.Text)
-                                                       Assert.Equal(1, d.cboKolom.SelectedIndex)
-                                                       d.txtKeterangan.Text = "BARU"
-                                                       d.cboLinkKe.SelectedIndex = 2
-                                                       d.txtTipe.Text = "4"
-                                                       d.SimpleButton1.PerformClick()
-                                                   End Sub)
+                                                   Assert.Equal("LAMA", d.txtKeterangan.Text)
+                                                   Assert.Equal(1, d.cboKolom.SelectedIndex)
+                                                   d.txtKeterangan.Text = "BARU"
+                                                   d.cboLinkKe.SelectedIndex = 2
+                                                   d.txtTipe.Text = "4"
+                                                   d.SimpleButton1.PerformClick()
+                                               End Sub)
         Run(Sub()
-                   F.frmDaftarNamaSetoran.Show()
-                   Focus(F.frmDaftarNamaSetoran.GridView6, "LAMA")
-                   DoubleClick(F.frmDaftarNamaSetoran.GridView6)
-                   Assert.False(F.frmDaftarNamaSetoranInput.Visible)
-                   Assert.Equal("BARU", F.frmDaftarNamaSetoran.GridView6.GetRowCellValue(0, "KETERANGAN"))
-               End Sub)
+                F.frmDaftarNamaSetoran.Show()
+                Focus(F.frmDaftarNamaSetoran.GridView6, "LAMA")
+                DoubleClick(F.frmDaftarNamaSetoran.GridView6)
+                Assert.False(F.frmDaftarNamaSetoranInput.Visible)
+                Assert.Equal("BARU", F.frmDaftarNamaSetoran.GridView6.GetRowCellValue(0, "KETERANGAN"))
+            End Sub)
         Assert.Equal("1,1,BARU,2,4,KAS DESA", Rows("SELECT NOMOR,KOLOM,KETERANGAN,LINK_KE,KODE,NAMA FROM MDAFTAR_SETORAN"))
     End Sub
 
@@ -133,11 +139,11 @@ Public Class SetoranTests
         AddDaftar(m, y, 1, 1, "D")
         LoginVillageUser()
         Run(Sub()
-                   F.frmDaftarNamaSetoran.Show()
-                   Focus(F.frmDaftarNamaSetoran.GridView6, "A")
-                   Choose(F.frmDaftarNamaSetoran.popupHapus)
-                   Assert.Equal(3, Count(F.frmDaftarNamaSetoran.grdGrid))
-               End Sub)
+                F.frmDaftarNamaSetoran.Show()
+                Focus(F.frmDaftarNamaSetoran.GridView6, "A")
+                Choose(F.frmDaftarNamaSetoran.popupHapus)
+                Assert.Equal(3, Count(F.frmDaftarNamaSetoran.grdGrid))
+            End Sub)
         Assert.StartsWith("Apakah data ini ingin dihapus?", Ui.LastMessage)
         Assert.Equal("0,1,B;0,2,C;1,1,D", Rows("SELECT KOLOM,NOMOR,KETERANGAN FROM MDAFTAR_SETORAN ORDER BY KOLOM,NOMOR"))
     End Sub
@@ -148,10 +154,10 @@ Public Class SetoranTests
         AddDaftar(prev.Month, prev.Year, 1, 2, "B")
         LoginVillageUser()
         Run(Sub()
-                   F.frmDaftarNamaSetoran.Show()
-                   F.frmDaftarNamaSetoran.SimpleButton4.PerformClick()
-                   Assert.Equal(2, Count(F.frmDaftarNamaSetoran.grdGrid))
-               End Sub)
+                F.frmDaftarNamaSetoran.Show()
+                F.frmDaftarNamaSetoran.SimpleButton4.PerformClick()
+                Assert.Equal(2, Count(F.frmDaftarNamaSetoran.grdGrid))
+            End Sub)
         Assert.Equal("1,0,A,1,7;1,2,B,0,", Rows("SELECT NOMOR,KOLOM,KETERANGAN,LINK_KE,KODE FROM MDAFTAR_SETORAN WHERE DESA='1' AND BULAN=@p0 AND TAHUN=@p1 ORDER BY KOLOM", m, y))
     End Sub
 
@@ -163,9 +169,9 @@ Public Class SetoranTests
         AddDaftar(m, y, 1, 2, "B")
         LoginVillageUser()
         Run(Sub()
-                   F.frmDaftarNamaSetoran.Show()
-                   F.frmDaftarNamaSetoran.SimpleButton1.PerformClick()
-               End Sub)
+                F.frmDaftarNamaSetoran.Show()
+                F.frmDaftarNamaSetoran.SimpleButton1.PerformClick()
+            End Sub)
         Assert.Equal("Data berhasil diposting ke semua Kelompok.", Ui.LastMessage)
         Assert.Equal("2,KLP DUA,1,0,A,1,7,0;2,KLP DUA,1,2,B,0,,0;3,,1,0,SUDAH ADA,,,500",
                      Rows("SELECT KLP,NKLP,NOMOR,KOLOM,KETERANGAN,LINK_KE,KODE,NILAI FROM TSETORAN_KU2 WHERE DESA='1' AND BULAN=@p0 AND TAHUN=@p1 ORDER BY KLP,KOLOM", m, y))
@@ -176,9 +182,9 @@ Public Class SetoranTests
     Public Sub DaftarRefusesAddAndCopyOutsideTheirRules()
         LoginVillageUser()
         Run(Sub()
-                   F.frmDaftarNamaSetoran.Show()
-                   F.frmDaftarNamaSetoran.SimpleButton4.PerformClick()
-               End Sub)
+                F.frmDaftarNamaSetoran.Show()
+                F.frmDaftarNamaSetoran.SimpleButton4.PerformClick()
+            End Sub)
         Assert.Equal("Data tidak ditemukan untuk Bulan : " & GetNamaBulan(prev.Month) & " " & prev.Year, Ui.LastMessage)
 
         AddDaftar(m, y, 1, 0, "A")
@@ -187,10 +193,10 @@ Public Class SetoranTests
         Assert.StartsWith("Proses tidak dapat dilanjutkan, karena sudah terdapat data di Bulan : " & GetNamaBulan(m) & " " & y, Ui.LastMessage)
 
         Run(Sub()
-                   F.frmDaftarNamaSetoran.cboBulan.SelectedIndex = prev.Month - 1
-                   F.frmDaftarNamaSetoran.cboTahun.Text = prev.Year.ToString
-                   F.frmDaftarNamaSetoran.SimpleButton3.PerformClick()
-               End Sub)
+                F.frmDaftarNamaSetoran.cboBulan.SelectedIndex = prev.Month - 1
+                F.frmDaftarNamaSetoran.cboTahun.Text = prev.Year.ToString
+                F.frmDaftarNamaSetoran.SimpleButton3.PerformClick()
+            End Sub)
         Assert.Equal("Tidak dapat menambah data, karena Periode yang dipilih tidak sama dengan tanggal hari ini.", Ui.LastMessage)
         Run(Sub() F.frmDaftarNamaSetoran.SimpleButton4.PerformClick())
         Assert.Equal("Proses tidak bisa dilanjutkan, karena Periode yang dipilih tidak sama dengan tanggal hari ini.", Ui.LastMessage)
@@ -204,24 +210,25 @@ Public Class SetoranTests
         LoginVillageUser()
         Dim said As New List(Of String)
         OnDialog(Of frmDaftarNamaSetoranInput)(Sub(d)
-                                                       d.SimpleButton1.PerformClick()
-                                                       said.Add(Ui.LastMessage)
-                                                       d.txtKeterangan.Text = "X"
-                                                       d.cboLinkKe.SelectedIndex = 1
-                                                       d.SimpleButton1.PerformClick()
-                                                       said.Add(Ui.LastMessage)
-                                                       d.txtTipe.Text = "4"
-                                                       d.SimpleButton1.PerformClick()
-                                                       said.Add(Ui.LastMessage)
-                                                       d.cboLinkKe.SelectedIndex = 2
-                                                       d.txtTipe.Text = "7"
-                                                       d.SimpleButton1.PerformClick()
-                                                       said.Add(Ui.LastMessage)
-                                                       End Sub)
+                                                   d.SimpleButton1.PerformClick()
+                                                   said.Add(Ui.LastMessage)
+                                                   d.txtKeterangan.Text = "X"
+                                                   d.cboLinkKe.SelectedIndex = 1
+                                                   d.SimpleButton1.PerformClick()
+                                                   said.Add(Ui.LastMessage)
+                                                   d.txtTipe.Text = "4"
+                                                   d.SimpleButton1.PerformClick()
+                                                   said.Add(Ui.LastMessage)
+                                                   d.cboLinkKe.SelectedIndex = 2
+                                                   d.txtTipe.Text = "7"
+                                                   d.SimpleButton1.PerformClick()
+                                                   said.Add(Ui.LastMessage)
+                                                   d.cmdKeluar.PerformClick()
+                                               End Sub)
         Run(Sub()
-                   F.frmDaftarNamaSetoran.Show()
-                   F.frmDaftarNamaSetoran.SimpleButton3.PerformClick()
-               End Sub)
+                F.frmDaftarNamaSetoran.Show()
+                F.frmDaftarNamaSetoran.SimpleButton3.PerformClick()
+            End Sub)
         Assert.Equal({"Keterangan harus di isi..", "Pilih Nama FR dahulu.", "Salah pengisian kode di Nama FR, untuk Link ke Link ke FR", "Salah pengisian kode di Tipe Kas, untuk Link ke Link ke Kas"}, said)
         Assert.Equal(0L, Scalar("SELECT COUNT(*) FROM MDAFTAR_SETORAN"))
     End Sub
@@ -237,16 +244,16 @@ Public Class SetoranTests
         AddFR(13, 3, 99999, klp:="5")
         LoginGroupUser()
         OnDialog(Of frmSetoranKU2Input)(Sub(d)
-                                                d.cboLinkKe.SelectedIndex = 1
-                                                d.txtTipe.Text = "3"
-                                                d.SimpleButton1.PerformClick()
-                                            End Sub)
+                                            d.cboLinkKe.SelectedIndex = 1
+                                            d.txtTipe.Text = "3"
+                                            d.SimpleButton1.PerformClick()
+                                        End Sub)
         Run(Sub()
-                   F.frmSetoranKU2.Show()
-                   Focus(F.frmSetoranKU2.GridView6, "INFAQ")
-                   DoubleClick(F.frmSetoranKU2.GridView6)
-                   Assert.Equal(55000.0, F.frmSetoranKU2.GridView6.GetRowCellValue(0, "TOTAL_NILAI"))
-               End Sub)
+                F.frmSetoranKU2.Show()
+                Focus(F.frmSetoranKU2.GridView6, "INFAQ")
+                DoubleClick(F.frmSetoranKU2.GridView6)
+                Assert.Equal(55000.0, F.frmSetoranKU2.GridView6.GetRowCellValue(0, "TOTAL_NILAI"))
+            End Sub)
         Assert.Equal("1,3,FR PUSAT,50000,5000,55000", Rows("SELECT LINK_KE,KODE,NAMA,NILAI,NILAI_TALANGAN,TOTAL_NILAI FROM TSETORAN_KU2"))
     End Sub
 
@@ -258,28 +265,28 @@ Public Class SetoranTests
         LoginGroupUser()
         Dim said As New List(Of String)
         OnDialog(Of frmSetoranKU2Input)(Sub(d)
-                                                d.txtKeterangan.Text = ""
-                                                d.SimpleButton1.PerformClick()
-                                                said.Add(Ui.LastMessage)
-                                                d.txtKeterangan.Text = "INFAQ"
-                                                d.txtTipe.Text = ""
-                                                d.SimpleButton1.PerformClick()
-                                                said.Add(Ui.LastMessage)
-                                                d.txtTipe.Text = "3"
-                                                d.SimpleButton1.PerformClick()
-                                                said.Add(Ui.LastMessage)
-                                                d.cboLinkKe.SelectedIndex = 1
-                                                d.txtTipe.Text = "4"
-                                                d.SimpleButton1.PerformClick()
-                                                said.Add(Ui.LastMessage)
-                                                d.txtTipe.Text = "3"
-                                                d.SimpleButton1.PerformClick()
-                                            End Sub)
+                                            d.txtKeterangan.Text = ""
+                                            d.SimpleButton1.PerformClick()
+                                            said.Add(Ui.LastMessage)
+                                            d.txtKeterangan.Text = "INFAQ"
+                                            d.txtTipe.Text = ""
+                                            d.SimpleButton1.PerformClick()
+                                            said.Add(Ui.LastMessage)
+                                            d.txtTipe.Text = "3"
+                                            d.SimpleButton1.PerformClick()
+                                            said.Add(Ui.LastMessage)
+                                            d.cboLinkKe.SelectedIndex = 1
+                                            d.txtTipe.Text = "4"
+                                            d.SimpleButton1.PerformClick()
+                                            said.Add(Ui.LastMessage)
+                                            d.txtTipe.Text = "3"
+                                            d.SimpleButton1.PerformClick()
+                                        End Sub)
         Run(Sub()
-                   F.frmSetoranKU2.Show()
-                   Focus(F.frmSetoranKU2.GridView6, "INFAQ")
-                   DoubleClick(F.frmSetoranKU2.GridView6)
-               End Sub)
+                F.frmSetoranKU2.Show()
+                Focus(F.frmSetoranKU2.GridView6, "INFAQ")
+                DoubleClick(F.frmSetoranKU2.GridView6)
+            End Sub)
         Assert.Equal({"Keterangan harus di isi..", "Pilih Tipe Kas dahulu.", "Salah pengisian kode di Tipe Kas, untuk Link ke Link ke Kas", "Salah pengisian kode di Nama FR, untuk Link ke Link ke FR"}, said)
         Assert.Equal("1,3,0,100", Rows("SELECT LINK_KE,KODE,NILAI,TOTAL_NILAI FROM TSETORAN_KU2"))
     End Sub
@@ -290,17 +297,17 @@ Public Class SetoranTests
         AddKU2(1, 0, "INFAQ", 1, "3", 50000, 0)
         LoginGroupUser()
         OnDialog(Of frmSetoranKU2Talangan)(Sub(d)
-                                                   d.txtTipe.Text = "4"
-                                                   d.txtKeterangan.Text = "PINJAM KAS"
-                                                   d.txtNilai.Value = 20000
-                                                   d.SimpleButton1.PerformClick()
-                                               End Sub)
+                                               d.txtTipe.Text = "4"
+                                               d.txtKeterangan.Text = "PINJAM KAS"
+                                               d.txtNilai.Value = 20000
+                                               d.SimpleButton1.PerformClick()
+                                           End Sub)
         Run(Sub()
-                   F.frmSetoranKU2.Show()
-                   Focus(F.frmSetoranKU2.GridView6, "INFAQ")
-                   Choose(F.frmSetoranKU2.popupTalangan)
-                   Assert.Equal(70000.0, F.frmSetoranKU2.GridView6.GetRowCellValue(0, "TOTAL_NILAI"))
-               End Sub)
+                F.frmSetoranKU2.Show()
+                Focus(F.frmSetoranKU2.GridView6, "INFAQ")
+                Choose(F.frmSetoranKU2.popupTalangan)
+                Assert.Equal(70000.0, F.frmSetoranKU2.GridView6.GetRowCellValue(0, "TOTAL_NILAI"))
+            End Sub)
         Assert.Equal("4,KAS DESA,PINJAM KAS,50000,20000,70000", Rows("SELECT TIPE_KAS,NTIPE_KAS,KET_TALANGAN,NILAI,NILAI_TALANGAN,TOTAL_NILAI FROM TSETORAN_KU2"))
     End Sub
 
@@ -312,26 +319,27 @@ Public Class SetoranTests
         LoginGroupUser()
         Dim said As New List(Of String)
         OnDialog(Of frmSetoranKU2Talangan)(Sub(d)
-                                                   d.SimpleButton1.PerformClick()
-                                                   said.Add(Ui.LastMessage)
-                                                   d.txtTipe.Text = "9"
-                                                   d.SimpleButton1.PerformClick()
-                                                   said.Add(Ui.LastMessage)
-                                                   d.txtTipe.Text = "4"
-                                                   d.SimpleButton1.PerformClick()
-                                                   said.Add(Ui.LastMessage)
-                                                   d.txtKeterangan.Text = "PINJAM"
-                                                   d.SimpleButton1.PerformClick()
-                                                   said.Add(Ui.LastMessage)
-                                               End Sub)
+                                               d.SimpleButton1.PerformClick()
+                                               said.Add(Ui.LastMessage)
+                                               d.txtTipe.Text = "9"
+                                               d.SimpleButton1.PerformClick()
+                                               said.Add(Ui.LastMessage)
+                                               d.txtTipe.Text = "4"
+                                               d.SimpleButton1.PerformClick()
+                                               said.Add(Ui.LastMessage)
+                                               d.txtKeterangan.Text = "PINJAM"
+                                               d.SimpleButton1.PerformClick()
+                                               said.Add(Ui.LastMessage)
+                                               d.cmdKeluar.PerformClick()
+                                           End Sub)
         Run(Sub()
-                   F.frmSetoranKU2.Show()
-                   Focus(F.frmSetoranKU2.GridView6, "KAS")
-                   Choose(F.frmSetoranKU2.popupTalangan)
-                   said.Add(Ui.LastMessage)
-                   Focus(F.frmSetoranKU2.GridView6, "INFAQ")
-                   Choose(F.frmSetoranKU2.popupTalangan)
-               End Sub)
+                F.frmSetoranKU2.Show()
+                Focus(F.frmSetoranKU2.GridView6, "KAS")
+                Choose(F.frmSetoranKU2.popupTalangan)
+                said.Add(Ui.LastMessage)
+                Focus(F.frmSetoranKU2.GridView6, "INFAQ")
+                Choose(F.frmSetoranKU2.popupTalangan)
+            End Sub)
         Assert.Equal({"Hanya Link ke FR saja yang bisa ditambahkan Talangan Kas.", "Talangan dari Kas tidak boleh kosong.", "Salah pengisian kode di Tipe Kas", "Keterangan Talangan tidak boleh kosong.", "Nilai Talangan tidak boleh Nol."}, said)
         Assert.Equal("100,0,100;50000,0,50000", Rows("SELECT NILAI,NILAI_TALANGAN,TOTAL_NILAI FROM TSETORAN_KU2 ORDER BY NOMOR"))
     End Sub
@@ -344,11 +352,11 @@ Public Class SetoranTests
         AddKU2(1, 1, "D", 0, "", 0, 0)
         LoginGroupUser()
         Run(Sub()
-                   F.frmSetoranKU2.Show()
-                   Focus(F.frmSetoranKU2.GridView6, "B")
-                   Choose(F.frmSetoranKU2.popupHapus)
-                   Assert.Equal(3, Count(F.frmSetoranKU2.grdGrid))
-               End Sub)
+                F.frmSetoranKU2.Show()
+                Focus(F.frmSetoranKU2.GridView6, "B")
+                Choose(F.frmSetoranKU2.popupHapus)
+                Assert.Equal(3, Count(F.frmSetoranKU2.grdGrid))
+            End Sub)
         Assert.Equal("0,1,A;0,2,C;1,1,D", Rows("SELECT KOLOM,NOMOR,KETERANGAN FROM TSETORAN_KU2 ORDER BY KOLOM,NOMOR"))
     End Sub
 
@@ -361,20 +369,20 @@ Public Class SetoranTests
         AddFR(12, 3, 5000)
         LoginGroupUser()
         Run(Sub()
-                   F.frmSetoranKU2.Show()
-                   F.frmSetoranKU2.cboBulan.SelectedIndex = prev.Month - 1
-                   F.frmSetoranKU2.cboTahun.Text = prev.Year.ToString
-                   F.frmSetoranKU2.SimpleButton5.PerformClick()
-               End Sub)
+                F.frmSetoranKU2.Show()
+                F.frmSetoranKU2.cboBulan.SelectedIndex = prev.Month - 1
+                F.frmSetoranKU2.cboTahun.Text = prev.Year.ToString
+                F.frmSetoranKU2.SimpleButton5.PerformClick()
+            End Sub)
         Assert.Equal("Tidak dapat Reload data, Periode tidak sama dengan tanggal hari ini.", Ui.LastMessage)
         Assert.Equal("1,1001;400,400;700,700", Rows("SELECT NILAI,TOTAL_NILAI FROM TSETORAN_KU2 ORDER BY NOMOR"))
 
         Run(Sub()
-                   F.frmSetoranKU2.cboBulan.SelectedIndex = m - 1
-                   F.frmSetoranKU2.cboTahun.Text = y.ToString
-                   F.frmSetoranKU2.SimpleButton5.PerformClick()
-                   Assert.Equal(26000.0, F.frmSetoranKU2.GridView6.GetRowCellValue(0, "TOTAL_NILAI"))
-               End Sub)
+                F.frmSetoranKU2.cboBulan.SelectedIndex = m - 1
+                F.frmSetoranKU2.cboTahun.Text = y.ToString
+                F.frmSetoranKU2.SimpleButton5.PerformClick()
+                Assert.Equal(26000.0, F.frmSetoranKU2.GridView6.GetRowCellValue(0, "TOTAL_NILAI"))
+            End Sub)
         Assert.Equal("25000,26000;0,0;700,700", Rows("SELECT NILAI,TOTAL_NILAI FROM TSETORAN_KU2 ORDER BY NOMOR"))
     End Sub
 
@@ -392,16 +400,16 @@ Public Class SetoranTests
         AddFR(13, 1, 7000)
         LoginGroupUser()
         Run(Sub()
-                   F.frmSetoranKU3.Show()
-                   Assert.Equal(Enumerable.Range(2020, y + 11 - 2020).Select(Function(n) n.ToString), F.frmSetoranKU3.cboTahun.Properties.Items.Select(Function(i) i.Description))
-                   Assert.Equal(y.ToString, F.frmSetoranKU3.cboTahun.Text)
-                   F.frmSetoranKU3.SimpleButton3.PerformClick()
-                   Dim v = F.frmSetoranKU3.AdvBandedGridView1
-                   Assert.Equal(2, v.RowCount)
-                   Assert.Equal({"INF", "SHO", "DRH"}, {v.Columns("PST1").Caption, v.Columns("PST2").Caption, v.Columns("DRH1").Caption})
-                   Assert.True(v.Columns("PST2").Visible)
-                   Assert.False(v.Columns("PST3").Visible)
-               End Sub)
+                F.frmSetoranKU3.Show()
+                Assert.Equal(Enumerable.Range(2020, y + 11 - 2020).Select(Function(n) n.ToString), F.frmSetoranKU3.cboTahun.Properties.Items.Select(Function(i) i.Description))
+                Assert.Equal(y.ToString, F.frmSetoranKU3.cboTahun.Text)
+                F.frmSetoranKU3.SimpleButton3.PerformClick()
+                Dim v = F.frmSetoranKU3.AdvBandedGridView1
+                Assert.Equal(2, v.RowCount)
+                Assert.Equal({"INF", "SHO", "DRH"}, {v.Columns("PST1").Caption, v.Columns("PST2").Caption, v.Columns("DRH1").Caption})
+                Assert.True(v.Columns("PST2").Visible)
+                Assert.False(v.Columns("PST3").Visible)
+            End Sub)
         Assert.Equal("11,ALI," & m & ",5%,25,0,10,35;12,BUDI,1/2,10%,0,10.5,0,10.5",
                      Rows("SELECT JAMAAH,NJAMAAH,BULAN,PERSEN,PST1,PST2,DRH1,TOTAL FROM TSETORAN_KU3 WHERE UID='KLP' ORDER BY JAMAAH"))
     End Sub
