@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>FR per month: Template FR (frmTemplateIR), Input FR Bulanan (frmInputIRBulanan) and its frmPromptInputIR.</summary>
 Public Class FrTests
     Private ReadOnly bulan As Integer = Now.Month
@@ -29,31 +27,9 @@ Public Class FrTests
                End Sub)
     End Sub
 
-    ''' <summary>The grid's drawing surface (the stand-in's DataGridView inside the GridControl).</summary>
-    Private Shared Function Canvas(grid As Control) As DataGridView
-        Return grid.Controls.OfType(Of DataGridView)().First()
-    End Function
-
     Private Shared Function ColumnOf(g As DataGridView, header As String) As Integer
         Return g.Columns.Cast(Of DataGridViewColumn)().First(Function(c) c.HeaderText = header).Index
     End Function
-
-    ''' <summary>A mouse click on the button of a ButtonEdit.</summary>
-    Private Shared Sub ClickEditorButton(edit As Control)
-        Dim b = edit.Controls.OfType(Of Button)().First()
-        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(b, {EventArgs.Empty})
-    End Sub
-
-    ''' <summary>A click on a button cell of the grid (the row's Hapus), then lets the grid's posted click run.</summary>
-    Private Shared Sub ClickCell(g As DataGridView, col As Integer, row As Integer)
-        GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(g, {New DataGridViewCellEventArgs(col, row)})
-        Application.DoEvents()
-    End Sub
-
-    ''' <summary>A double-click on the focused row, raised through the grid view's DoubleClick.</summary>
-    Private Shared Sub DoubleClickRow(view As DevExpress.XtraGrid.Views.Base.BaseView)
-        GetType(DevExpress.XtraGrid.Views.Base.BaseView).GetMethod("RaiseDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(view, Nothing)
-    End Sub
 
     <Fact>
     Public Sub TemplateAddsThePickedItemAndRefusesNoneOrOneAlreadyInTheMonth()
@@ -64,7 +40,7 @@ Public Class FrTests
         Assert.Equal("Pilih Keterangan IR dahulu.", Ui.LastMessage)
 
         Ui.OnDialog(Of frmPrompt)(Sub(d) d.DialogResult = DialogResult.OK)
-        Ui.Run(Sub() ClickEditorButton(F.frmTemplateIR.txtKeterangan))
+        Ui.Run(Sub() Ui.ClickEditorButton(F.frmTemplateIR.txtKeterangan))
         Ui.Run(Sub()
                    Assert.Equal(kode, F.frmTemplateIR.txtKeterangan.Text)
                    Assert.Equal("INFAQ KELOMPOK", F.frmTemplateIR.txtNamaKeterangan.Text)
@@ -90,9 +66,9 @@ Public Class FrTests
         Ui.Run(Sub() F.frmTemplateIR.Show())
         TambahTemplate(kode)
         Dim hapus = Sub(nama As String)
-                        Dim g = Canvas(F.frmTemplateIR.grdGrid)
+                        Dim g = Ui.Canvas(F.frmTemplateIR.grdGrid)
                         Dim row = Enumerable.Range(0, g.RowCount).First(Function(i) CStr(g.Rows(i).Cells(ColumnOf(g, "Keterangan")).Value) = nama)
-                        ClickCell(g, ColumnOf(g, "Hapus"), row)
+                        Ui.ClickCell(F.frmTemplateIR.grdGrid, ColumnOf(g, "Hapus"), row)
                     End Sub
 
         Ui.Run(Sub() hapus("INFAQ KELOMPOK"))
@@ -121,12 +97,10 @@ Public Class FrTests
         Return ani
     End Function
 
-    ''' <summary>Opens the focused member of Input FR Bulanan; the action gets frmPromptInputIR while it is open.
-    ''' Ui hands a dialog instance over only once, so the closed default instance is let go afterwards.</summary>
+    ''' <summary>Opens the focused member of Input FR Bulanan; the action gets frmPromptInputIR while it is open.</summary>
     Private Sub BukaJamaah(action As Action(Of frmPromptInputIR))
         Ui.OnDialog(Of frmPromptInputIR)(action)
-        Ui.Run(Sub() DoubleClickRow(F.frmInputIRBulanan.GridView6))
-        Ui.Run(Sub() F.frmPromptInputIR = Nothing)
+        Ui.Run(Sub() Ui.DoubleClick(F.frmInputIRBulanan.GridView6))
     End Sub
 
     <Fact>
@@ -157,7 +131,7 @@ Public Class FrTests
     Public Sub AnEditedNilaiReachesTheTableAndTheMembersTotal()
         SiapkanInput()
         BukaJamaah(Sub(d)
-                       Dim g = Canvas(d.grdGrid)
+                       Dim g = Ui.Canvas(d.grdGrid)
                        Dim c = ColumnOf(g, "Nilai")
                        g.CurrentCell = g.Rows(0).Cells(c)
                        g.BeginEdit(True)
@@ -174,12 +148,12 @@ Public Class FrTests
     Public Sub OkRefusesAnUnchosenPercentageThenStoresItForTheMembersMonth()
         Dim ani = SiapkanInput()
         Dim open As Boolean
-        BukaJamaah(Sub(d) d.BeginInvoke(Sub() ' after the hand-over, so the message box is answered
-                                             d.cmdKeluar.PerformClick()
-                                             open = d.Visible
-                                             d.cboPersentase.SelectedIndex = 3
-                                             d.cmdKeluar.PerformClick()
-                                         End Sub))
+        BukaJamaah(Sub(d)
+                       d.cmdKeluar.PerformClick()
+                       open = d.Visible
+                       d.cboPersentase.SelectedIndex = 3
+                       d.cmdKeluar.PerformClick()
+                   End Sub)
         Assert.True(open)
         Assert.Equal("Pilih persentase FR dahulu.", Ui.LastMessage)
         Assert.Equal("3,3", Scalar("SELECT GROUP_CONCAT(PERSENTASE) FROM TBULANAN_IR WHERE JAMAAH=@p0", ani))

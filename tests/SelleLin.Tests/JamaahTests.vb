@@ -1,13 +1,7 @@
-Imports System.Reflection
-
 ''' <summary>Data Jama'ah: the list of frmMJamaah with its filters, and adding, editing and deleting members.</summary>
 Public Class JamaahTests
-    Private failure As Exception
-
     Public Sub New()
         TestDb.Fresh()
-        ' A closed modal dialog is only hidden, so Ui.Reset leaves it; each test starts with a new input dialog.
-        Ui.Run(Sub() F.frmMJamaahInput = Nothing)
         Exec("INSERT INTO MDESA(NAMA) VALUES ('DESA SATU'),('DESA DUA')")
         Exec("INSERT INTO MKELOMPOK(DESA,NDESA,NAMA) VALUES (1,'DESA SATU','KLP SATU'),(1,'DESA SATU','KLP DUA'),(2,'DESA DUA','KLP TIGA')")
     End Sub
@@ -16,27 +10,6 @@ Public Class JamaahTests
     Private Sub Member(nama As String, nikah As String, keluarga As String, kepala As String, umur As Integer, Optional ndesa As String = "DESA SATU", Optional nklp As String = "KLP DUA")
         Exec("INSERT INTO MJAMAAH(DESA,NDESA,KLP,NKLP,NAMA,DAPUKAN,TEMPAT_LAHIR,TGL_LAHIR,JENIS_KELAMIN,GOL_DARAH,STATUS_PERNIKAHAN,STATUS_KELUARGA,KEPALA_KELUARGA,PERAN_KELUARGA,MUBALEGH,STATUS_PENDIDIKAN,KEAHLIAN,PEKERJAAN,INFAK_RUTIN) " &
              "VALUES ('1',@p0,'2',@p1,@p2,'0','BOGOR',CURDATE() - INTERVAL @p3 YEAR,'0','0',@p4,@p5,@p6,'3','1','0','','','0')", ndesa, nklp, nama, umur, nikah, keluarga, kepala)
-    End Sub
-
-    ''' <summary>Works the dialog from the program's own message loop, so that its message boxes and pickers are answered too.</summary>
-    Private Sub InDialog(Of T As Form)(action As Action(Of T))
-        Ui.OnDialog(Of T)(Sub(d) d.BeginInvoke(New MethodInvoker(Sub()
-                                                                     Try
-                                                                         action(d)
-                                                                     Catch ex As Exception
-                                                                         failure = ex
-                                                                         d.Close()
-                                                                     End Try
-                                                                 End Sub)))
-    End Sub
-
-    Private Sub Run(action As Action)
-        Ui.Run(action)
-        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
-    End Sub
-
-    Private Sub Press(c As Control, key As Keys)
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {New KeyEventArgs(key)})
     End Sub
 
     ''' <summary>The list's rows in order, as "NAMA=" & the column asked for.</summary>
@@ -56,20 +29,20 @@ Public Class JamaahTests
     <Fact>
     Public Sub TambahAddsAHeadAndAFamilyMemberPickedThroughThePromptWithTheLoginsPlace()
         LoginGroupUser()
-        InDialog(Of frmMJamaahInput)(Sub(d)
+        Ui.OnDialog(Of frmMJamaahInput)(Sub(d)
                                          d.txtNama.Text = "AHMAD"
                                          d.SimpleButton1.PerformClick()
                                          d.txtNama.Text = "SITI"
                                          d.cboStatusKeluarga.SelectedIndex = 1
                                          d.cboPeranKeluarga.SelectedIndex = 5
                                          Ui.OnDialog(Of frmPrompt)(Sub(p) p.DialogResult = DialogResult.OK)
-                                         Press(d.txtKodeKepalaKeluarga, Keys.Enter)
+                                         Ui.Press(d.txtKodeKepalaKeluarga, Keys.Enter)
                                          Assert.Equal("AHMAD", d.txtNamaKepalaKeluarga.Text)
                                          d.SimpleButton1.PerformClick()
                                          Assert.True(d.Visible)
                                          d.cmdKeluar.PerformClick()
                                      End Sub)
-        Run(Sub()
+        Ui.Run(Sub()
                 F.frmMJamaah.Show()
                 F.frmMJamaah.cmdTambah.PerformClick()
             End Sub)
@@ -85,7 +58,7 @@ Public Class JamaahTests
     <Fact>
     Public Sub SimpanRefusesAnEmptyNameAnExistingNameAndAMemberWithoutAKnownHead()
         LoginGroupUser()
-        InDialog(Of frmMJamaahInput)(Sub(d)
+        Ui.OnDialog(Of frmMJamaahInput)(Sub(d)
                                          d.SimpleButton1.PerformClick()
                                          d.txtNama.Text = "AHMAD"
                                          d.SimpleButton1.PerformClick()
@@ -98,7 +71,7 @@ Public Class JamaahTests
                                          d.SimpleButton1.PerformClick()
                                          d.cmdKeluar.PerformClick()
                                      End Sub)
-        Run(Sub()
+        Ui.Run(Sub()
                 F.frmMJamaah.Show()
                 F.frmMJamaah.cmdTambah.PerformClick()
             End Sub)
@@ -113,17 +86,17 @@ Public Class JamaahTests
         Member("SITI", "0", "1", "1", 35)
         LoginGroupUser()
         Dim loaded = ""
-        InDialog(Of frmMJamaahInput)(Sub(d)
+        Ui.OnDialog(Of frmMJamaahInput)(Sub(d)
                                          loaded = d.txtRecnum.Text & " " & d.txtNama.Text & " " & d.txtNama.Properties.ReadOnly & " " & d.txtKodeKepalaKeluarga.Text & " " & d.txtTempatLahir.Text
                                          d.txtProfesi.Text = "GURU"
                                          d.cboStatusPernikahan.SelectedIndex = 2
                                          d.SimpleButton1.PerformClick()
                                          Assert.False(d.Visible)
                                      End Sub)
-        Run(Sub()
+        Ui.Run(Sub()
                 F.frmMJamaah.Show()
                 Focus("SITI")
-                GetType(DevExpress.XtraGrid.Views.Base.BaseView).GetMethod("RaiseDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(F.frmMJamaah.GridView6, Nothing)
+                Ui.DoubleClick(F.frmMJamaah.GridView6)
             End Sub)
 
         Assert.Equal("2 SITI True 1 BOGOR", loaded)
@@ -137,7 +110,7 @@ Public Class JamaahTests
         Member("SITI", "0", "1", "1", 35)
         Exec("INSERT INTO TBULANAN_IR(BULAN,TAHUN,JAMAAH,NJAMAAH,NILAI) VALUES (1,2026,'2','SITI',5000)")
         LoginGroupUser()
-        Run(Sub()
+        Ui.Run(Sub()
                 F.frmMJamaah.Show()
                 Focus("SITI")
                 F.frmMJamaah.cmdHapus.PerformClick()
@@ -157,14 +130,14 @@ Public Class JamaahTests
         Member("BUDI", "0", "0", "3", 50)
         LoginGroupUser()
         Ui.Reply(DialogResult.No)
-        Run(Sub()
+        Ui.Run(Sub()
                 F.frmMJamaah.Show()
                 Focus("BUDI")
-                Press(F.frmMJamaah, Keys.F6)
+                Ui.Press(F.frmMJamaah, Keys.F6)
             End Sub)
         Assert.Equal(3L, Scalar("SELECT COUNT(*) FROM MJAMAAH"))
 
-        Run(Sub() F.frmMJamaah.cmdHapus.PerformClick())
+        Ui.Run(Sub() F.frmMJamaah.cmdHapus.PerformClick())
         Assert.Equal("AHMAD,SITI", Scalar("SELECT GROUP_CONCAT(NAMA ORDER BY RECNUM) FROM MJAMAAH"))
         Assert.Equal({"AHMAD=1", "SITI=2"}, Listed("RECNUM"))
     End Sub
@@ -175,7 +148,7 @@ Public Class JamaahTests
         Member("BUDI", "0", "0", "2", 50, "DESA SATU", "KLP SATU")
         Member("HASAN", "1", "0", "3", 20, "DESA DUA", "KLP TIGA")
         Login("administrator", TestDb.AdminPassword)
-        Run(Sub() F.frmMJamaah.Show())
+        Ui.Run(Sub() F.frmMJamaah.Show())
         Assert.Equal({"AHMAD=001", "BUDI=002", "HASAN=003"}, Listed("KEPALA_KELUARGA"))
 
         Ui.Run(Sub() F.frmMJamaah.cboDesa.Text = "DESA SATU")
@@ -192,13 +165,13 @@ Public Class JamaahTests
         Member("BUDI", "0", "0", "2", 50, "DESA SATU", "KLP SATU")
         Member("HASAN", "1", "0", "3", 20, "DESA DUA", "KLP TIGA")
         LoginVillageUser()
-        Run(Sub() F.frmMJamaah.Show())
+        Ui.Run(Sub() F.frmMJamaah.Show())
         Assert.Equal({"AHMAD", "BUDI"}, Listed("NDESA").Select(Function(s) s.Split("="c)(0)))
         Assert.True(Ui.Run(Function() F.frmMJamaah.cboDesa.Properties.ReadOnly AndAlso Not F.frmMJamaah.cboKelompok.Properties.ReadOnly))
 
         Ui.Reset()
         LoginGroupUser()
-        Run(Sub() F.frmMJamaah.Show())
+        Ui.Run(Sub() F.frmMJamaah.Show())
         Assert.Equal({"AHMAD=KLP DUA"}, Listed("NKLP"))
         Assert.Equal("DESA SATU/KLP DUA/True/True", Ui.Run(Function() F.frmMJamaah.cboDesa.Text & "/" & F.frmMJamaah.cboKelompok.Text & "/" & F.frmMJamaah.cboDesa.Properties.ReadOnly & "/" & F.frmMJamaah.cboKelompok.Properties.ReadOnly))
     End Sub
@@ -216,7 +189,7 @@ Public Class JamaahTests
         Member("I", "2", "0", "9", 12)
         Member("J", "3", "0", "10", 25)
         LoginGroupUser()
-        Run(Sub() F.frmMJamaah.Show())
+        Ui.Run(Sub() F.frmMJamaah.Show())
         Assert.Equal({"A=USIA DINI", "B=PAUD", "C=CABE RAWIT", "D=REMAJA", "E=PRA NIKAH 1", "F=PRA NIKAH 4", "G=USIA NIKAH", "H=ORANG TUA", "I=ORANG TUA", "J=ORANG TUA"},
                      Listed("KATEGORI").OrderBy(Function(s) s))
     End Sub

@@ -9,18 +9,9 @@ Public Class KasTests
         Exec("INSERT INTO MTIPE_KAS(RECNUM,NAMA) VALUES (1,'KAS KELOMPOK'),(2,'KAS DESA')")
     End Sub
 
-    ''' <summary>A key pressed on a control (for a form: what its KeyPreview sees).</summary>
-    Private Shared Sub Press(c As Control, key As Keys)
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {New KeyEventArgs(key)})
-    End Sub
-
-    Private Shared Function Canvas(frm As Object) As DataGridView
-        Return CType(frm.grdGrid, Control).Controls.OfType(Of DataGridView)().First()
-    End Function
-
     ''' <summary>Types a line where the grid stands, its new-item row's Keterangan, as a user does: Keterangan, Enter, Nilai, Enter.</summary>
     Private Shared Sub TypeLine(frm As Object, ket As String, nilai As String)
-        Dim g = Canvas(frm)
+        Dim g = Ui.Canvas(frm.grdGrid)
         Assert.Equal((g.Rows.Count - 1) & ",1", g.CurrentCell.RowIndex & "," & g.CurrentCell.ColumnIndex)
         For Each t In {ket, nilai}
             g.BeginEdit(True)
@@ -32,8 +23,7 @@ Public Class KasTests
 
     ''' <summary>Clicks the delete button of a line.</summary>
     Private Shared Sub DeleteLine(frm As Object, row As Integer)
-        GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Canvas(frm), {New DataGridViewCellEventArgs(3, row)})
-        Application.DoEvents()
+        Ui.ClickCell(frm.grdGrid, 3, row)
     End Sub
 
     ''' <summary>A voucher without lines, saved through the form.</summary>
@@ -64,7 +54,7 @@ Public Class KasTests
                    F.frmKasMasuk.Show()
                    F.frmKasMasuk.cmdTambah.PerformClick()
                    Assert.Equal("KM-302-" & Bulan & "-000001", F.frmKasMasuk.txtFaktur.Text)
-                   Press(F.frmKasMasuk.txtTipeKas, Keys.F1)
+                   Ui.Press(F.frmKasMasuk.txtTipeKas, Keys.F1)
                    Assert.Equal("KAS DESA", F.frmKasMasuk.txtNamaTipeKas.Text)
                    F.frmKasMasuk.txtKeterangan.Text = "Infaq"
                    F.frmKasMasuk.txtNilai.Value = 50000
@@ -78,11 +68,11 @@ Public Class KasTests
 
         ' F4, then Enter on Nilai saves: the next voucher of the month is one more.
         Ui.Run(Sub()
-                   Press(F.frmKasMasuk, Keys.F4)
+                   Ui.Press(F.frmKasMasuk, Keys.F4)
                    F.frmKasMasuk.txtTipeKas.Text = "1"
                    F.frmKasMasuk.txtKeterangan.Text = "Kotak"
                    F.frmKasMasuk.txtNilai.Value = 1500
-                   Press(F.frmKasMasuk.txtNilai, Keys.Enter)
+                   Ui.Press(F.frmKasMasuk.txtNilai, Keys.Enter)
                End Sub)
         Assert.Equal(1500.0, Voucher("TKAS_MASUKA", "KM-302-" & Bulan & "-000002")!NILAI)
         Assert.Empty(Ui.Messages)
@@ -130,10 +120,10 @@ Public Class KasTests
         Assert.Equal(0L, Scalar("SELECT COUNT(*) FROM TKAS_MASUKA"))
 
         Ui.Run(Sub()
-                   Press(frm, Keys.Escape)
+                   Ui.Press(frm, Keys.Escape)
                    Assert.True(frm.cmdTambah.Enabled)
                    Assert.Equal("", frm.txtFaktur.Text)
-                   Press(frm, Keys.Escape)
+                   Ui.Press(frm, Keys.Escape)
                    Assert.False(frm.Visible)
                End Sub)
         Assert.Equal(0L, Scalar("SELECT COUNT(*) FROM TKAS_MASUKA"))
@@ -150,7 +140,7 @@ Public Class KasTests
                    F.frmKasMasuk.txtTipeKas.Text = "1"
                    F.frmKasMasuk.cboAdaDetail.SelectedIndex = 0
                    F.frmKasMasuk.txtKeterangan.Text = "Pembangunan"
-                   Press(F.frmKasMasuk.txtKeterangan, Keys.Enter)
+                   Ui.Press(F.frmKasMasuk.txtKeterangan, Keys.Enter)
                    Assert.True(F.frmKasMasuk.grdGrid.Visible)
                    Assert.True(F.frmKasMasuk.cmdSimpan.Enabled)
                End Sub)

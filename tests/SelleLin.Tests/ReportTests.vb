@@ -23,12 +23,6 @@ Public Class ReportTests
         Return doc
     End Function
 
-    ''' <summary>Clicks the (unselectable, so PerformClick does nothing) button of a ButtonEdit as the mouse does.</summary>
-    Private Shared Sub ClickEditButton(edit As Control)
-        Dim b = edit.Controls.OfType(Of Button)().First()
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(b, {EventArgs.Empty})
-    End Sub
-
     Private Shared Function Cells(doc As ReportDocument) As List(Of String)
         Return doc.Rows.Select(Function(r) String.Join("|", r.Cells)).ToList()
     End Function
@@ -88,13 +82,13 @@ Public Class ReportTests
                    F.frmLapDataIR.Show()
                    F.frmLapDataIR.cboBulan.SelectedIndex = 2
                    F.frmLapDataIR.cboTahun.SelectedIndex = 4
-                   ClickEditButton(F.frmLapDataIR.txtJamaah)
+                   Ui.ClickEditorButton(F.frmLapDataIR.txtJamaah)
                End Sub)
         Ui.OnDialog(Of frmPrompt)(Sub(d)
                                       d.txtCari.Text = "INFAQ"
                                       d.DialogResult = DialogResult.OK
                                   End Sub)
-        Ui.Run(Sub() ClickEditButton(F.frmLapDataIR.txtKeterangan))
+        Ui.Run(Sub() Ui.ClickEditorButton(F.frmLapDataIR.txtKeterangan))
         Assert.Equal("BUDI", Ui.Run(Function() F.frmLapDataIR.txtNamaJamaah.Text))
         Assert.Equal("4. KELOMPOK", Ui.Run(Function() F.frmLapDataIR.txtKolom.Text))
         Ui.Run(Sub() F.frmLapDataIR.SimpleButton1.PerformClick())

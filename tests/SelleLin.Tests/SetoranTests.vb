@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports DevExpress.XtraGrid.Views.Grid
 
 ''' <summary>
@@ -8,16 +7,9 @@ Imports DevExpress.XtraGrid.Views.Grid
 Public Class SetoranTests
     Private ReadOnly m As Integer = Now.Month, y As Integer = Now.Year
     Private ReadOnly prev As Date = Now.AddMonths(-1)
-    Private failure As Exception
 
     Public Sub New()
         TestDb.Fresh()
-        ' The dialogs are shown modally and so kept after closing; each test starts them anew, as a new start would.
-        Ui.Run(Sub()
-                   F.frmDaftarNamaSetoranInput = Nothing
-                   F.frmSetoranKU2Input = Nothing
-                   F.frmSetoranKU2Talangan = Nothing
-               End Sub)
     End Sub
 
     ''' <summary>Focuses the grid row with this KETERANGAN.</summary>
@@ -28,42 +20,10 @@ Public Class SetoranTests
         Throw New Exception("no row " & keterangan)
     End Sub
 
-    ''' <summary>
-    ''' The next dialog of type T is worked by the steps from its own message loop (not from inside the timer tick
-    ''' that hands it over, which would leave the message boxes of the steps unanswered); it is closed after them.
-    ''' </summary>
-    Private Sub OnDialog(Of T As Form)(steps As Action(Of T))
-        Ui.OnDialog(Of T)(Sub(d) d.BeginInvoke(New Action(Sub()
-                                                               Try
-                                                                   steps(d)
-                                                               Catch ex As Exception
-                                                                   failure = ex
-                                                               Finally
-                                                                   If d.Visible Then d.Close()
-                                                               End Try
-                                                           End Sub)))
-    End Sub
-
-    ''' <summary>Ui.Run, then the failure of a dialog's steps.</summary>
-    Private Sub Run(action As Action)
-        Ui.Run(action)
-        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
-    End Sub
-
     ''' <summary>The rows the grid shows (its view counts group rows too).</summary>
     Private Function Count(grid As DevExpress.XtraGrid.GridControl) As Integer
         Return CType(grid.DataSource, DataTable).Rows.Count
     End Function
-
-    ''' <summary>A double-click on the focused row, as the grid raises it.</summary>
-    Private Sub DoubleClick(view As GridView)
-        view.GetType().GetMethod("RaiseDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(view, Nothing)
-    End Sub
-
-    ''' <summary>Choosing this item of the right-click menu.</summary>
-    Private Sub Choose(item As DevExpress.XtraBars.BarItem)
-        GetType(DevExpress.XtraBars.BarItem).GetMethod("RaiseItemClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(item, {Nothing})
-    End Sub
 
     Private Sub AddDaftar(bulan As Integer, tahun As Integer, nomor As Integer, kolom As Integer, ket As String, Optional link As Integer = 0, Optional kode As String = "")
         Exec("INSERT INTO MDAFTAR_SETORAN(DESA,NDESA,NOMOR,BULAN,TAHUN,KOLOM,KETERANGAN,LINK_KE,KODE,NAMA) VALUES ('1','DESA SATU',@p0,@p1,@p2,@p3,@p4,@p5,@p6,'')", nomor, bulan, tahun, kolom, ket, link, kode)
@@ -89,7 +49,7 @@ Public Class SetoranTests
         Exec("INSERT INTO MTENDER_DESA(RECNUM,NAMA,KOLOM) VALUES (7,'TENDER PUSAT','0')")
         AddDaftar(m, y, 1, 1, "DAERAH SATU")
         LoginVillageUser()
-        OnDialog(Of frmDaftarNamaSetoranInput)(Sub(d)
+        Ui.OnDialog(Of frmDaftarNamaSetoranInput)(Sub(d)
                                                    d.txtKeterangan.Text = "TENDER"
                                                    d.cboLinkKe.SelectedIndex = 1
                                                    d.txtTipe.Text = "7"
@@ -100,7 +60,7 @@ Public Class SetoranTests
                                                    d.SimpleButton1.PerformClick()
                                                    d.cmdKeluar.PerformClick()
                                                End Sub)
-        Run(Sub()
+        Ui.Run(Sub()
                 F.frmDaftarNamaSetoran.Show()
                 F.frmDaftarNamaSetoran.SimpleButton3.PerformClick()
                 Assert.Equal(3, Count(F.frmDaftarNamaSetoran.grdGrid))
@@ -113,7 +73,7 @@ Public Class SetoranTests
         Exec("INSERT INTO MTIPE_KAS(RECNUM,NAMA) VALUES (4,'KAS DESA')")
         AddDaftar(m, y, 1, 1, "LAMA")
         LoginVillageUser()
-        OnDialog(Of frmDaftarNamaSetoranInput)(Sub(d)
+        Ui.OnDialog(Of frmDaftarNamaSetoranInput)(Sub(d)
                                                    Assert.Equal("LAMA", d.txtKeterangan.Text)
                                                    Assert.Equal(1, d.cboKolom.SelectedIndex)
                                                    d.txtKeterangan.Text = "BARU"
@@ -121,10 +81,10 @@ Public Class SetoranTests
                                                    d.txtTipe.Text = "4"
                                                    d.SimpleButton1.PerformClick()
                                                End Sub)
-        Run(Sub()
+        Ui.Run(Sub()
                 F.frmDaftarNamaSetoran.Show()
                 Focus(F.frmDaftarNamaSetoran.GridView6, "LAMA")
-                DoubleClick(F.frmDaftarNamaSetoran.GridView6)
+                Ui.DoubleClick(F.frmDaftarNamaSetoran.GridView6)
                 Assert.False(F.frmDaftarNamaSetoranInput.Visible)
                 Assert.Equal("BARU", F.frmDaftarNamaSetoran.GridView6.GetRowCellValue(0, "KETERANGAN"))
             End Sub)
@@ -138,10 +98,10 @@ Public Class SetoranTests
         AddDaftar(m, y, 3, 0, "C")
         AddDaftar(m, y, 1, 1, "D")
         LoginVillageUser()
-        Run(Sub()
+        Ui.Run(Sub()
                 F.frmDaftarNamaSetoran.Show()
                 Focus(F.frmDaftarNamaSetoran.GridView6, "A")
-                Choose(F.frmDaftarNamaSetoran.popupHapus)
+                Ui.Choose(F.frmDaftarNamaSetoran.popupHapus)
                 Assert.Equal(3, Count(F.frmDaftarNamaSetoran.grdGrid))
             End Sub)
         Assert.StartsWith("Apakah data ini ingin dihapus?", Ui.LastMessage)
@@ -153,7 +113,7 @@ Public Class SetoranTests
         AddDaftar(prev.Month, prev.Year, 1, 0, "A", 1, "7")
         AddDaftar(prev.Month, prev.Year, 1, 2, "B")
         LoginVillageUser()
-        Run(Sub()
+        Ui.Run(Sub()
                 F.frmDaftarNamaSetoran.Show()
                 F.frmDaftarNamaSetoran.SimpleButton4.PerformClick()
                 Assert.Equal(2, Count(F.frmDaftarNamaSetoran.grdGrid))
@@ -168,7 +128,7 @@ Public Class SetoranTests
         AddDaftar(m, y, 1, 0, "A", 1, "7")
         AddDaftar(m, y, 1, 2, "B")
         LoginVillageUser()
-        Run(Sub()
+        Ui.Run(Sub()
                 F.frmDaftarNamaSetoran.Show()
                 F.frmDaftarNamaSetoran.SimpleButton1.PerformClick()
             End Sub)
@@ -181,7 +141,7 @@ Public Class SetoranTests
     <Fact>
     Public Sub DaftarRefusesAddAndCopyOutsideTheirRules()
         LoginVillageUser()
-        Run(Sub()
+        Ui.Run(Sub()
                 F.frmDaftarNamaSetoran.Show()
                 F.frmDaftarNamaSetoran.SimpleButton4.PerformClick()
             End Sub)
@@ -189,16 +149,16 @@ Public Class SetoranTests
 
         AddDaftar(m, y, 1, 0, "A")
         AddDaftar(prev.Month, prev.Year, 1, 0, "P")
-        Run(Sub() F.frmDaftarNamaSetoran.SimpleButton4.PerformClick())
+        Ui.Run(Sub() F.frmDaftarNamaSetoran.SimpleButton4.PerformClick())
         Assert.StartsWith("Proses tidak dapat dilanjutkan, karena sudah terdapat data di Bulan : " & GetNamaBulan(m) & " " & y, Ui.LastMessage)
 
-        Run(Sub()
+        Ui.Run(Sub()
                 F.frmDaftarNamaSetoran.cboBulan.SelectedIndex = prev.Month - 1
                 F.frmDaftarNamaSetoran.cboTahun.Text = prev.Year.ToString
                 F.frmDaftarNamaSetoran.SimpleButton3.PerformClick()
             End Sub)
         Assert.Equal("Tidak dapat menambah data, karena Periode yang dipilih tidak sama dengan tanggal hari ini.", Ui.LastMessage)
-        Run(Sub() F.frmDaftarNamaSetoran.SimpleButton4.PerformClick())
+        Ui.Run(Sub() F.frmDaftarNamaSetoran.SimpleButton4.PerformClick())
         Assert.Equal("Proses tidak bisa dilanjutkan, karena Periode yang dipilih tidak sama dengan tanggal hari ini.", Ui.LastMessage)
         Assert.Equal(2L, Scalar("SELECT COUNT(*) FROM MDAFTAR_SETORAN"))
     End Sub
@@ -209,7 +169,7 @@ Public Class SetoranTests
         Exec("INSERT INTO MTIPE_KAS(RECNUM,NAMA) VALUES (4,'KAS')")
         LoginVillageUser()
         Dim said As New List(Of String)
-        OnDialog(Of frmDaftarNamaSetoranInput)(Sub(d)
+        Ui.OnDialog(Of frmDaftarNamaSetoranInput)(Sub(d)
                                                    d.SimpleButton1.PerformClick()
                                                    said.Add(Ui.LastMessage)
                                                    d.txtKeterangan.Text = "X"
@@ -225,7 +185,7 @@ Public Class SetoranTests
                                                    said.Add(Ui.LastMessage)
                                                    d.cmdKeluar.PerformClick()
                                                End Sub)
-        Run(Sub()
+        Ui.Run(Sub()
                 F.frmDaftarNamaSetoran.Show()
                 F.frmDaftarNamaSetoran.SimpleButton3.PerformClick()
             End Sub)
@@ -243,15 +203,15 @@ Public Class SetoranTests
         AddFR(12, 3, 30000, bulan:=If(m = 1, 12, m - 1))
         AddFR(13, 3, 99999, klp:="5")
         LoginGroupUser()
-        OnDialog(Of frmSetoranKU2Input)(Sub(d)
+        Ui.OnDialog(Of frmSetoranKU2Input)(Sub(d)
                                             d.cboLinkKe.SelectedIndex = 1
                                             d.txtTipe.Text = "3"
                                             d.SimpleButton1.PerformClick()
                                         End Sub)
-        Run(Sub()
+        Ui.Run(Sub()
                 F.frmSetoranKU2.Show()
                 Focus(F.frmSetoranKU2.GridView6, "INFAQ")
-                DoubleClick(F.frmSetoranKU2.GridView6)
+                Ui.DoubleClick(F.frmSetoranKU2.GridView6)
                 Assert.Equal(55000.0, F.frmSetoranKU2.GridView6.GetRowCellValue(0, "TOTAL_NILAI"))
             End Sub)
         Assert.Equal("1,3,FR PUSAT,50000,5000,55000", Rows("SELECT LINK_KE,KODE,NAMA,NILAI,NILAI_TALANGAN,TOTAL_NILAI FROM TSETORAN_KU2"))
@@ -264,7 +224,7 @@ Public Class SetoranTests
         AddKU2(1, 0, "INFAQ", 2, "4", 700, 100)
         LoginGroupUser()
         Dim said As New List(Of String)
-        OnDialog(Of frmSetoranKU2Input)(Sub(d)
+        Ui.OnDialog(Of frmSetoranKU2Input)(Sub(d)
                                             d.txtKeterangan.Text = ""
                                             d.SimpleButton1.PerformClick()
                                             said.Add(Ui.LastMessage)
@@ -282,10 +242,10 @@ Public Class SetoranTests
                                             d.txtTipe.Text = "3"
                                             d.SimpleButton1.PerformClick()
                                         End Sub)
-        Run(Sub()
+        Ui.Run(Sub()
                 F.frmSetoranKU2.Show()
                 Focus(F.frmSetoranKU2.GridView6, "INFAQ")
-                DoubleClick(F.frmSetoranKU2.GridView6)
+                Ui.DoubleClick(F.frmSetoranKU2.GridView6)
             End Sub)
         Assert.Equal({"Keterangan harus di isi..", "Pilih Tipe Kas dahulu.", "Salah pengisian kode di Tipe Kas, untuk Link ke Link ke Kas", "Salah pengisian kode di Nama FR, untuk Link ke Link ke FR"}, said)
         Assert.Equal("1,3,0,100", Rows("SELECT LINK_KE,KODE,NILAI,TOTAL_NILAI FROM TSETORAN_KU2"))
@@ -296,16 +256,16 @@ Public Class SetoranTests
         Exec("INSERT INTO MTIPE_KAS(RECNUM,NAMA) VALUES (4,'KAS DESA')")
         AddKU2(1, 0, "INFAQ", 1, "3", 50000, 0)
         LoginGroupUser()
-        OnDialog(Of frmSetoranKU2Talangan)(Sub(d)
+        Ui.OnDialog(Of frmSetoranKU2Talangan)(Sub(d)
                                                d.txtTipe.Text = "4"
                                                d.txtKeterangan.Text = "PINJAM KAS"
                                                d.txtNilai.Value = 20000
                                                d.SimpleButton1.PerformClick()
                                            End Sub)
-        Run(Sub()
+        Ui.Run(Sub()
                 F.frmSetoranKU2.Show()
                 Focus(F.frmSetoranKU2.GridView6, "INFAQ")
-                Choose(F.frmSetoranKU2.popupTalangan)
+                Ui.Choose(F.frmSetoranKU2.popupTalangan)
                 Assert.Equal(70000.0, F.frmSetoranKU2.GridView6.GetRowCellValue(0, "TOTAL_NILAI"))
             End Sub)
         Assert.Equal("4,KAS DESA,PINJAM KAS,50000,20000,70000", Rows("SELECT TIPE_KAS,NTIPE_KAS,KET_TALANGAN,NILAI,NILAI_TALANGAN,TOTAL_NILAI FROM TSETORAN_KU2"))
@@ -318,7 +278,7 @@ Public Class SetoranTests
         AddKU2(2, 0, "INFAQ", 1, "3", 50000, 0)
         LoginGroupUser()
         Dim said As New List(Of String)
-        OnDialog(Of frmSetoranKU2Talangan)(Sub(d)
+        Ui.OnDialog(Of frmSetoranKU2Talangan)(Sub(d)
                                                d.SimpleButton1.PerformClick()
                                                said.Add(Ui.LastMessage)
                                                d.txtTipe.Text = "9"
@@ -332,13 +292,13 @@ Public Class SetoranTests
                                                said.Add(Ui.LastMessage)
                                                d.cmdKeluar.PerformClick()
                                            End Sub)
-        Run(Sub()
+        Ui.Run(Sub()
                 F.frmSetoranKU2.Show()
                 Focus(F.frmSetoranKU2.GridView6, "KAS")
-                Choose(F.frmSetoranKU2.popupTalangan)
+                Ui.Choose(F.frmSetoranKU2.popupTalangan)
                 said.Add(Ui.LastMessage)
                 Focus(F.frmSetoranKU2.GridView6, "INFAQ")
-                Choose(F.frmSetoranKU2.popupTalangan)
+                Ui.Choose(F.frmSetoranKU2.popupTalangan)
             End Sub)
         Assert.Equal({"Hanya Link ke FR saja yang bisa ditambahkan Talangan Kas.", "Talangan dari Kas tidak boleh kosong.", "Salah pengisian kode di Tipe Kas", "Keterangan Talangan tidak boleh kosong.", "Nilai Talangan tidak boleh Nol."}, said)
         Assert.Equal("100,0,100;50000,0,50000", Rows("SELECT NILAI,NILAI_TALANGAN,TOTAL_NILAI FROM TSETORAN_KU2 ORDER BY NOMOR"))
@@ -351,10 +311,10 @@ Public Class SetoranTests
         AddKU2(3, 0, "C", 0, "", 0, 0)
         AddKU2(1, 1, "D", 0, "", 0, 0)
         LoginGroupUser()
-        Run(Sub()
+        Ui.Run(Sub()
                 F.frmSetoranKU2.Show()
                 Focus(F.frmSetoranKU2.GridView6, "B")
-                Choose(F.frmSetoranKU2.popupHapus)
+                Ui.Choose(F.frmSetoranKU2.popupHapus)
                 Assert.Equal(3, Count(F.frmSetoranKU2.grdGrid))
             End Sub)
         Assert.Equal("0,1,A;0,2,C;1,1,D", Rows("SELECT KOLOM,NOMOR,KETERANGAN FROM TSETORAN_KU2 ORDER BY KOLOM,NOMOR"))
@@ -368,7 +328,7 @@ Public Class SetoranTests
         AddFR(11, 3, 20000)
         AddFR(12, 3, 5000)
         LoginGroupUser()
-        Run(Sub()
+        Ui.Run(Sub()
                 F.frmSetoranKU2.Show()
                 F.frmSetoranKU2.cboBulan.SelectedIndex = prev.Month - 1
                 F.frmSetoranKU2.cboTahun.Text = prev.Year.ToString
@@ -377,7 +337,7 @@ Public Class SetoranTests
         Assert.Equal("Tidak dapat Reload data, Periode tidak sama dengan tanggal hari ini.", Ui.LastMessage)
         Assert.Equal("1,1001;400,400;700,700", Rows("SELECT NILAI,TOTAL_NILAI FROM TSETORAN_KU2 ORDER BY NOMOR"))
 
-        Run(Sub()
+        Ui.Run(Sub()
                 F.frmSetoranKU2.cboBulan.SelectedIndex = m - 1
                 F.frmSetoranKU2.cboTahun.Text = y.ToString
                 F.frmSetoranKU2.SimpleButton5.PerformClick()
@@ -399,7 +359,7 @@ Public Class SetoranTests
         AddFR(12, 2, 5500, bulan:=2, persen:=4)
         AddFR(13, 1, 7000)
         LoginGroupUser()
-        Run(Sub()
+        Ui.Run(Sub()
                 F.frmSetoranKU3.Show()
                 Assert.Equal(Enumerable.Range(2020, y + 11 - 2020).Select(Function(n) n.ToString), F.frmSetoranKU3.cboTahun.Properties.Items.Select(Function(i) i.Description))
                 Assert.Equal(y.ToString, F.frmSetoranKU3.cboTahun.Text)

@@ -13,6 +13,7 @@ Public Module Ui
     Private ReadOnly replies As New Queue(Of DialogResult)
     Private ReadOnly dialogs As New List(Of KeyValuePair(Of Type, Action(Of Form)))
     Private ReadOnly handled As New HashSet(Of Form)
+    Private dialogFailure As Exception
     ''' <summary>The texts of the message boxes shown, in order.</summary>
     Public ReadOnly Messages As New List(Of String)
 
@@ -49,6 +50,8 @@ Public Module Ui
                                               err = ex
                                           End Try
                                       End Sub))
+        If err Is Nothing Then err = dialogFailure
+        dialogFailure = Nothing
         If err IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(err).Throw()
     End Sub
 
@@ -63,16 +66,38 @@ Public Module Ui
         replies.Enqueue(answer)
     End Sub
 
-    ''' <summary>The next modal dialog of type T is handed to the action while it is open.</summary>
+    ''' <summary>
+    ''' The next modal dialog of type T is handed to the action while it is open. The action runs from the dialog's
+    ''' own message loop, so that the message boxes and pickers it opens are answered too; then the dialog is closed
+    ''' if the action left it open (and may be handed over again when shown again), and a failure of the action
+    ''' comes back from Run.
+    ''' </summary>
     Public Sub OnDialog(Of T As Form)(action As Action(Of T))
-        dialogs.Add(New KeyValuePair(Of Type, Action(Of Form))(GetType(T), Sub(f) action(DirectCast(f, T))))
+        dialogs.Add(New KeyValuePair(Of Type, Action(Of Form))(GetType(T),
+            Sub(f) f.BeginInvoke(New MethodInvoker(Sub()
+                                                       Try
+                                                           action(DirectCast(f, T))
+                                                       Catch ex As Exception
+                                                           dialogFailure = ex
+                                                       Finally
+                                                           If f.Visible Then f.Close()
+                                                           handled.Remove(f)
+                                                       End Try
+                                                   End Sub))))
     End Sub
 
-    ''' <summary>Closes every open form and forgets answers and messages: each test starts from nothing open.</summary>
+    ''' <summary>
+    ''' Closes every open form, drops the program's default form instances (a closed dialog is only hidden) and
+    ''' forgets answers and messages: each test starts as a new start of the program would.
+    ''' </summary>
     Public Sub Reset()
         Run(Sub()
-                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                    f.Close()
+                For Each frmOpen As Form In Application.OpenForms.Cast(Of Form).ToList()
+                    frmOpen.Close()
+                Next
+                For Each field In DefaultFormFields()
+                    CType(field.GetValue(F), Form)?.Dispose()
+                    field.SetValue(F, Nothing)
                 Next
             End Sub)
         replies.Clear()
@@ -86,8 +111,47 @@ Public Module Ui
         End Get
     End Property
 
+    Private Function DefaultFormFields() As IEnumerable(Of FieldInfo)
+        Return F.GetType().GetFields(BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).Where(Function(x) GetType(Form).IsAssignableFrom(x.FieldType))
+    End Function
+
+    ''' <summary>A mouse click on a control; also on the stand-in's buttons that take no focus, where PerformClick does nothing.</summary>
+    Public Sub Click(c As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>A click on the button of a ButtonEdit.</summary>
+    Public Sub ClickEditorButton(edit As Control)
+        Click(edit.Controls.OfType(Of Button)().First())
+    End Sub
+
+    ''' <summary>A key pressed on a control (for a form: what its KeyPreview sees).</summary>
+    Public Sub Press(c As Control, key As Keys)
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {New KeyEventArgs(key)})
+    End Sub
+
+    ''' <summary>The grid's drawing surface (the stand-in's DataGridView inside the GridControl).</summary>
+    Public Function Canvas(grid As Control) As DataGridView
+        Return grid.Controls.OfType(Of DataGridView)().First()
+    End Function
+
+    ''' <summary>A click on a button cell of the grid (a row's Hapus), then lets the grid's posted click run.</summary>
+    Public Sub ClickCell(grid As Control, col As Integer, row As Integer)
+        GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Canvas(grid), {New DataGridViewCellEventArgs(col, row)})
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>A double-click on the focused row, as the grid view raises it.</summary>
+    Public Sub DoubleClick(view As DevExpress.XtraGrid.Views.Base.BaseView)
+        GetType(DevExpress.XtraGrid.Views.Base.BaseView).GetMethod("RaiseDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(view, Nothing)
+    End Sub
+
+    ''' <summary>Choosing an item of a menu or the ribbon.</summary>
+    Public Sub Choose(item As DevExpress.XtraBars.BarItem)
+        GetType(DevExpress.XtraBars.BarItem).GetMethod("RaiseItemClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(item, {Nothing})
+    End Sub
+
     Private Sub Tick(sender As Object, e As EventArgs)
-        handled.RemoveWhere(Function(x) Not x.Visible)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If Not f.Visible OrElse handled.Contains(f) Then Continue For
             If f.GetType().Name = "MessageBoxForm" Then

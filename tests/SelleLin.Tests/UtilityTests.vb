@@ -66,11 +66,11 @@ Public Class UtilityTests
         Assert.False(Ui.Run(Function() Application.OpenForms.OfType(Of Form1).Any()))
     End Sub
 
-    ''' <summary>Clicks the ribbon's button of an item (a ribbon button takes no focus, so PerformClick would not click it).</summary>
+    ''' <summary>Clicks the ribbon's button of an item.</summary>
     Private Sub ClickRibbonItem(parent As Control, caption As String)
         For Each c As Control In parent.Controls
             If TypeOf c Is Button AndAlso c.Text = caption Then
-                GetType(Button).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+                Ui.Click(c)
                 Return
             End If
             ClickRibbonItem(c, caption)
