@@ -29,11 +29,11 @@ Namespace DevExpress.XtraEditors
             AddHandler Box.KeyDown, AddressOf BoxKeyDown
             AddHandler Box.Enter, Sub(s, e)
                                       Editing = True
-                                      OnBoxEnter()
+                                      ShowValue()
                                   End Sub
             AddHandler Box.Leave, Sub(s, e)
                                       Editing = False
-                                      OnBoxLeave()
+                                      ShowValue()
                                   End Sub
             Size = New Size(100, 20)
         End Sub
@@ -90,10 +90,8 @@ Namespace DevExpress.XtraEditors
             If Not _props.IsLoading Then RaiseEvent EditValueChanged(Me, e)
         End Sub
 
-        Friend Overridable Sub OnBoxEnter()
-        End Sub
-
-        Friend Overridable Sub OnBoxLeave()
+        ''' <summary>Shows the value in the box as the editor formats it: on entering, on leaving and when Properties change.</summary>
+        Friend Overridable Sub ShowValue()
         End Sub
 
         Private Sub BoxKeyDown(sender As Object, e As KeyEventArgs)
@@ -109,6 +107,7 @@ Namespace DevExpress.XtraEditors
             Box.ReadOnly = _props.ReadOnly
             Box.MaxLength = If(_props.MaxLength > 0, _props.MaxLength, 32767)
             Box.CharacterCasing = _props.CharacterCasing
+            ShowValue()
         End Sub
 
         Protected Overrides Sub OnCreateControl()
@@ -409,7 +408,7 @@ Namespace DevExpress.XtraEditors
             If changed Then OnEditValueChanged(EventArgs.Empty)
         End Sub
 
-        Private Sub ShowValue()
+        Friend Overrides Sub ShowValue()
             _showingNull = _value Is Nothing AndAlso Not Editing AndAlso Properties.NullText <> ""
             Box.ForeColor = If(_showingNull, SystemColors.GrayText, SystemColors.WindowText)
             If _showingNull Then
@@ -430,19 +429,6 @@ Namespace DevExpress.XtraEditors
                 Dim d As Object = ParseDate(s)
                 If d IsNot Nothing Then SetValue(d, False)
             End If
-        End Sub
-
-        Friend Overrides Sub OnBoxEnter()
-            ShowValue()
-        End Sub
-
-        Friend Overrides Sub OnBoxLeave()
-            ShowValue()
-        End Sub
-
-        Friend Overrides Sub OnPropertiesChanged()
-            MyBase.OnPropertiesChanged()
-            ShowValue()
         End Sub
 
         Friend Overrides Sub OnButtonClick(button As EditorButton)
@@ -532,7 +518,7 @@ Namespace DevExpress.XtraEditors
             If changed Then OnEditValueChanged(EventArgs.Empty)
         End Sub
 
-        Private Sub ShowValue()
+        Friend Overrides Sub ShowValue()
             If Editing OrElse Properties.DisplayFormat.FormatString = "" Then
                 SetBoxText(_value.ToString(CultureInfo.CurrentCulture))
             Else
@@ -555,19 +541,6 @@ Namespace DevExpress.XtraEditors
             If Char.IsControl(e.KeyChar) OrElse Char.IsDigit(e.KeyChar) OrElse e.KeyChar = "-"c Then Return
             If nf.NumberDecimalSeparator.Contains(e.KeyChar) OrElse nf.NumberGroupSeparator.Contains(e.KeyChar) Then Return
             e.Handled = True
-        End Sub
-
-        Friend Overrides Sub OnBoxEnter()
-            ShowValue()
-        End Sub
-
-        Friend Overrides Sub OnBoxLeave()
-            ShowValue()
-        End Sub
-
-        Friend Overrides Sub OnPropertiesChanged()
-            MyBase.OnPropertiesChanged()
-            ShowValue()
         End Sub
 
         Friend Overrides Sub OnEditorKey(e As KeyEventArgs)
