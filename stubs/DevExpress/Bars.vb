@@ -68,12 +68,7 @@ Namespace DevExpress.XtraBars
     End Class
 
     Public Class BarItemCollection
-        Inherits Collection(Of BarItem)
-        Public Sub AddRange(newItems As BarItem())
-            For Each it As BarItem In newItems
-                Add(it)
-            Next
-        End Sub
+        Inherits DevExpress.Utils.RangeCollection(Of BarItem)
     End Class
 
     ''' <summary>Only hosts the items of a form here; it draws no bars.</summary>
@@ -114,12 +109,7 @@ Namespace DevExpress.XtraBars
     End Class
 
     Public Class LinkPersistInfoCollection
-        Inherits Collection(Of LinkPersistInfo)
-        Public Sub AddRange(links As LinkPersistInfo())
-            For Each l As LinkPersistInfo In links
-                Add(l)
-            Next
-        End Sub
+        Inherits DevExpress.Utils.RangeCollection(Of LinkPersistInfo)
     End Class
 
     ''' <summary>A context menu of the items in LinksPersistInfo (hidden items left out); choosing one raises its ItemClick.</summary>

@@ -72,6 +72,23 @@ Namespace DevExpress.Utils
             Me.Key = key
         End Sub
     End Class
+
+    ''' <summary>The stand-in's plain collections: AddRange as the designers call it, and Changed for an owner that follows new items.</summary>
+    Public Class RangeCollection(Of T)
+        Inherits System.Collections.ObjectModel.Collection(Of T)
+        Friend Changed As Action
+
+        Public Sub AddRange(items As T())
+            For Each it As T In items
+                Add(it)
+            Next
+        End Sub
+
+        Protected Overrides Sub InsertItem(index As Integer, item As T)
+            MyBase.InsertItem(index, item)
+            If Changed IsNot Nothing Then Changed()
+        End Sub
+    End Class
 End Namespace
 
 Namespace DevExpress.Utils.Menu

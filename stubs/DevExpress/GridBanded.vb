@@ -13,13 +13,7 @@ Namespace DevExpress.XtraGrid.Views.BandedGrid
     End Class
 
     Public Class GridBandColumnCollection
-        Inherits System.Collections.ObjectModel.Collection(Of BandedGridColumn)
-        Friend Changed As Action
-
-        Protected Overrides Sub InsertItem(index As Integer, item As BandedGridColumn)
-            MyBase.InsertItem(index, item)
-            If Changed IsNot Nothing Then Changed()
-        End Sub
+        Inherits DevExpress.Utils.RangeCollection(Of BandedGridColumn)
     End Class
 
     ''' <summary>A captioned group of columns; VisibleIndex -1 hides the band and its columns.</summary>

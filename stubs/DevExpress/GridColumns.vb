@@ -57,19 +57,7 @@ Namespace DevExpress.XtraGrid
     End Class
 
     Public Class GridSummaryItemCollection
-        Inherits System.Collections.ObjectModel.Collection(Of GridSummaryItem)
-        Friend Changed As Action
-
-        Public Sub AddRange(items As GridSummaryItem())
-            For Each it As GridSummaryItem In items
-                Add(it)
-            Next
-        End Sub
-
-        Protected Overrides Sub InsertItem(index As Integer, item As GridSummaryItem)
-            MyBase.InsertItem(index, item)
-            If Changed IsNot Nothing Then Changed()
-        End Sub
+        Inherits DevExpress.Utils.RangeCollection(Of GridSummaryItem)
     End Class
 End Namespace
 
@@ -230,18 +218,6 @@ Namespace DevExpress.XtraGrid.Columns
     End Class
 
     Public Class GridColumnSortInfoCollection
-        Inherits System.Collections.ObjectModel.Collection(Of GridColumnSortInfo)
-        Friend Changed As Action
-
-        Public Sub AddRange(items As GridColumnSortInfo())
-            For Each it As GridColumnSortInfo In items
-                Add(it)
-            Next
-        End Sub
-
-        Protected Overrides Sub InsertItem(index As Integer, item As GridColumnSortInfo)
-            MyBase.InsertItem(index, item)
-            If Changed IsNot Nothing Then Changed()
-        End Sub
+        Inherits DevExpress.Utils.RangeCollection(Of GridColumnSortInfo)
     End Class
 End Namespace

@@ -79,12 +79,7 @@ Namespace DevExpress.XtraGrid
     End Class
 
     Public Class ViewCollection
-        Inherits System.Collections.ObjectModel.Collection(Of BaseView)
-        Public Sub AddRange(views As BaseView())
-            For Each v As BaseView In views
-                Add(v)
-            Next
-        End Sub
+        Inherits DevExpress.Utils.RangeCollection(Of BaseView)
     End Class
 
     ''' <summary>Looks only.</summary>

@@ -50,12 +50,6 @@ Namespace DevExpress.XtraEditors.Repository
 
     ''' <summary>GridControl.RepositoryItems.</summary>
     Public Class RepositoryItemCollection
-        Inherits System.Collections.ObjectModel.Collection(Of RepositoryItem)
-
-        Public Sub AddRange(items As RepositoryItem())
-            For Each it As RepositoryItem In items
-                Add(it)
-            Next
-        End Sub
+        Inherits RangeCollection(Of RepositoryItem)
     End Class
 End Namespace
