@@ -257,9 +257,7 @@ Public Class frmMJamaah
                 ' Excludes the member's own RECNUM, so only other members pointing to this head
                 ' keep the status locked. A head with dependants cannot be turned into a family
                 ' member.
-                If bValidFieldValue_MULTI(CONNECTION_STRING, "MJAMAAH", "KEPALA_KELUARGA='" & .txtRecnum.Text & "' AND RECNUM<>'" & .txtRecnum.Text & "'") Then
-                    .cboStatusKeluarga.Properties.ReadOnly = True
-                End If
+                .cboStatusKeluarga.Properties.ReadOnly = bValidFieldValue_MULTI(CONNECTION_STRING, "MJAMAAH", "KEPALA_KELUARGA='" & .txtRecnum.Text & "' AND RECNUM<>'" & .txtRecnum.Text & "'")
             Else
                 .cboStatusKeluarga.Properties.ReadOnly = False
             End If

@@ -105,6 +105,35 @@ Public Class JamaahTests
     End Sub
 
     <Fact>
+    Public Sub StatusKeluargaIsLockedForAHeadWithFamilyAndFreeForTheHeadWithoutFamilyOpenedAfterIt()
+        Member("AHMAD", "0", "0", "1", 40)
+        Member("SITI", "0", "1", "1", 35)
+        Member("BUDI", "0", "0", "3", 50)
+        LoginGroupUser()
+        Dim locked As New List(Of Boolean)
+        Ui.OnDialog(Of frmMJamaahInput)(Sub(d)
+                                         locked.Add(d.cboStatusKeluarga.Properties.ReadOnly)
+                                         d.cmdKeluar.PerformClick()
+                                     End Sub)
+        Ui.OnDialog(Of frmMJamaahInput)(Sub(d)
+                                         locked.Add(d.cboStatusKeluarga.Properties.ReadOnly)
+                                         d.cboStatusKeluarga.SelectedIndex = 1
+                                         d.txtKodeKepalaKeluarga.Text = "1"
+                                         d.SimpleButton1.PerformClick()
+                                     End Sub)
+        Ui.Run(Sub()
+                F.frmMJamaah.Show()
+                Focus("AHMAD")
+                Ui.DoubleClick(F.frmMJamaah.GridView6)
+                Focus("BUDI")
+                Ui.DoubleClick(F.frmMJamaah.GridView6)
+            End Sub)
+
+        Assert.Equal({True, False}, locked)
+        Assert.Equal("1|1", String.Join("|", Table("SELECT STATUS_KELUARGA,KEPALA_KELUARGA FROM MJAMAAH WHERE RECNUM=3").Rows(0).ItemArray))
+    End Sub
+
+    <Fact>
     Public Sub HapusIsRefusedForAMemberUsedInMonthlyFrAndForAHeadWithFamily()
         Member("AHMAD", "0", "0", "1", 40)
         Member("SITI", "0", "1", "1", 35)
