@@ -1188,4 +1188,33 @@ hell:
             Return ""
         End Try
     End Function
+    ''' <summary>
+    ''' Writes the header of a Kas Masuk (TKAS_MASUKA) or Kas Keluar (TKAS_KELUARA) voucher: a new one is inserted with
+    ''' the login's place, an edited one gets its date, Keterangan and Nilai.
+    ''' </summary>
+    Public Sub SimpanKasHeader(ByVal sTabel As String, ByVal bBaru As Boolean, ByVal sNoKas As String, ByVal dTgl As Date, ByVal sTipeKas As String, ByVal sNama As String, ByVal iAdaDetail As Integer, ByVal sKeterangan As String, ByVal dNilai As Decimal)
+        If bBaru Then
+            sSQL = "INSERT INTO " & sTabel & "(TINGKATAN_USER,DESA,NDESA,KLP,NKLP,NO_KAS,TGL,TIPE_KAS,NAMA,ADA_DETAIL,KETERANGAN,NILAI) " &
+                "VALUES (@TINGKATAN_USER,@DESA,@NDESA,@KLP,@NKLP,@NO_KAS,@TGL,@TIPE_KAS,@NAMA,@ADA_DETAIL,@KETERANGAN,@NILAI)"
+        Else
+            sSQL = "UPDATE " & sTabel & " SET TGL=@TGL,KETERANGAN=@KETERANGAN,NILAI=@NILAI WHERE NO_KAS=@NO_KAS"
+        End If
+        Using cn As New MySqlConnection(CONNECTION_STRING)
+            cn.Open()
+            Dim cmd As New MySqlCommand(sSQL, cn)
+            cmd.Parameters.AddWithValue("@TINGKATAN_USER", iTingkatUser)
+            cmd.Parameters.AddWithValue("@DESA", sLOGIN_DESA)
+            cmd.Parameters.AddWithValue("@NDESA", sLOGIN_NDESA)
+            cmd.Parameters.AddWithValue("@KLP", Val(sLOGIN_KLP))
+            cmd.Parameters.AddWithValue("@NKLP", sLOGIN_NKLP)
+            cmd.Parameters.AddWithValue("@NO_KAS", sNoKas)
+            cmd.Parameters.AddWithValue("@TGL", dTgl)
+            cmd.Parameters.AddWithValue("@TIPE_KAS", sTipeKas)
+            cmd.Parameters.AddWithValue("@NAMA", sNama)
+            cmd.Parameters.AddWithValue("@ADA_DETAIL", iAdaDetail)
+            cmd.Parameters.AddWithValue("@KETERANGAN", sKeterangan)
+            cmd.Parameters.AddWithValue("@NILAI", dNilai)
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
 End Module

@@ -243,38 +243,16 @@ Public Class frmKasKeluar
         SimpanData()
     End Sub
     ''' <summary>
-    ''' Saves the voucher. A new one is inserted under the number TambahAutoNumber gives for its date; an edited one
-    ''' gets its date, Keterangan and Nilai. A new voucher with detail lines stays open with its grid, for the lines
-    ''' that HitungTotalGrid adds up into it; otherwise the form goes back to browse mode.
+    ''' Saves the voucher through SimpanKasHeader, a new one under the number TambahAutoNumber gives for its date. A new
+    ''' voucher with detail lines stays open with its grid, for the lines that HitungTotalGrid adds up into it; otherwise
+    ''' the form goes back to browse mode.
     ''' </summary>
     Private Sub SimpanData()
         If DataIsValid() = False Then Exit Sub
         Try
             Dim bBaru As Boolean = Not bEdit
-            If bBaru Then
-                txtFaktur.Text = TambahAutoNumber(eJTrans.KAS_KELUAR, dtTgl.DateTime)
-                sSQL = "INSERT INTO TKAS_KELUARA(TINGKATAN_USER,DESA,NDESA,KLP,NKLP,NO_KAS,TGL,TIPE_KAS,NAMA,ADA_DETAIL,KETERANGAN,NILAI) " &
-                    "VALUES (@TINGKATAN_USER,@DESA,@NDESA,@KLP,@NKLP,@NO_KAS,@TGL,@TIPE_KAS,@NAMA,@ADA_DETAIL,@KETERANGAN,@NILAI)"
-            Else
-                sSQL = "UPDATE TKAS_KELUARA SET TGL=@TGL,KETERANGAN=@KETERANGAN,NILAI=@NILAI WHERE NO_KAS=@NO_KAS"
-            End If
-            Using cn As New MySqlConnection(CONNECTION_STRING)
-                cn.Open()
-                Dim cmd As New MySqlCommand(sSQL, cn)
-                cmd.Parameters.AddWithValue("@TINGKATAN_USER", iTingkatUser)
-                cmd.Parameters.AddWithValue("@DESA", sLOGIN_DESA)
-                cmd.Parameters.AddWithValue("@NDESA", sLOGIN_NDESA)
-                cmd.Parameters.AddWithValue("@KLP", Val(sLOGIN_KLP))
-                cmd.Parameters.AddWithValue("@NKLP", sLOGIN_NKLP)
-                cmd.Parameters.AddWithValue("@NO_KAS", txtFaktur.Text)
-                cmd.Parameters.AddWithValue("@TGL", dtTgl.DateTime)
-                cmd.Parameters.AddWithValue("@TIPE_KAS", txtTipeKas.Text)
-                cmd.Parameters.AddWithValue("@NAMA", txtNamaTipeKas.Text)
-                cmd.Parameters.AddWithValue("@ADA_DETAIL", cboAdaDetail.SelectedIndex)
-                cmd.Parameters.AddWithValue("@KETERANGAN", txtKeterangan.Text)
-                cmd.Parameters.AddWithValue("@NILAI", txtNilai.Value)
-                cmd.ExecuteNonQuery()
-            End Using
+            If bBaru Then txtFaktur.Text = TambahAutoNumber(eJTrans.KAS_KELUAR, dtTgl.DateTime)
+            SimpanKasHeader("TKAS_KELUARA", bBaru, txtFaktur.Text, dtTgl.DateTime, txtTipeKas.Text, txtNamaTipeKas.Text, cboAdaDetail.SelectedIndex, txtKeterangan.Text, txtNilai.Value)
             If bBaru And cboAdaDetail.SelectedIndex = 0 Then
                 bEdit = True
                 RefreshGrid(txtFaktur.Text)
