@@ -41,7 +41,6 @@ trap 'kill $xvfb 2>/dev/null || true' EXIT
 for i in $(seq 200); do [ -s "$HOME/display" ] || ! kill -0 $xvfb 2>/dev/null && break; sleep 0.1; done
 [ -s "$HOME/display" ] || { echo "Xvfb did not start:"; cat "$HOME/xvfb.log"; exit 1; }
 export DISPLAY=:$(cat "$HOME/display")
-unset XAUTHORITY
 status=0
 mono "$runner" "$out/SelleLin.Tests.dll" -parallel none -noshadow "$@" | tee "$HOME/xunit.log" || status=$?
 # The closing line in the plain form: N passed, N failed
