@@ -74,7 +74,7 @@ Module Database
         Dim cmd As New MySqlCommand
         Dim ds As New DataSet
         Try
-            If OpenDB_MULTI(CON_STRING_MULTI) = False Then Exit Function
+            If OpenDB_MULTI(CON_STRING_MULTI, True) = False Then Exit Function
             da.TableMappings.Add("Table", sTable)
             If sQuery <> "" Then
                 cmd = New MySqlCommand(sQuery, CN_MULTI)
@@ -87,6 +87,7 @@ Module Database
             da.Fill(ds)
             Return ds
         Catch ex As Exception
+            MsgBox(ex.Message)
             Return Nothing
         Finally
             cmd.Dispose()
@@ -164,7 +165,7 @@ Module Database
     Public Sub ExecuteSQL_MULTI(CON_STRING_MULTI As String, ByVal sSQL As String)
         Dim cmd As New MySqlCommand
         Try
-            If OpenDB_MULTI(CON_STRING_MULTI) = False Then Exit Sub
+            If OpenDB_MULTI(CON_STRING_MULTI, True) = False Then Exit Sub
             cmd.Connection = CN_MULTI
             cmd.CommandType = CommandType.Text
             cmd.CommandText = sSQL
@@ -267,6 +268,7 @@ Module Database
             frmProgress2.Close()
             Cursor.Current = Cursors.Default
         Catch ex As Exception
+            frmProgress2.Close()
             MsgBox(ex.Message)
         End Try
     End Sub
@@ -923,7 +925,7 @@ Module Database
             ExecuteSQL_MULTI(CONNECTION_STRING, "ALTER TABLE MKETERANGAN_IR ADD (NDESA VARCHAR(100) DEFAULT NULL)")
             ExecuteSQL_MULTI(CONNECTION_STRING, "ALTER TABLE MKETERANGAN_IR ADD (KLP VARCHAR(20) DEFAULT NULL)")
             ExecuteSQL_MULTI(CONNECTION_STRING, "ALTER TABLE MKETERANGAN_IR ADD (NKLP VARCHAR(100) DEFAULT NULL)")
-            ExecuteSQL_MULTI(CONNECTION_STRING, "UPDATE MKETERANGAN_IR SET TINGKATAN_USER='',DESA='',NDESA='',KLP='',NKLP=''")
+            ExecuteSQL_MULTI(CONNECTION_STRING, "UPDATE MKETERANGAN_IR SET TINGKATAN_USER=0,DESA='',NDESA='',KLP='',NKLP=''")
         End If
         frmProgress3.PB.PerformStep()
         frmProgress3.PB.Update()
@@ -934,7 +936,7 @@ Module Database
             ExecuteSQL_MULTI(CONNECTION_STRING, "ALTER TABLE MTEMPLATE_IR ADD (NDESA VARCHAR(100) DEFAULT NULL)")
             ExecuteSQL_MULTI(CONNECTION_STRING, "ALTER TABLE MTEMPLATE_IR ADD (KLP VARCHAR(20) DEFAULT NULL)")
             ExecuteSQL_MULTI(CONNECTION_STRING, "ALTER TABLE MTEMPLATE_IR ADD (NKLP VARCHAR(100) DEFAULT NULL)")
-            ExecuteSQL_MULTI(CONNECTION_STRING, "UPDATE MTEMPLATE_IR SET TINGKATAN_USER='',DESA='',NDESA='',KLP='',NKLP=''")
+            ExecuteSQL_MULTI(CONNECTION_STRING, "UPDATE MTEMPLATE_IR SET TINGKATAN_USER=0,DESA='',NDESA='',KLP='',NKLP=''")
         End If
         frmProgress3.PB.PerformStep()
         frmProgress3.PB.Update()
@@ -1121,6 +1123,8 @@ Module Database
         Exit Function
 
 hell:
+        frmProgress2.Close()
+        frmPrompt.Close()
         MsgBox(Err.Description, MsgBoxStyle.Critical, "ShowPrompt")
         ShowPrompt = False
     End Function

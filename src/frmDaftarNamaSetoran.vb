@@ -22,6 +22,7 @@ Public Class frmDaftarNamaSetoran
             daRetail.Fill(dtRetail)
             grdGrid.DataSource = dtRetail
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 #End Region
@@ -163,7 +164,7 @@ Public Class frmDaftarNamaSetoran
                 Case "3. DESA" : nKolom = 2
                 Case "4. KELOMPOK" : nKolom = 3
             End Select
-            sSQL = "DELETE FROM MDAFTAR_SETORAN WHERE DESA='" & sLOGIN_DESA & "' AND BULAN='" & CStr(cboBulan.SelectedIndex + 1) & "' AND TAHUN='" & cboTahun.Text & "' AND KETERANGAN='" & MySqlHelper.EscapeString(GridView6.GetRowCellValue(GridView6.FocusedRowHandle, "KETERANGAN").ToString) & "'"
+            sSQL = "DELETE FROM MDAFTAR_SETORAN WHERE DESA='" & sLOGIN_DESA & "' AND BULAN='" & CStr(cboBulan.SelectedIndex + 1) & "' AND TAHUN='" & cboTahun.Text & "' AND RECNUM='" & MySqlHelper.EscapeString(GridView6.GetRowCellValue(GridView6.FocusedRowHandle, "RECNUM").ToString) & "'"
             ExecuteSQL_MULTI(CONNECTION_STRING, sSQL)
 
             sSQL = "UPDATE MDAFTAR_SETORAN SET NOMOR=NOMOR-1 WHERE DESA='" & sLOGIN_DESA & "' AND BULAN='" & CStr(cboBulan.SelectedIndex + 1) & "' AND TAHUN='" & cboTahun.Text & "' AND KOLOM='" & nKolom & "' AND NOMOR>'" & nNomor & "'"

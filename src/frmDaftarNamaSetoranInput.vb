@@ -100,7 +100,7 @@ Public Class frmDaftarNamaSetoranInput
     End Sub
 
     ''' <summary>
-    ''' Runs on every keystroke. With no link selected, txtNamaTipe is left unchanged.
+    ''' Runs on every keystroke. With no link selected, txtNamaTipe is cleared.
     ''' </summary>
     Private Sub txtTipe_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTipe.EditValueChanged
 
@@ -108,6 +108,8 @@ Public Class frmDaftarNamaSetoranInput
             txtNamaTipe.Text = GetFieldValue_MULTI(CONNECTION_STRING, "MTENDER_DESA", "RECNUM='" & MySqlHelper.EscapeString(txtTipe.Text) & "'", "NAMA", "").ToString
         ElseIf cboLinkKe.SelectedIndex = 2 Then
             txtNamaTipe.Text = GetFieldValue_MULTI(CONNECTION_STRING, "MTIPE_KAS", "RECNUM='" & MySqlHelper.EscapeString(txtTipe.Text) & "'", "NAMA", "").ToString
+        Else
+            txtNamaTipe.Text = ""
         End If
 
     End Sub

@@ -335,7 +335,7 @@ Public Class frmKasKeluar
         ' The total is summed from TKAS_KELUARB in the database rather than the grid, then written
         ' to the header and shown. Example: lines of 150000 and 25000.50 give 175000.5.
         Dim dTotal As Double = CDbl(GetFieldValue_MULTI(CONNECTION_STRING, "TKAS_KELUARB", "NO_KAS='" + MySqlHelper.EscapeString(txtFaktur.Text) + "'", "IFNULL(SUM(NILAI),0)", ""))
-        sSQL = "UPDATE TKAS_KELUARA SET NILAI='" + CStr(dTotal) + "' WHERE NO_KAS='" + MySqlHelper.EscapeString(txtFaktur.Text) + "'"
+        sSQL = "UPDATE TKAS_KELUARA SET NILAI='" + dTotal.ToString(Globalization.CultureInfo.InvariantCulture) + "' WHERE NO_KAS='" + MySqlHelper.EscapeString(txtFaktur.Text) + "'"
         Call ExecuteSQL_MULTI(CONNECTION_STRING, sSQL)
         txtNilai.Value = dTotal
     End Sub

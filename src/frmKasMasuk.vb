@@ -337,7 +337,7 @@ Public Class frmKasMasuk
     Private Sub HitungTotalGrid()
         Try
             Dim D As Double = GetFieldValue_MULTI(CONNECTION_STRING, "TKAS_MASUKB", "NO_KAS='" & SqlText(txtFaktur.Text) & "'", "IFNULL(SUM(NILAI),0)", "")
-            sSQL = "UPDATE TKAS_MASUKA SET NILAI='" & D & "' WHERE NO_KAS='" & SqlText(txtFaktur.Text) & "'"
+            sSQL = "UPDATE TKAS_MASUKA SET NILAI='" & D.ToString(Globalization.CultureInfo.InvariantCulture) & "' WHERE NO_KAS='" & SqlText(txtFaktur.Text) & "'"
             ExecuteSQL_MULTI(CONNECTION_STRING, sSQL)
 
             txtNilai.Value = D

@@ -55,10 +55,9 @@ Public Class frmLMutasiKas
             If iTingkatUser = 3 Then
                 sSQL &= "UNION ALL" & vbCrLf
                 sSQL &= "SELECT T1.DK,T1.TIPE_KAS,T1.NTIPE_KAS,T1.REF,T1.TGL,T1.KETERANGAN,T1.DEBET,T1.KREDIT FROM(" & vbCrLf
-                ' The opening balance dates contributions by SETOR_TAHUN and SETOR_BULAN, while
-                ' the period rows use TAHUN and BULAN. Both queries must change together if either
-                ' one does.
-                sSQL &= "SELECT 'D' AS DK,'" & sTipeKas & "' AS TIPE_KAS,'" & sNamaTipeKas & "' AS NTIPE_KAS,CONCAT('FR : ',NJAMAAH,', ',A.BULAN,'/',A.TAHUN) AS REF,STR_TO_DATE(CONCAT(A.SETOR_TAHUN,'-',A.SETOR_BULAN,'-1'), '%Y-%m-%d') AS TGL,A.NAMA AS KETERANGAN,A.NILAI AS DEBET,0 AS KREDIT FROM TBULANAN_IR A" & vbCrLf
+                ' The opening balance dates contributions by TAHUN and BULAN, as the period rows
+                ' do. Both queries must change together if either one does.
+                sSQL &= "SELECT 'D' AS DK,'" & sTipeKas & "' AS TIPE_KAS,'" & sNamaTipeKas & "' AS NTIPE_KAS,CONCAT('FR : ',NJAMAAH,', ',A.BULAN,'/',A.TAHUN) AS REF,STR_TO_DATE(CONCAT(A.TAHUN,'-',A.BULAN,'-1'), '%Y-%m-%d') AS TGL,A.NAMA AS KETERANGAN,A.NILAI AS DEBET,0 AS KREDIT FROM TBULANAN_IR A" & vbCrLf
                 sSQL &= "INNER JOIN MKETERANGAN_IR B ON A.KODE=B.RECNUM WHERE A.DESA='" & sLOGIN_DESA & "' AND A.KLP='" & sLOGIN_KLP & "' AND B.TIPE_KAS='" & sTipeKas & "'" & vbCrLf
                 sSQL &= ") T1 WHERE DATE(T1.TGL) < '" & dtTgl_d.DateTime.ToString("yyyy/MM/dd") & "'" & vbCrLf
 
@@ -85,8 +84,9 @@ Public Class frmLMutasiKas
 
             Return nOut
         Catch ex As Exception
-            ' Any query or conversion failure yields 0, so the report still opens and shows a zero
-            ' opening balance.
+            ' Any query or conversion failure is shown and yields 0, so the report still opens and
+            ' shows a zero opening balance.
+            MsgBox(ex.Message)
             Return 0
         End Try
     End Function
@@ -122,7 +122,7 @@ Public Class frmLMutasiKas
                 ' The opening balance is stored as a dated row the day before the period starts,
                 ' and its sign picks the column. For example, nSAWAL = -250000 gives DK 'K', DEBET
                 ' 0 and KREDIT 250000. Zero counts as 'D' with both amounts 0.
-                sSQL &= "'" & IIf(nSAWAL >= 0, "D", "K") & "','" & sTPKAS & "','" & sNMTPKAS & "','-','" & dtTgl_d.DateTime.AddDays(-1).ToString("yyyy/MM/dd") & "','SALDO AWAL'," & IIf(nSAWAL >= 0, nSAWAL, 0) & "," & IIf(nSAWAL < 0, (nSAWAL * -1), 0) & ")" & vbCrLf
+                sSQL &= "'" & IIf(nSAWAL >= 0, "D", "K") & "','" & sTPKAS & "','" & sNMTPKAS & "','-','" & dtTgl_d.DateTime.AddDays(-1).ToString("yyyy/MM/dd") & "','SALDO AWAL'," & CDbl(IIf(nSAWAL >= 0, nSAWAL, 0)).ToString(Globalization.CultureInfo.InvariantCulture) & "," & CDbl(IIf(nSAWAL < 0, (nSAWAL * -1), 0)).ToString(Globalization.CultureInfo.InvariantCulture) & ")" & vbCrLf
                 ExecuteSQL_MULTI(CONNECTION_STRING, sSQL)
 
                 Dim xWhere As String = ""

@@ -56,7 +56,7 @@ Public Class frmLapDataIR
     End Sub
 
     Private Sub RefreshGrid()
-        ' A failed query leaves the grid bound to its previous data.
+        ' A failed query is shown and leaves the grid bound to its previous data.
         Try
             sSQL = "SELECT JAMAAH,NJAMAAH,BULAN,TAHUN,CASE WHEN KOLOM='0' THEN '1. PUSAT' WHEN KOLOM='1' THEN '2. DAERAH' WHEN KOLOM='2' THEN '3. DESA' ELSE '4. KELOMPOK' END AS KOLOM,KODE,KETERANGAN,NILAI FROM LDATA_IR WHERE DESA=@DESA AND KLP=@KLP "
             daRetail = New MySqlDataAdapter(sSQL, CN_MULTI)
@@ -69,7 +69,7 @@ Public Class frmLapDataIR
             GridControl1.DataSource = dtRetail
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub GridView6_CustomColumnDisplayText(sender As Object, e As DevExpress.XtraGrid.Views.Base.CustomColumnDisplayTextEventArgs) Handles GridView1.CustomColumnDisplayText

@@ -156,6 +156,7 @@ Public Class frmMJamaah
     End Sub
 
     Private Sub cmdHapus_Click(sender As Object, e As EventArgs) Handles cmdHapus.Click
+        If Not GridView6.IsDataRow(GridView6.FocusedRowHandle) Then Exit Sub
         If MsgBox("Anda yakin ingin menghapus data di atas?", vbYesNo + vbQuestion, "Perhatian") = vbYes Then
             ' A member referenced by any monthly record in TBULANAN_IR is never deleted.
             If bValidFieldValue_MULTI(CONNECTION_STRING, "TBULANAN_IR", "JAMAAH='" & GridView6.GetRowCellValue(GridView6.FocusedRowHandle, "RECNUM").ToString & "'") Then
@@ -177,8 +178,8 @@ Public Class frmMJamaah
     End Sub
     ''' <summary>
     ''' Rebuilds the grid from MJAMAAH and turns stored codes into display labels. If anything
-    ''' throws, the grid keeps its previous contents because the data source is only replaced after
-    ''' Fill.
+    ''' throws, the error is shown and the grid keeps its previous contents because the data source
+    ''' is only replaced after Fill.
     ''' </summary>
     Public Sub RefreshGrid()
         Try
@@ -193,10 +194,10 @@ Public Class frmMJamaah
             sSQL = sSQL & "CASE WHEN PERAN_KELUARGA='0' THEN 'Buyut' WHEN PERAN_KELUARGA='1' THEN 'Kakek' WHEN PERAN_KELUARGA='2' THEN 'Nenek' WHEN PERAN_KELUARGA='3' THEN 'Ayah' WHEN PERAN_KELUARGA='4' THEN 'Ibu' WHEN PERAN_KELUARGA='5' THEN 'Anak' WHEN PERAN_KELUARGA='6' THEN 'Cucu' WHEN PERAN_KELUARGA='7' THEN 'Cicit' ELSE 'Saudara' END AS PERAN_KELUARGA," & vbCrLf
             sSQL = sSQL & "CASE WHEN MUBALEGH=0 THEN 'Ya' ELSE 'Tidak' END AS MUBALEGH," & vbCrLf
             sSQL = sSQL & "CASE WHEN STATUS_PENDIDIKAN='0' THEN 'TIDAK SEKOLAH' WHEN STATUS_PENDIDIKAN='1' THEN 'TK/PAUD' WHEN STATUS_PENDIDIKAN='2' THEN 'SD' WHEN STATUS_PENDIDIKAN='3' THEN 'SMP' WHEN STATUS_PENDIDIKAN='4' THEN 'SMA/K' WHEN STATUS_PENDIDIKAN='5' THEN 'KULIAH D1-D3' WHEN STATUS_PENDIDIKAN='6' THEN 'KULIAH D4/S1' WHEN STATUS_PENDIDIKAN='7' THEN 'KULIAH S2' WHEN STATUS_PENDIDIKAN='8' THEN 'LULUS S2' WHEN STATUS_PENDIDIKAN='9' THEN 'LULUS D4/S1' WHEN STATUS_PENDIDIKAN='10' THEN 'LULUS D1-D3' WHEN STATUS_PENDIDIKAN='11' THEN 'LULUS SMA/K' WHEN STATUS_PENDIDIKAN='12' THEN 'LULUS SMP' WHEN STATUS_PENDIDIKAN='13' THEN 'LULUS SD' ELSE 'LULUS TK/PAUD' END AS STATUS_PENDIDIKAN," & vbCrLf
-            ' Padding to three characters, e.g. 7 becomes '007', makes the text sort follow the
-            ' number, since the grid groups and sorts on this column; unpadded, '7' would come
-            ' after '12'.
-            sSQL = sSQL & "KEAHLIAN,PEKERJAAN,LPAD(KEPALA_KELUARGA,3,'0') AS KEPALA_KELUARGA," & vbCrLf
+            ' Padding to the column's five characters, e.g. 7 becomes '00007', makes the text sort
+            ' follow the number, since the grid groups and sorts on this column; unpadded, '7' would
+            ' come after '12'.
+            sSQL = sSQL & "KEAHLIAN,PEKERJAAN,LPAD(KEPALA_KELUARGA,5,'0') AS KEPALA_KELUARGA," & vbCrLf
             sSQL = sSQL & "CASE WHEN INFAK_RUTIN=0 THEN 'Ya' ELSE 'Tidak' END AS INFAK_RUTIN " & vbCrLf
 
             sSQL = sSQL & "FROM MJAMAAH WHERE 1=1 " & vbCrLf
@@ -227,7 +228,7 @@ Public Class frmMJamaah
             GridView6.FocusedRowHandle = iLastRow   'memposisikan di baris ke berapa setelah sudah di save.
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub GridView6_CustomColumnDisplayText(sender As Object, e As DevExpress.XtraGrid.Views.Base.CustomColumnDisplayTextEventArgs) Handles GridView6.CustomColumnDisplayText
@@ -247,6 +248,7 @@ Public Class frmMJamaah
     Private Sub GridView6_RowClick(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowClickEventArgs) Handles GridView6.RowClick
     End Sub
     Private Sub GridView6_DoubleClick(sender As Object, e As EventArgs) Handles GridView6.DoubleClick
+        If Not GridView6.IsDataRow(GridView6.FocusedRowHandle) Then Exit Sub
         With frmMJamaahInput
             .bEdit = True
             .RefreshData(GridView6.GetRowCellValue(GridView6.FocusedRowHandle, "RECNUM").ToString)

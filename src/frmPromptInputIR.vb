@@ -21,7 +21,7 @@ Public Class frmPromptInputIR
             cmdSelect.Parameters.AddWithValue("@BULAN", txtBulan.Text)
             cmdSelect.Parameters.AddWithValue("@TAHUN", txtTahun.Text)
             daRetail = New MySqlDataAdapter(cmdSelect)
-            cbRetail = New MySqlCommandBuilder(rsDA)
+            cbRetail = New MySqlCommandBuilder(daRetail)
 
 
             dtRetail = New DataTable

@@ -14,7 +14,7 @@ Public Class frmSetoranKU2
     End Function
 
     Sub RefreshGrid()
-        ' If anything fails here, the error is dropped and the grid keeps its previous DataSource.
+        ' If anything fails here, the error is shown and the grid keeps its previous DataSource.
         Try
 
             ' KOLOM is stored as 0–3 but shown as labels like "2. DAERAH". The double-click,
@@ -37,6 +37,7 @@ Public Class frmSetoranKU2
 
             grdGrid.DataSource = dtRetail
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -144,7 +145,7 @@ Public Class frmSetoranKU2
 
         'proses update integrasi
         Dim dsNilai As New DataSet
-        ' Only rows with LINK_KE 0 are filled from TBULANAN_IR, summed by BULAN, TAHUN and KODE.
+        ' Only rows with LINK_KE 0 are filled from the login's TBULANAN_IR, summed by BULAN, TAHUN and KODE.
         ' Reload uses LINK_KE 1 and SETOR_BULAN/SETOR_TAHUN instead.
         dsNilai = GetDataSet_MULTI(CONNECTION_STRING, "NILAI", "SELECT * FROM TSETORAN_KU2 WHERE DESA='" & EscSql(sLOGIN_DESA) & "' AND KLP='" & EscSql(sLOGIN_KLP) & "' AND BULAN='" & cboBulan.SelectedIndex + 1 & "' AND TAHUN='" & EscSql(cboTahun.Text) & "' AND LINK_KE='0'")
         If dsNilai.Tables("NILAI").Rows.Count > 0 Then
@@ -160,7 +161,7 @@ Public Class frmSetoranKU2
 
                 frmProgress.lblInfo.Text = dsNilai.Tables("NILAI").Rows(i).Item("KETERANGAN").ToString : frmProgress.lblInfo.Update()
 
-                sSQL = "UPDATE TSETORAN_KU2 SET NILAI='" & CDbl(GetFieldValue_MULTI(CONNECTION_STRING, "TBULANAN_IR", "BULAN='" & cboBulan.SelectedIndex + 1 & "' AND TAHUN='" & EscSql(cboTahun.Text) & "' AND KODE='" & EscSql(dsNilai.Tables("NILAI").Rows(i).Item("KODE").ToString) & "'", "SUM(NILAI)", "")) & "' " &
+                sSQL = "UPDATE TSETORAN_KU2 SET NILAI='" & CDbl(GetFieldValue_MULTI(CONNECTION_STRING, "TBULANAN_IR", "DESA='" & EscSql(sLOGIN_DESA) & "' AND KLP='" & EscSql(sLOGIN_KLP) & "' AND BULAN='" & cboBulan.SelectedIndex + 1 & "' AND TAHUN='" & EscSql(cboTahun.Text) & "' AND KODE='" & EscSql(dsNilai.Tables("NILAI").Rows(i).Item("KODE").ToString) & "'", "IFNULL(SUM(NILAI),0)", "")).ToString(Globalization.CultureInfo.InvariantCulture) & "' " &
                     "WHERE RECNUM='" & EscSql(dsNilai.Tables("NILAI").Rows(i).Item("RECNUM").ToString) & "'"
                 ExecuteSQL_MULTI(CONNECTION_STRING, sSQL)
             Next
@@ -173,6 +174,7 @@ Public Class frmSetoranKU2
     End Sub
 
     Private Sub GridView6_DoubleClick(sender As Object, e As EventArgs) Handles GridView6.DoubleClick
+        If Not GridView6.IsDataRow(GridView6.FocusedRowHandle) Then Exit Sub
         'Modify Data
         With frmSetoranKU2Input
             .bEdit = True
@@ -267,7 +269,7 @@ Public Class frmSetoranKU2
 
                 ' TOTAL_NILAI is rebuilt from the new amount plus the stored advance, e.g. 150,000
                 ' + 50,000 = 200,000.
-                sSQL = "UPDATE TSETORAN_KU2 SET NILAI='" & nPem & "',TOTAL_NILAI=" & nPem & "+NILAI_TALANGAN " &
+                sSQL = "UPDATE TSETORAN_KU2 SET NILAI='" & nPem.ToString(Globalization.CultureInfo.InvariantCulture) & "',TOTAL_NILAI=" & nPem.ToString(Globalization.CultureInfo.InvariantCulture) & "+NILAI_TALANGAN " &
                     "WHERE RECNUM='" & EscSql(dsNilai.Tables("NILAI").Rows(i).Item("RECNUM").ToString) & "'"
 
                 ExecuteSQL_MULTI(CONNECTION_STRING, sSQL)
@@ -281,7 +283,7 @@ Public Class frmSetoranKU2
     End Sub
 
     Private Sub GridView6_PopupMenuShowing(sender As Object, e As DevExpress.XtraGrid.Views.Grid.PopupMenuShowingEventArgs) Handles GridView6.PopupMenuShowing
-        If e.HitInfo.InRow = True Then
+        If e.HitInfo.InRow = True AndAlso GridView6.IsDataRow(e.HitInfo.RowHandle) Then
             ' The row under the cursor is focused first, so Hapus and Talangan Kas act on the row
             ' that was right-clicked.
             Me.GridView6.FocusedRowHandle = e.HitInfo.RowHandle
@@ -304,9 +306,9 @@ Public Class frmSetoranKU2
                 Case "4. KELOMPOK" : sKolom = 3
             End Select
 
-            ' Rows are matched by KETERANGAN within the login's period, so every row in that
-            ' period with the same text is removed.
-            sSQL = "DELETE FROM TSETORAN_KU2 WHERE DESA='" & EscSql(sLOGIN_DESA) & "' AND KLP='" & EscSql(sLOGIN_KLP) & "' AND BULAN='" & cboBulan.SelectedIndex + 1 & "' AND TAHUN='" & EscSql(cboTahun.Text) & "' AND KETERANGAN='" & MySqlHelper.EscapeString(GridView6.GetRowCellValue(GridView6.FocusedRowHandle, "KETERANGAN").ToString) & "'"
+            ' Only the chosen row is removed, even where another row of the period has the same
+            ' text.
+            sSQL = "DELETE FROM TSETORAN_KU2 WHERE DESA='" & EscSql(sLOGIN_DESA) & "' AND KLP='" & EscSql(sLOGIN_KLP) & "' AND BULAN='" & cboBulan.SelectedIndex + 1 & "' AND TAHUN='" & EscSql(cboTahun.Text) & "' AND RECNUM='" & MySqlHelper.EscapeString(GridView6.GetRowCellValue(GridView6.FocusedRowHandle, "RECNUM").ToString) & "'"
             ExecuteSQL_MULTI(CONNECTION_STRING, sSQL)
 
             ' This closes the gap in numbering within the same level, e.g. deleting 3 from 1–5

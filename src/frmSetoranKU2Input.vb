@@ -84,7 +84,7 @@ Public Class frmSetoranKU2Input
             ' Quotes in the description become backticks before escaping, so stored text never
             ' holds an apostrophe. NILAI and TOTAL_NILAI start equal; the update below keeps
             ' TOTAL_NILAI at NILAI plus the talangan.
-            sSQL = sSQL & "'" & sLOGIN_DESA & "','" & sLOGIN_NDESA & "','" & sLOGIN_KLP & "','" & sLOGIN_NKLP & "','" & iNomor & "','" & Me.txtBulan.Text & "','" & Me.txtTahun.Text & "',NOW(),'" & Me.cboKolom.SelectedIndex & "','" & SqlText(Me.txtKeterangan.Text.Replace("'", "`")) & "','" & Me.cboLinkKe.SelectedIndex & "','" & SqlText(txtTipe.Text) & "','" & SqlText(txtNamaTipe.Text) & "','" & Me.txtNilai.Value & "','" & Me.txtNilai.Value & "')" & vbCrLf
+            sSQL = sSQL & "'" & sLOGIN_DESA & "','" & sLOGIN_NDESA & "','" & sLOGIN_KLP & "','" & sLOGIN_NKLP & "','" & iNomor & "','" & Me.txtBulan.Text & "','" & Me.txtTahun.Text & "',NOW(),'" & Me.cboKolom.SelectedIndex & "','" & SqlText(Me.txtKeterangan.Text.Replace("'", "`")) & "','" & Me.cboLinkKe.SelectedIndex & "','" & SqlText(txtTipe.Text) & "','" & SqlText(txtNamaTipe.Text) & "','" & Me.txtNilai.Value.ToString(Globalization.CultureInfo.InvariantCulture) & "','" & Me.txtNilai.Value.ToString(Globalization.CultureInfo.InvariantCulture) & "')" & vbCrLf
             ExecuteSQL_MULTI(CONNECTION_STRING, sSQL)
 
             ' Column, link and month stay as they are, so several lines can be entered in a row.
@@ -98,7 +98,7 @@ Public Class frmSetoranKU2Input
         Else
             ' KOLOM, NOMOR, BULAN and TAHUN are left out, so an edited line keeps its number and
             ' column even if the column choice changed.
-            sSQL = "UPDATE TSETORAN_KU2 SET KETERANGAN='" & SqlText(Me.txtKeterangan.Text.Replace("'", "`")) & "',LINK_KE='" & Me.cboLinkKe.SelectedIndex & "',KODE='" & SqlText(txtTipe.Text) & "',NAMA='" & SqlText(txtNamaTipe.Text) & "',NILAI='" & Me.txtNilai.Value & "',TOTAL_NILAI=NILAI+NILAI_TALANGAN WHERE RECNUM='" & SqlText(txtRecnum.Text) & "'"
+            sSQL = "UPDATE TSETORAN_KU2 SET KETERANGAN='" & SqlText(Me.txtKeterangan.Text.Replace("'", "`")) & "',LINK_KE='" & Me.cboLinkKe.SelectedIndex & "',KODE='" & SqlText(txtTipe.Text) & "',NAMA='" & SqlText(txtNamaTipe.Text) & "',NILAI='" & Me.txtNilai.Value.ToString(Globalization.CultureInfo.InvariantCulture) & "',TOTAL_NILAI=NILAI+NILAI_TALANGAN WHERE RECNUM='" & SqlText(txtRecnum.Text) & "'"
             ExecuteSQL_MULTI(CONNECTION_STRING, sSQL)
             frmSetoranKU2.RefreshGrid()
 

@@ -49,8 +49,8 @@ Public Class frmSetoranKU2Talangan
         sSQL = "UPDATE TSETORAN_KU2 SET TIPE_KAS='" & MySqlHelper.EscapeString(txtTipe.Text) & "'," &
             "NTIPE_KAS='" & MySqlHelper.EscapeString(txtNamaTipe.Text) & "'," &
             "KET_TALANGAN='" & MySqlHelper.EscapeString(txtKeterangan.Text) & "'," &
-            "NILAI_TALANGAN='" & CStr(txtNilai.Value) & "'," &
-            "TOTAL_NILAI=NILAI+" & CStr(txtNilai.Value) &
+            "NILAI_TALANGAN='" & txtNilai.Value.ToString(Globalization.CultureInfo.InvariantCulture) & "'," &
+            "TOTAL_NILAI=NILAI+" & txtNilai.Value.ToString(Globalization.CultureInfo.InvariantCulture) &
             " WHERE RECNUM='" & MySqlHelper.EscapeString(txtRecnum.Text) & "'"
         ExecuteSQL_MULTI(CONNECTION_STRING, sSQL)
         frmSetoranKU2.RefreshGrid()

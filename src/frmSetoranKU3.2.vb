@@ -49,6 +49,7 @@ Partial Public Class frmSetoranKU3
                     frmProgress.PB.Properties.Minimum = 1
                     frmProgress.PB.Properties.Maximum = ds11.Tables("IR").Rows.Count
                     frmProgress.PB.Properties.Step = 1
+                    frmProgress.PB.Position = 0
                     For k = 0 To ds11.Tables("IR").Rows.Count - 1
                         frmProgress.lblInfo.Text = ds11.Tables("IR").Rows(k)("NAMA").ToString
                         frmProgress.lblInfo.Update()
@@ -57,7 +58,7 @@ Partial Public Class frmSetoranKU3
                         ' The k-th template row, ordered by KODE, fills column PST(k+1). Adding or
                         ' reordering KODEs shifts which column each category lands in. The
                         ' member's summed NILAI is stored in thousands, so 25000 becomes 25.
-                        Database.sSQL = "UPDATE TSETORAN_KU3 SET PST" & k + 1 & "='" & Database.GetFieldValue_MULTI(Database.CONNECTION_STRING, "TBULANAN_IR", "SETOR_BULAN='" & cboBulan.SelectedIndex + 1 & "' AND SETOR_TAHUN='" & SqlText(cboTahun.Text) & "' AND KODE='" & SqlText(ds11.Tables("IR").Rows(k)("KODE").ToString) & "' AND JAMAAH='" & SqlText(ds.Tables("JAMAAH").Rows(i)("RECNUM").ToString) & "'", "IFNULL(SUM(NILAI),0)", "") / 1000 & "' " & vbCrLf
+                        Database.sSQL = "UPDATE TSETORAN_KU3 SET PST" & k + 1 & "='" & CDbl(Database.GetFieldValue_MULTI(Database.CONNECTION_STRING, "TBULANAN_IR", "SETOR_BULAN='" & cboBulan.SelectedIndex + 1 & "' AND SETOR_TAHUN='" & SqlText(cboTahun.Text) & "' AND KODE='" & SqlText(ds11.Tables("IR").Rows(k)("KODE").ToString) & "' AND JAMAAH='" & SqlText(ds.Tables("JAMAAH").Rows(i)("RECNUM").ToString) & "'", "IFNULL(SUM(NILAI),0)", "") / 1000).ToString(Globalization.CultureInfo.InvariantCulture) & "' " & vbCrLf
                         Database.sSQL = Database.sSQL & "WHERE UID='" & SqlText(Database.sUserName) & "' AND JAMAAH='" & SqlText(ds.Tables("JAMAAH").Rows(i)("RECNUM").ToString) & "' " & vbCrLf
                         Database.ExecuteSQL_MULTI(Database.CONNECTION_STRING, Database.sSQL)
                     Next
@@ -71,13 +72,14 @@ Partial Public Class frmSetoranKU3
                     frmProgress.PB.Properties.Minimum = 1
                     frmProgress.PB.Properties.Maximum = ds12.Tables("IR").Rows.Count
                     frmProgress.PB.Properties.Step = 1
+                    frmProgress.PB.Position = 0
                     For k = 0 To ds12.Tables("IR").Rows.Count - 1
                         frmProgress.lblInfo.Text = ds12.Tables("IR").Rows(k)("NAMA").ToString
                         frmProgress.lblInfo.Update()
                         frmProgress.PB.PerformStep()
                         frmProgress.PB.Update()
                         ' Same scheme as PST, for KOLOM 1 into DRH1, DRH2 and so on.
-                        Database.sSQL = "UPDATE TSETORAN_KU3 SET DRH" & k + 1 & "='" & Database.GetFieldValue_MULTI(Database.CONNECTION_STRING, "TBULANAN_IR", "SETOR_BULAN='" & cboBulan.SelectedIndex + 1 & "' AND SETOR_TAHUN='" & SqlText(cboTahun.Text) & "' AND KODE='" & SqlText(ds12.Tables("IR").Rows(k)("KODE").ToString) & "' AND JAMAAH='" & SqlText(ds.Tables("JAMAAH").Rows(i)("RECNUM").ToString) & "'", "IFNULL(SUM(NILAI),0)", "") / 1000 & "' " & vbCrLf
+                        Database.sSQL = "UPDATE TSETORAN_KU3 SET DRH" & k + 1 & "='" & CDbl(Database.GetFieldValue_MULTI(Database.CONNECTION_STRING, "TBULANAN_IR", "SETOR_BULAN='" & cboBulan.SelectedIndex + 1 & "' AND SETOR_TAHUN='" & SqlText(cboTahun.Text) & "' AND KODE='" & SqlText(ds12.Tables("IR").Rows(k)("KODE").ToString) & "' AND JAMAAH='" & SqlText(ds.Tables("JAMAAH").Rows(i)("RECNUM").ToString) & "'", "IFNULL(SUM(NILAI),0)", "") / 1000).ToString(Globalization.CultureInfo.InvariantCulture) & "' " & vbCrLf
                         Database.sSQL = Database.sSQL & "WHERE UID='" & SqlText(Database.sUserName) & "' AND JAMAAH='" & SqlText(ds.Tables("JAMAAH").Rows(i)("RECNUM").ToString) & "' " & vbCrLf
                         Database.ExecuteSQL_MULTI(Database.CONNECTION_STRING, Database.sSQL)
                     Next
@@ -91,13 +93,14 @@ Partial Public Class frmSetoranKU3
                     frmProgress.PB.Properties.Minimum = 1
                     frmProgress.PB.Properties.Maximum = ds13.Tables("IR").Rows.Count
                     frmProgress.PB.Properties.Step = 1
+                    frmProgress.PB.Position = 0
                     For k = 0 To ds13.Tables("IR").Rows.Count - 1
                         frmProgress.lblInfo.Text = ds13.Tables("IR").Rows(k)("NAMA").ToString
                         frmProgress.lblInfo.Update()
                         frmProgress.PB.PerformStep()
                         frmProgress.PB.Update()
                         ' Same scheme as PST, for KOLOM 2 into DSA1, DSA2 and so on.
-                        Database.sSQL = "UPDATE TSETORAN_KU3 SET DSA" & k + 1 & "='" & Database.GetFieldValue_MULTI(Database.CONNECTION_STRING, "TBULANAN_IR", "SETOR_BULAN='" & cboBulan.SelectedIndex + 1 & "' AND SETOR_TAHUN='" & SqlText(cboTahun.Text) & "' AND KODE='" & SqlText(ds13.Tables("IR").Rows(k)("KODE").ToString) & "' AND JAMAAH='" & SqlText(ds.Tables("JAMAAH").Rows(i)("RECNUM").ToString) & "'", "IFNULL(SUM(NILAI),0)", "") / 1000 & "' " & vbCrLf
+                        Database.sSQL = "UPDATE TSETORAN_KU3 SET DSA" & k + 1 & "='" & CDbl(Database.GetFieldValue_MULTI(Database.CONNECTION_STRING, "TBULANAN_IR", "SETOR_BULAN='" & cboBulan.SelectedIndex + 1 & "' AND SETOR_TAHUN='" & SqlText(cboTahun.Text) & "' AND KODE='" & SqlText(ds13.Tables("IR").Rows(k)("KODE").ToString) & "' AND JAMAAH='" & SqlText(ds.Tables("JAMAAH").Rows(i)("RECNUM").ToString) & "'", "IFNULL(SUM(NILAI),0)", "") / 1000).ToString(Globalization.CultureInfo.InvariantCulture) & "' " & vbCrLf
                         Database.sSQL = Database.sSQL & "WHERE UID='" & SqlText(Database.sUserName) & "' AND JAMAAH='" & SqlText(ds.Tables("JAMAAH").Rows(i)("RECNUM").ToString) & "' " & vbCrLf
                         Database.ExecuteSQL_MULTI(Database.CONNECTION_STRING, Database.sSQL)
                     Next
@@ -111,13 +114,14 @@ Partial Public Class frmSetoranKU3
                     frmProgress.PB.Properties.Minimum = 1
                     frmProgress.PB.Properties.Maximum = ds14.Tables("IR").Rows.Count
                     frmProgress.PB.Properties.Step = 1
+                    frmProgress.PB.Position = 0
                     For k = 0 To ds14.Tables("IR").Rows.Count - 1
                         frmProgress.lblInfo.Text = ds14.Tables("IR").Rows(k)("NAMA").ToString
                         frmProgress.lblInfo.Update()
                         frmProgress.PB.PerformStep()
                         frmProgress.PB.Update()
                         ' Same scheme as PST, for KOLOM 3 into KLP1, KLP2 and so on.
-                        Database.sSQL = "UPDATE TSETORAN_KU3 SET KLP" & k + 1 & "='" & Database.GetFieldValue_MULTI(Database.CONNECTION_STRING, "TBULANAN_IR", "SETOR_BULAN='" & cboBulan.SelectedIndex + 1 & "' AND SETOR_TAHUN='" & SqlText(cboTahun.Text) & "' AND KODE='" & SqlText(ds14.Tables("IR").Rows(k)("KODE").ToString) & "' AND JAMAAH='" & SqlText(ds.Tables("JAMAAH").Rows(i)("RECNUM").ToString) & "'", "IFNULL(SUM(NILAI),0)", "") / 1000 & "' " & vbCrLf
+                        Database.sSQL = "UPDATE TSETORAN_KU3 SET KLP" & k + 1 & "='" & CDbl(Database.GetFieldValue_MULTI(Database.CONNECTION_STRING, "TBULANAN_IR", "SETOR_BULAN='" & cboBulan.SelectedIndex + 1 & "' AND SETOR_TAHUN='" & SqlText(cboTahun.Text) & "' AND KODE='" & SqlText(ds14.Tables("IR").Rows(k)("KODE").ToString) & "' AND JAMAAH='" & SqlText(ds.Tables("JAMAAH").Rows(i)("RECNUM").ToString) & "'", "IFNULL(SUM(NILAI),0)", "") / 1000).ToString(Globalization.CultureInfo.InvariantCulture) & "' " & vbCrLf
                         Database.sSQL = Database.sSQL & "WHERE UID='" & SqlText(Database.sUserName) & "' AND JAMAAH='" & SqlText(ds.Tables("JAMAAH").Rows(i)("RECNUM").ToString) & "' " & vbCrLf
                         Database.ExecuteSQL_MULTI(Database.CONNECTION_STRING, Database.sSQL)
                     Next

@@ -74,7 +74,7 @@ Partial Public Class frmSetoranKU3
                 For J As Integer = 0 To ds_PST.Tables("PST").Rows.Count - 1
                     ' Each template row needs a grid column named PST1, PST2 and so on, in KODE
                     ' order; if there are more rows than columns, the lookup returns Nothing, and
-                    ' the empty Catch then ends the load and skips the later levels.
+                    ' the Catch then shows the error and skips the later levels.
                     AdvBandedGridView1.Columns("PST" & J + 1).Caption = ds_PST.Tables("PST").Rows(J).Item("JUDUL_SETORAN").ToString
                     AdvBandedGridView1.Columns("PST" & J + 1).Visible = True
                 Next
@@ -111,7 +111,7 @@ Partial Public Class frmSetoranKU3
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -158,7 +158,7 @@ Partial Public Class frmSetoranKU3
             daRetail.Fill(dtRetail)
             grdGrid.DataSource = dtRetail
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 

@@ -74,7 +74,7 @@ Public Class frmTemplateIR
             daRetail.Fill(dtRetail)
             grdGrid.DataSource = dtRetail
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub GridView6_CustomColumnDisplayText(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.CustomColumnDisplayTextEventArgs) Handles GridView6.CustomColumnDisplayText
@@ -115,7 +115,7 @@ Public Class frmTemplateIR
         End If
     End Sub
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
-        If txtKeterangan.Text = "" Then
+        If txtKeterangan.Text = "" OrElse txtNamaKeterangan.Text = "" Then
             MsgBox("Pilih Keterangan IR dahulu.", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Validasi")
             txtKeterangan.Focus()
         Else
@@ -137,7 +137,7 @@ Public Class frmTemplateIR
                 End Select
 
                 iNomor = CInt(Database.GetFieldValue_MULTI(Database.CONNECTION_STRING, "MTEMPLATE_IR", "BULAN='" & (cboBulan.SelectedIndex + 1) & "' AND TAHUN='" & cboTahun.Text & _
-                                            "' AND KOLOM='" & iKolom & "'", "IFNULL(MAX(NOMOR),0)", "")) + 1
+                                            "' AND KOLOM='" & iKolom & "' AND KLP='" & sLOGIN_KLP & "'", "IFNULL(MAX(NOMOR),0)", "")) + 1
 
                 sSQL = "INSERT INTO MTEMPLATE_IR(TINGKATAN_USER,DESA,NDESA,KLP,NKLP,KODE,NAMA,KOLOM,BULAN,TAHUN,NOMOR) " &
                     "VALUES ('3','" & sLOGIN_DESA & "','" & sLOGIN_NDESA & "','" & sLOGIN_KLP & "','" & sLOGIN_NKLP & "','" &
@@ -193,27 +193,27 @@ Public Class frmTemplateIR
             If MsgBox("Data untuk bulan " & cboBulanCopy2.Text & " " & cboTahunCopy2.Text & " sudah ada." & vbCrLf &
                       "Apakah tetap ingin dilanjut? Proses hanya akan menambahkan data yang belum ada saja?", MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Pesan") = MsgBoxResult.Yes Then
 
-                sSQL = "SELECT * FROM MTEMPLATE_IR WHERE BULAN='" & (cboBulanCopy2.SelectedIndex + 1) & "' AND TAHUN='" & cboTahunCopy2.Text & "'"
+                sSQL = "SELECT * FROM MTEMPLATE_IR WHERE BULAN='" & (cboBulanCopy.SelectedIndex + 1) & "' AND TAHUN='" & cboTahunCopy.Text & "'"
                 Dim dsCopy As DataSet = New DataSet
                 dsCopy = Database.GetDataSet_MULTI(Database.CONNECTION_STRING, "MTEMPLATE_IR", sSQL)
 
                 If dsCopy.Tables("MTEMPLATE_IR").Rows.Count > 0 Then
                     For n As Integer = 0 To dsCopy.Tables("MTEMPLATE_IR").Rows.Count - 1
                         If Database.bValidFieldValue_MULTI(Database.CONNECTION_STRING, "MTEMPLATE_IR", "KODE='" & MySqlHelper.EscapeString(dsCopy.Tables("MTEMPLATE_IR").Rows(n)("KODE").ToString) & _
-                                                           "' AND BULAN='" & (cboBulanCopy.SelectedIndex + 1) & "' AND TAHUN='" & cboTahunCopy.Text & "'") Then
+                                                           "' AND BULAN='" & (cboBulanCopy2.SelectedIndex + 1) & "' AND TAHUN='" & cboTahunCopy2.Text & "'") Then
                             Continue For
                         End If
 
-                        sSQL = "INSERT INTO MTEMPLATE_IR(KODE,NAMA,KOLOM,BULAN,TAHUN) VALUES (" & vbCrLf
+                        sSQL = "INSERT INTO MTEMPLATE_IR(TINGKATAN_USER,DESA,NDESA,KLP,NKLP,NOMOR,KODE,NAMA,KOLOM,BULAN,TAHUN) SELECT TINGKATAN_USER,DESA,NDESA,KLP,NKLP,NOMOR," & vbCrLf
                         sSQL = sSQL & "'" & MySqlHelper.EscapeString(dsCopy.Tables("MTEMPLATE_IR").Rows(n)("KODE").ToString) & "','" & MySqlHelper.EscapeString(dsCopy.Tables("MTEMPLATE_IR").Rows(n)("NAMA").ToString) & "'," & vbCrLf
-                        sSQL = sSQL & "'" & MySqlHelper.EscapeString(dsCopy.Tables("MTEMPLATE_IR").Rows(n)("KOLOM").ToString) & "','" & (cboBulanCopy.SelectedIndex + 1) & "','" & cboTahunCopy.Text & "')" & vbCrLf
+                        sSQL = sSQL & "'" & MySqlHelper.EscapeString(dsCopy.Tables("MTEMPLATE_IR").Rows(n)("KOLOM").ToString) & "','" & (cboBulanCopy2.SelectedIndex + 1) & "','" & cboTahunCopy2.Text & "' FROM MTEMPLATE_IR WHERE RECNUM='" & dsCopy.Tables("MTEMPLATE_IR").Rows(n)("RECNUM").ToString & "'" & vbCrLf
                         ExecuteSQL_MULTI(Database.CONNECTION_STRING, sSQL)
                     Next
                 End If
             End If
         Else
-            sSQL = "INSERT INTO MTEMPLATE_IR(KODE,NAMA,KOLOM,BULAN,TAHUN)" & vbCrLf
-            sSQL = sSQL + "SELECT KODE,NAMA,KOLOM,'" & (cboBulanCopy2.SelectedIndex + 1) & "' AS BULAN,'" & cboTahunCopy2.Text & "' AS TAHUN FROM MTEMPLATE_IR WHERE BULAN='" & (cboBulanCopy.SelectedIndex + 1) & "' AND TAHUN='" & cboTahunCopy.Text & "' "
+            sSQL = "INSERT INTO MTEMPLATE_IR(TINGKATAN_USER,DESA,NDESA,KLP,NKLP,NOMOR,KODE,NAMA,KOLOM,BULAN,TAHUN)" & vbCrLf
+            sSQL = sSQL + "SELECT TINGKATAN_USER,DESA,NDESA,KLP,NKLP,NOMOR,KODE,NAMA,KOLOM,'" & (cboBulanCopy2.SelectedIndex + 1) & "' AS BULAN,'" & cboTahunCopy2.Text & "' AS TAHUN FROM MTEMPLATE_IR WHERE BULAN='" & (cboBulanCopy.SelectedIndex + 1) & "' AND TAHUN='" & cboTahunCopy.Text & "' "
             ExecuteSQL_MULTI(Database.CONNECTION_STRING, sSQL)
         End If
 

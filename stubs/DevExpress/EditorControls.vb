@@ -304,6 +304,15 @@ Namespace DevExpress.XtraEditors
             SetPosition(_position + Properties.Step)
         End Sub
 
+        Public Property Position As Integer
+            Get
+                Return _position
+            End Get
+            Set(value As Integer)
+                SetPosition(value)
+            End Set
+        End Property
+
         Private Sub SetPosition(value As Integer)
             _position = Math.Max(Properties.Minimum, Math.Min(Properties.Maximum, value))
             Invalidate()

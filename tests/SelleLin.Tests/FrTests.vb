@@ -83,6 +83,35 @@ Public Class FrTests
         Assert.Equal(1, Ui.Run(Function() F.frmTemplateIR.GridView6.RowCount - 1))
     End Sub
 
+    <Fact>
+    Public Sub CopyFillsAnEmptyMonthWithEachGroupsRowsThenAddsOnlyWhatTheMonthLacks()
+        Dim src = Now.AddMonths(-1)
+        For Each r In {({"2", "7", "1"}), ({"2", "8", "2"}), ({"3", "9", "1"})}
+            Exec("INSERT INTO MTEMPLATE_IR(TINGKATAN_USER,DESA,NDESA,KLP,NKLP,KODE,NAMA,KOLOM,BULAN,TAHUN,NOMOR) VALUES (3,'1','DESA SATU',@p0,'KLP',@p1,'FR','3',@p2,@p3,@p4)", r(0), r(1), src.Month, src.Year, r(2))
+        Next
+        Ui.Reset()
+        LoginVillageUser()
+        Dim copy = Sub() Ui.Run(Sub()
+                                    F.frmTemplateIR.Show()
+                                    F.frmTemplateIR.SimpleButton2.PerformClick()
+                                    F.frmTemplateIR.cboBulanCopy.SelectedIndex = src.Month - 1
+                                    F.frmTemplateIR.cboTahunCopy.Text = src.Year.ToString
+                                    F.frmTemplateIR.cboBulanCopy2.SelectedIndex = bulan - 1
+                                    F.frmTemplateIR.cboTahunCopy2.Text = tahun.ToString
+                                    F.frmTemplateIR.SimpleButton3.PerformClick()
+                                End Sub)
+        Dim copied = Function() Scalar("SELECT GROUP_CONCAT(CONCAT_WS(',',TINGKATAN_USER,DESA,KLP,KODE,NOMOR) ORDER BY KODE SEPARATOR ';') FROM MTEMPLATE_IR WHERE BULAN=@p0 AND TAHUN=@p1", bulan, tahun)
+        copy()
+        Assert.Equal("3,1,2,7,1;3,1,2,8,2;3,1,3,9,1", copied())
+
+        Exec("DELETE FROM MTEMPLATE_IR WHERE BULAN=@p0 AND TAHUN=@p1 AND KODE='8'", bulan, tahun)
+        Ui.Reply(DialogResult.Yes)
+        copy()
+        Assert.StartsWith("Data untuk bulan ", Ui.LastMessage)
+        Assert.Equal("3,1,2,7,1;3,1,2,8,2;3,1,3,9,1", copied())
+        Assert.Equal(6L, Scalar("SELECT COUNT(*) FROM MTEMPLATE_IR"))
+    End Sub
+
     ''' <summary>Two FR items in this month's template and the group's paying member ANI; Input FR Bulanan open.</summary>
     Private Function SiapkanInput() As String
         Dim k1 = AddKeterangan("INFAQ KELOMPOK"), k2 = AddKeterangan("SHODAQOH")

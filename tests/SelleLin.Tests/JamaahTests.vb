@@ -172,13 +172,31 @@ Public Class JamaahTests
     End Sub
 
     <Fact>
+    Public Sub AListThatCannotBeReadIsToldAndDoubleClickOrHapusWithoutARowDoNothing()
+        LoginGroupUser()
+        Exec("DROP FUNCTION GET_KATEGORI")
+        Try
+            Ui.Run(Sub() F.frmMJamaah.Show())
+        Finally
+            Ui.Run(Sub() CheckDatabase())
+        End Try
+        Assert.Contains(Ui.Messages, Function(m) m.Contains("GET_KATEGORI does not exist"))
+        Ui.Messages.Clear()
+        Ui.Run(Sub()
+                Ui.DoubleClick(F.frmMJamaah.GridView6)
+                F.frmMJamaah.cmdHapus.PerformClick()
+            End Sub)
+        Assert.Empty(Ui.Messages)
+    End Sub
+
+    <Fact>
     Public Sub TheListShowsEveryMemberToTheAdministratorAndFiltersByVillageThenGroup()
         Member("AHMAD", "0", "0", "1", 40)
         Member("BUDI", "0", "0", "2", 50, "DESA SATU", "KLP SATU")
-        Member("HASAN", "1", "0", "3", 20, "DESA DUA", "KLP TIGA")
+        Member("HASAN", "1", "0", "1234", 20, "DESA DUA", "KLP TIGA")
         Login("administrator", TestDb.AdminPassword)
         Ui.Run(Sub() F.frmMJamaah.Show())
-        Assert.Equal({"AHMAD=001", "BUDI=002", "HASAN=003"}, Listed("KEPALA_KELUARGA"))
+        Assert.Equal({"AHMAD=00001", "BUDI=00002", "HASAN=01234"}, Listed("KEPALA_KELUARGA"))
 
         Ui.Run(Sub() F.frmMJamaah.cboDesa.Text = "DESA SATU")
         Assert.Equal({"AHMAD=KLP DUA", "BUDI=KLP SATU"}, Listed("NKLP"))

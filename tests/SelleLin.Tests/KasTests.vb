@@ -146,25 +146,23 @@ Public Class KasTests
                End Sub)
         Assert.Equal("0|0", header())
 
-        Ui.Run(Sub()
-                   TypeLine(F.frmKasMasuk, "Semen", "1000")
-                   TypeLine(F.frmKasMasuk, "Pasir", "2500")
-               End Sub)
-        Assert.Equal("0|3500", header())
-        Assert.Equal(3500D, Ui.Run(Function() F.frmKasMasuk.txtNilai.Value))
+        Ui.Run(Sub() TypeLine(F.frmKasMasuk, "Semen", "1000"))
+        Ui.RunIn("id-ID", Sub() TypeLine(F.frmKasMasuk, "Pasir", "2500,5"))
+        Assert.Equal("0|3500.5", header())
+        Assert.Equal(3500.5D, Ui.Run(Function() F.frmKasMasuk.txtNilai.Value))
 
         ' The line just added is deleted with its button.
         Ui.Run(Sub() DeleteLine(F.frmKasMasuk, 0))
         Assert.Equal("Apakah anda yakin ingin data ini?", Ui.LastMessage)
         Assert.Equal("Pasir", Scalar("SELECT GROUP_CONCAT(KETERANGAN) FROM TKAS_MASUKB WHERE NO_KAS=@p0", no))
-        Assert.Equal("0|2500", header())
+        Assert.Equal("0|2500.5", header())
 
         Ui.Run(Sub()
                    F.frmKasMasuk.cmdSimpan.PerformClick()
                    Assert.True(F.frmKasMasuk.cmdTambah.Enabled)
-                   Assert.Equal(2500D, F.frmKasMasuk.txtNilai.Value)
+                   Assert.Equal(2500.5D, F.frmKasMasuk.txtNilai.Value)
                End Sub)
-        Assert.Equal("0|2500", header())
+        Assert.Equal("0|2500.5", header())
     End Sub
 
     <Fact>
@@ -178,9 +176,9 @@ Public Class KasTests
                    F.frmKasKeluar.cboAdaDetail.SelectedIndex = 0
                    F.frmKasKeluar.txtKeterangan.Text = "Konsumsi"
                    F.frmKasKeluar.cmdSimpan.PerformClick()
-                   TypeLine(F.frmKasKeluar, "Snack", "1000")
                End Sub)
-        Assert.Equal(1000.0, Voucher("TKAS_KELUARA", no)!NILAI)
+        Ui.RunIn("id-ID", Sub() TypeLine(F.frmKasKeluar, "Snack", "1000,5"))
+        Assert.Equal(1000.5, Voucher("TKAS_KELUARA", no)!NILAI)
 
         Ui.Run(Sub() DeleteLine(F.frmKasKeluar, 0))
         Assert.Equal(0L, Scalar("SELECT COUNT(*) FROM TKAS_KELUARB"))

@@ -212,6 +212,15 @@ Public Class ReportTests
     End Sub
 
     <Fact>
+    Public Sub MutasiKasOpensWithAnFROfAnEarlierMonthPaidInThePeriod()
+        Kas()
+        Exec("UPDATE TBULANAN_IR SET SETOR_BULAN=3 WHERE BULAN=2")
+        LoginGroupUser()
+        MutasiKas("1", 0)
+        Assert.Equal({"55000"}, Rows("SELECT DEBET FROM LMUTASI_KAS WHERE KETERANGAN='SALDO AWAL'"))
+    End Sub
+
+    <Fact>
     Public Sub MutasiKasRekapSumsTheFRMonthAndOneCashTypeStandsAlone()
         Kas()
         LoginGroupUser()

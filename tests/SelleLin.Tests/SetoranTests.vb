@@ -96,7 +96,7 @@ Public Class SetoranTests
         AddDaftar(m, y, 1, 0, "A")
         AddDaftar(m, y, 2, 0, "B")
         AddDaftar(m, y, 3, 0, "C")
-        AddDaftar(m, y, 1, 1, "D")
+        AddDaftar(m, y, 1, 1, "A")
         LoginVillageUser()
         Ui.Run(Sub()
                 F.frmDaftarNamaSetoran.Show()
@@ -105,7 +105,7 @@ Public Class SetoranTests
                 Assert.Equal(3, Count(F.frmDaftarNamaSetoran.grdGrid))
             End Sub)
         Assert.StartsWith("Apakah data ini ingin dihapus?", Ui.LastMessage)
-        Assert.Equal("0,1,B;0,2,C;1,1,D", Rows("SELECT KOLOM,NOMOR,KETERANGAN FROM MDAFTAR_SETORAN ORDER BY KOLOM,NOMOR"))
+        Assert.Equal("0,1,B;0,2,C;1,1,A", Rows("SELECT KOLOM,NOMOR,KETERANGAN FROM MDAFTAR_SETORAN ORDER BY KOLOM,NOMOR"))
     End Sub
 
     <Fact>
@@ -210,6 +210,9 @@ Public Class SetoranTests
                                         End Sub)
         Ui.Run(Sub()
                 F.frmSetoranKU2.Show()
+                F.frmSetoranKU2.cboTahun.Text = (y + 1).ToString
+                Ui.DoubleClick(F.frmSetoranKU2.GridView6) ' an empty month has nothing to edit
+                F.frmSetoranKU2.cboTahun.Text = y.ToString
                 Focus(F.frmSetoranKU2.GridView6, "INFAQ")
                 Ui.DoubleClick(F.frmSetoranKU2.GridView6)
                 Assert.Equal(55000.0, F.frmSetoranKU2.GridView6.GetRowCellValue(0, "TOTAL_NILAI"))
@@ -309,7 +312,7 @@ Public Class SetoranTests
         AddKU2(1, 0, "A", 0, "", 0, 0)
         AddKU2(2, 0, "B", 0, "", 0, 0)
         AddKU2(3, 0, "C", 0, "", 0, 0)
-        AddKU2(1, 1, "D", 0, "", 0, 0)
+        AddKU2(1, 1, "B", 0, "", 0, 0)
         LoginGroupUser()
         Ui.Run(Sub()
                 F.frmSetoranKU2.Show()
@@ -317,7 +320,7 @@ Public Class SetoranTests
                 Ui.Choose(F.frmSetoranKU2.popupHapus)
                 Assert.Equal(3, Count(F.frmSetoranKU2.grdGrid))
             End Sub)
-        Assert.Equal("0,1,A;0,2,C;1,1,D", Rows("SELECT KOLOM,NOMOR,KETERANGAN FROM TSETORAN_KU2 ORDER BY KOLOM,NOMOR"))
+        Assert.Equal("0,1,A;0,2,C;1,1,B", Rows("SELECT KOLOM,NOMOR,KETERANGAN FROM TSETORAN_KU2 ORDER BY KOLOM,NOMOR"))
     End Sub
 
     <Fact>
@@ -326,7 +329,7 @@ Public Class SetoranTests
         AddKU2(2, 0, "FR KOSONG", 1, "8", 400, 0)
         AddKU2(3, 0, "KAS", 2, "3", 700, 0)
         AddFR(11, 3, 20000)
-        AddFR(12, 3, 5000)
+        AddFR(12, 3, 5000.5)
         LoginGroupUser()
         Ui.Run(Sub()
                 F.frmSetoranKU2.Show()
@@ -337,13 +340,13 @@ Public Class SetoranTests
         Assert.Equal("Tidak dapat Reload data, Periode tidak sama dengan tanggal hari ini.", Ui.LastMessage)
         Assert.Equal("1,1001;400,400;700,700", Rows("SELECT NILAI,TOTAL_NILAI FROM TSETORAN_KU2 ORDER BY NOMOR"))
 
-        Ui.Run(Sub()
-                F.frmSetoranKU2.cboBulan.SelectedIndex = m - 1
-                F.frmSetoranKU2.cboTahun.Text = y.ToString
-                F.frmSetoranKU2.SimpleButton5.PerformClick()
-                Assert.Equal(26000.0, F.frmSetoranKU2.GridView6.GetRowCellValue(0, "TOTAL_NILAI"))
-            End Sub)
-        Assert.Equal("25000,26000;0,0;700,700", Rows("SELECT NILAI,TOTAL_NILAI FROM TSETORAN_KU2 ORDER BY NOMOR"))
+        Ui.RunIn("id-ID", Sub()
+                             F.frmSetoranKU2.cboBulan.SelectedIndex = m - 1
+                             F.frmSetoranKU2.cboTahun.Text = y.ToString
+                             F.frmSetoranKU2.SimpleButton5.PerformClick()
+                             Assert.Equal(26000.5, F.frmSetoranKU2.GridView6.GetRowCellValue(0, "TOTAL_NILAI"))
+                         End Sub)
+        Assert.Equal("25000.5,26000.5;0,0;700,700", Rows("SELECT NILAI,TOTAL_NILAI FROM TSETORAN_KU2 ORDER BY NOMOR"))
     End Sub
 
     ' ---- Setoran KU 3 ----
@@ -359,7 +362,7 @@ Public Class SetoranTests
         AddFR(12, 2, 5500, bulan:=2, persen:=4)
         AddFR(13, 1, 7000)
         LoginGroupUser()
-        Ui.Run(Sub()
+        Ui.RunIn("id-ID", Sub()
                 F.frmSetoranKU3.Show()
                 Assert.Equal(Enumerable.Range(2020, y + 11 - 2020).Select(Function(n) n.ToString), F.frmSetoranKU3.cboTahun.Properties.Items.Select(Function(i) i.Description))
                 Assert.Equal(y.ToString, F.frmSetoranKU3.cboTahun.Text)
@@ -372,5 +375,21 @@ Public Class SetoranTests
             End Sub)
         Assert.Equal("11,ALI," & m & ",5%,25,0,10,35;12,BUDI,1/2,10%,0,10.5,0,10.5",
                      Rows("SELECT JAMAAH,NJAMAAH,BULAN,PERSEN,PST1,PST2,DRH1,TOTAL FROM TSETORAN_KU3 WHERE UID='KLP' ORDER BY JAMAAH"))
+    End Sub
+
+    <Fact>
+    Public Sub KU3RunTellsAGridThatCannotBeRead()
+        LoginGroupUser()
+        Exec("RENAME TABLE TSETORAN_KU3 TO TSETORAN_KU3_X")
+        Try
+            Ui.Run(Sub()
+                    F.frmSetoranKU3.Show()
+                    F.frmSetoranKU3.SimpleButton3.PerformClick()
+                End Sub)
+        Finally
+            Exec("RENAME TABLE TSETORAN_KU3_X TO TSETORAN_KU3")
+        End Try
+        ' Clearing the user's rows, writing the totals and reading the grid each say so.
+        Assert.Equal(3, Ui.Messages.Where(Function(s) s.Contains("TSETORAN_KU3' doesn't exist")).Count())
     End Sub
 End Class

@@ -61,6 +61,19 @@ Public Module Ui
         Return result
     End Function
 
+    ''' <summary>Runs the action on the UI thread under a culture (id-ID writes a decimal comma), then restores the thread's own.</summary>
+    Public Sub RunIn(culture As String, action As Action)
+        Run(Sub()
+                Dim own = Thread.CurrentThread.CurrentCulture
+                Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(culture)
+                Try
+                    action()
+                Finally
+                    Thread.CurrentThread.CurrentCulture = own
+                End Try
+            End Sub)
+    End Sub
+
     ''' <summary>The next message box is answered with this button (otherwise with its first button).</summary>
     Public Sub Reply(answer As DialogResult)
         replies.Enqueue(answer)
