@@ -34,15 +34,8 @@ Database=$DB
 User=$DB_USER
 Password=$DB_PASS
 INI
-# A display of the run's own: Xvfb takes the first free number and writes it when it is ready; what it says is shown if it fails.
-Xvfb -displayfd 3 -screen 0 1280x1024x24 -nolisten tcp 3>"$HOME/display" 2>"$HOME/xvfb.log" &
-xvfb=$!
-trap 'kill $xvfb 2>/dev/null || true' EXIT
-for i in $(seq 200); do [ -s "$HOME/display" ] || ! kill -0 $xvfb 2>/dev/null && break; sleep 0.1; done
-[ -s "$HOME/display" ] || { echo "Xvfb did not start:"; cat "$HOME/xvfb.log"; exit 1; }
-export DISPLAY=:$(cat "$HOME/display")
 status=0
-mono "$runner" "$out/SelleLin.Tests.dll" -parallel none -noshadow "$@" | tee "$HOME/xunit.log" || status=$?
+xvfb-run -a -n $((100 + RANDOM % 800)) -s "-screen 0 1280x1024x24" mono "$runner" "$out/SelleLin.Tests.dll" -parallel none -noshadow "$@" | tee "$HOME/xunit.log" || status=$?
 # The closing line in the plain form: N passed, N failed
 awk '/Total: [0-9]+/ { gsub(/,/, ""); for (i = 1; i <= NF; i++) { if ($i == "Total:") t = $(i+1); if ($i == "Failed:") f = $(i+1); if ($i == "Errors:") e = $(i+1) } }
      END { if (t != "") print (t - f - e) " passed, " (f + e) " failed" }' "$HOME/xunit.log"
