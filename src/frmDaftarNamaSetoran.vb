@@ -50,7 +50,7 @@ Public Class frmDaftarNamaSetoran
     End Sub
 #End Region
 #Region "Form Load"
-    Private Sub frmSetoranKU2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmDaftarNamaSetoran_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         cboBulan.SelectedIndex = Now.Month - 1
 
         Dim nTahun As Integer = 0
@@ -140,7 +140,7 @@ Public Class frmDaftarNamaSetoran
         End With
     End Sub
 
-    Private Sub frmSetoranKU2_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub frmDaftarNamaSetoran_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles MyBase.KeyDown
         If e.KeyCode = Keys.Escape Then
             Me.Close()
         End If

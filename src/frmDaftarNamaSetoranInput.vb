@@ -11,7 +11,7 @@ Public Class frmDaftarNamaSetoranInput
         Me.Close()
     End Sub
 
-    Private Sub frmSetoranKU2Input_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmDaftarNamaSetoranInput_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
     End Sub
 
@@ -189,7 +189,7 @@ Public Class frmDaftarNamaSetoranInput
     ''' This fires from any control because KeyPreview is on. With ControlBox off, Escape and Keluar
     ''' are the only ways to close the dialog.
     ''' </summary>
-    Private Sub frmSetoranKU2Input_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmDaftarNamaSetoranInput_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then
             Me.Close()
         End If

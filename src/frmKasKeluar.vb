@@ -323,7 +323,7 @@ Public Class frmKasKeluar
         ' Suppresses the grid's own error message for a rejected row.
         e.ExceptionMode = DevExpress.XtraEditors.Controls.ExceptionMode.NoAction
     End Sub
-    Private Sub GridView6_RowUpdated(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowObjectEventArgs) Handles GridView1.RowUpdated
+    Private Sub GridView1_RowUpdated(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowObjectEventArgs) Handles GridView1.RowUpdated
         ' The header total is recalculated only after the detail row has been written. A failed
         ' save leaves the total as it was.
         If SaveGridData() = False Then Exit Sub

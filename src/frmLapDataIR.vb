@@ -72,7 +72,7 @@ Public Class frmLapDataIR
             MsgBox(ex.Message)
         End Try
     End Sub
-    Private Sub GridView6_CustomColumnDisplayText(sender As Object, e As DevExpress.XtraGrid.Views.Base.CustomColumnDisplayTextEventArgs) Handles GridView1.CustomColumnDisplayText
+    Private Sub GridView1_CustomColumnDisplayText(sender As Object, e As DevExpress.XtraGrid.Views.Base.CustomColumnDisplayTextEventArgs) Handles GridView1.CustomColumnDisplayText
         Dim info As DevExpress.XtraGrid.Columns.GridColumn = e.Column
 
         Select Case info.Name

@@ -19,7 +19,7 @@ Partial Public Class frmSetoranKU3
         Return MySqlHelper.EscapeString(sValue)
     End Function
 
-    Private Sub SimpleButton3_Click_1(sender As Object, e As EventArgs) Handles SimpleButton3.Click
+    Private Sub SimpleButton3_Click(sender As Object, e As EventArgs) Handles SimpleButton3.Click
         ' Clear only this user's rows, so each run rebuilds the summary from scratch and a rerun
         ' never stacks duplicate member rows.
         Database.ExecuteSQL_MULTI(Database.CONNECTION_STRING, "DELETE FROM TSETORAN_KU3 WHERE UID='" & SqlText(Database.sUserName) & "'")

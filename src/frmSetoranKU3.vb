@@ -43,7 +43,7 @@ Partial Public Class frmSetoranKU3
     Dim daRetail As MySqlDataAdapter
     Dim cbRetail As MySqlCommandBuilder
 
-    Private Sub frmSetoranKU3_Load_1(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmSetoranKU3_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
 
             ' Both combos must be set before the template queries, because GetTemplateDataSet

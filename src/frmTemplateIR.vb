@@ -6,10 +6,10 @@ Public Class frmTemplateIR
     Dim daRetail As MySqlDataAdapter
     Dim cbRetail As MySqlCommandBuilder
 
-    Private Sub frmDaftarKeteranganIR_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+    Private Sub frmTemplateIR_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
         cboBulan.Focus()
     End Sub
-    Private Sub frmDaftarKeteranganIR_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub frmTemplateIR_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         If e.KeyCode = Keys.Escape Then
             If cmdTambah.Enabled = True Then Me.Close()
         ElseIf e.KeyCode = Keys.F4 Then
@@ -22,7 +22,7 @@ Public Class frmTemplateIR
             If cmdSimpan.Enabled = True Then cmdSimpan.PerformClick()
         End If
     End Sub
-    Private Sub frmDaftarKeteranganIR_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+    Private Sub frmTemplateIR_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         Dim X As Integer = 0
 
         If iTingkatUser = 3 Then 'Desa
@@ -53,7 +53,7 @@ Public Class frmTemplateIR
 
         Call RefreshGrid("AND BULAN='" & (cboBulan.SelectedIndex + 1) & "' AND TAHUN='" & cboTahun.Text & "'")
     End Sub
-    Private Sub frmDaftarKeteranganIR_Resize(sender As Object, e As System.EventArgs) Handles Me.Resize
+    Private Sub frmTemplateIR_Resize(sender As Object, e As System.EventArgs) Handles Me.Resize
     End Sub
     Private Sub cmdKeluar_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdKeluar.Click
         Me.Close()
