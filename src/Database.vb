@@ -17,7 +17,7 @@ Module Database
     Public sSQL As String = ""
     Public sUserName As String = ""
     Public sPassword As String = ""
-    Public iLevelUser As String = ""
+    Public sLevelUser As String = ""
     Public sLOGIN_DAERAH As String = ""
     Public sLOGIN_DESA As String = ""
     Public sLOGIN_NDESA As String = ""
@@ -408,7 +408,7 @@ Module Database
     ''' <param name="sID">ID Menu Yang Akan Diperiksa</param>
     Public Function GetPermission(ByVal sID As String) As Boolean
         Try
-            Return GetFieldValue_MULTI(CONNECTION_STRING, "MLEVEL", "LVL='" & MySqlHelper.EscapeString(iLevelUser) & "' AND ID_MENU='" & MySqlHelper.EscapeString(sID) & "'", "TAMPIL", "")
+            Return GetFieldValue_MULTI(CONNECTION_STRING, "MLEVEL", "LVL='" & MySqlHelper.EscapeString(sLevelUser) & "' AND ID_MENU='" & MySqlHelper.EscapeString(sID) & "'", "TAMPIL", "")
         Catch ex As Exception
             Return False
         End Try
@@ -1091,7 +1091,7 @@ Module Database
         KAS_MASUK = 0
         KAS_KELUAR = 1
     End Enum
-    Public Function ShowPrompt(ByVal sJudul As String, ByVal sQuery As String, ByVal sTable As String, ByVal sHeader() As String, ByVal bWhere As Boolean, ByVal sOrder() As String, ByVal iWidth() As Integer, ByVal bVisible() As Boolean, Optional ByVal iLIMIT As String = "", Optional ByVal sCON_STRING As String = "") As Boolean
+    Public Function ShowPrompt(ByVal sJudul As String, ByVal sQuery As String, ByVal sTable As String, ByVal sHeader() As String, ByVal bWhere As Boolean, ByVal sOrder() As String, ByVal iWidth() As Integer, ByVal bVisible() As Boolean, Optional ByVal sLimit As String = "", Optional ByVal sCON_STRING As String = "") As Boolean
         On Error GoTo hell
         Dim i As Integer
 
@@ -1105,7 +1105,7 @@ Module Database
         Prompts.sOrder = sOrder
         Prompts.iWidth = iWidth
         Prompts.bVisible = bVisible
-        Prompts.sLimit = iLIMIT
+        Prompts.sLimit = sLimit
         Prompts.sCON_STRING = sCON_STRING
         If frmPrompt.ShowDialog(Form1) = Windows.Forms.DialogResult.OK Then
             For i = 0 To frmPrompt.GridView1.Columns.Count - 1

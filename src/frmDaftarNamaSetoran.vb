@@ -175,27 +175,27 @@ Public Class frmDaftarNamaSetoran
 
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
         sSQL = "SELECT * FROM MKELOMPOK WHERE DESA='" & sLOGIN_DESA & "' ORDER BY KODE "
-        Dim sds As DataSet = New DataSet
-        sds = GetDataSet_MULTI(CONNECTION_STRING, "KLP", sSQL)
+        Dim dsKlp As DataSet = New DataSet
+        dsKlp = GetDataSet_MULTI(CONNECTION_STRING, "KLP", sSQL)
 
-        If sds.Tables("KLP").Rows.Count > 0 Then
+        If dsKlp.Tables("KLP").Rows.Count > 0 Then
             frmProgress.Show()
             frmProgress.PB.Refresh()
             frmProgress.PB.Properties.Minimum = 1
-            frmProgress.PB.Properties.Maximum = sds.Tables("KLP").Rows.Count
+            frmProgress.PB.Properties.Maximum = dsKlp.Tables("KLP").Rows.Count
             frmProgress.PB.Properties.Step = 1
 
-            For n = 0 To sds.Tables("KLP").Rows.Count - 1
-                frmProgress.lblInfo.Text = "Posting Daftar Setoran Kelompok : " & sds.Tables("KLP").Rows(n).Item("NAMA").ToString
+            For n = 0 To dsKlp.Tables("KLP").Rows.Count - 1
+                frmProgress.lblInfo.Text = "Posting Daftar Setoran Kelompok : " & dsKlp.Tables("KLP").Rows(n).Item("NAMA").ToString
                 frmProgress.lblInfo.Update()
                 frmProgress.PB.PerformStep()
                 frmProgress.PB.Update()
 
-                If bValidFieldValue_MULTI(CONNECTION_STRING, "TSETORAN_KU2", "DESA='" & sLOGIN_DESA & "' AND KLP='" & MySqlHelper.EscapeString(sds.Tables("KLP").Rows(n).Item("KODE").ToString) & "' AND BULAN='" & CStr(cboBulan.SelectedIndex + 1) & "' AND TAHUN='" & cboTahun.Text & "'") Then GoTo SKIP
+                If bValidFieldValue_MULTI(CONNECTION_STRING, "TSETORAN_KU2", "DESA='" & sLOGIN_DESA & "' AND KLP='" & MySqlHelper.EscapeString(dsKlp.Tables("KLP").Rows(n).Item("KODE").ToString) & "' AND BULAN='" & CStr(cboBulan.SelectedIndex + 1) & "' AND TAHUN='" & cboTahun.Text & "'") Then GoTo SKIP
 
                 'PREPARE SQL COMMAND
                 sSQL = "INSERT INTO TSETORAN_KU2(DESA,NDESA,KLP,NKLP,NOMOR,BULAN,TAHUN,TGL_INPUT,KOLOM,KETERANGAN,LINK_KE,KODE,NAMA,NILAI) " & vbCrLf
-                sSQL = sSQL & "SELECT '" & sLOGIN_DESA & "' AS DESA,'" & sLOGIN_NDESA & "' AS NDESA,'" & MySqlHelper.EscapeString(sds.Tables("KLP").Rows(n).Item("KODE").ToString) & "' AS KLP,'" & MySqlHelper.EscapeString(sds.Tables("KLP").Rows(n).Item("NAMA").ToString) & "' AS NKLP,NOMOR,'" & cboBulan.SelectedIndex + 1 & "' AS BULAN,'" & cboTahun.Text & "' AS TAHUN,NOW() AS TGL_INPUT,KOLOM,KETERANGAN,LINK_KE,KODE,NAMA,0 AS NILAI FROM MDAFTAR_SETORAN WHERE DESA='" & sLOGIN_DESA & "' AND BULAN='" & cboBulan.SelectedIndex + 1 & "' AND TAHUN='" & cboTahun.Text & "' " & vbCrLf
+                sSQL = sSQL & "SELECT '" & sLOGIN_DESA & "' AS DESA,'" & sLOGIN_NDESA & "' AS NDESA,'" & MySqlHelper.EscapeString(dsKlp.Tables("KLP").Rows(n).Item("KODE").ToString) & "' AS KLP,'" & MySqlHelper.EscapeString(dsKlp.Tables("KLP").Rows(n).Item("NAMA").ToString) & "' AS NKLP,NOMOR,'" & cboBulan.SelectedIndex + 1 & "' AS BULAN,'" & cboTahun.Text & "' AS TAHUN,NOW() AS TGL_INPUT,KOLOM,KETERANGAN,LINK_KE,KODE,NAMA,0 AS NILAI FROM MDAFTAR_SETORAN WHERE DESA='" & sLOGIN_DESA & "' AND BULAN='" & cboBulan.SelectedIndex + 1 & "' AND TAHUN='" & cboTahun.Text & "' " & vbCrLf
                 ExecuteSQL_MULTI(CONNECTION_STRING, sSQL)
 SKIP:
             Next

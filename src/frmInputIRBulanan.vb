@@ -72,11 +72,11 @@ Public Class frmInputIRBulanan
     Private Sub frmInputIRBulanan_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         cboBulan.SelectedIndex = Now.Month - 1
         cboTahun.Properties.Items.Clear()
-        Dim sIndex As Integer = 0
+        Dim iIndex As Integer = 0
         For i = 2020 To Now.Year + 10
-            cboTahun.Properties.Items.Add(i.ToString, sIndex, 0)
-            If Now.Year = i Then cboTahun.SelectedIndex = sIndex
-            sIndex += 1
+            cboTahun.Properties.Items.Add(i.ToString, iIndex, 0)
+            If Now.Year = i Then cboTahun.SelectedIndex = iIndex
+            iIndex += 1
         Next
         RefreshGrid()
     End Sub

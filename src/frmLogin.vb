@@ -10,7 +10,7 @@ Public Class frmLogin
                 If PasswordTextBox.Text = "ADMIN_PASSWORD_PLACEHOLDER" Then
                     sUserName = "Administrator"
                     sPassword = PasswordTextBox.Text
-                    iLevelUser = "ADMIN"
+                    sLevelUser = "ADMIN"
                     sLOGIN_DAERAH = "BOGOR TIMUR"
                     sLOGIN_DESA = ""
                     sLOGIN_NDESA = ""
@@ -43,7 +43,7 @@ Public Class frmLogin
                     If GetFieldValue_MULTI(CONNECTION_STRING, "MLOGIN", "UID='" & SqlText(UsernameTextBox.Text) & "'", "PASS", "").ToString = PasswordTextBox.Text Then
                         sUserName = GetFieldValue_MULTI(CONNECTION_STRING, "MLOGIN", "UID='" & SqlText(UsernameTextBox.Text) & "'", "UID", "").ToString
                         sPassword = PasswordTextBox.Text
-                        iLevelUser = GetFieldValue_MULTI(CONNECTION_STRING, "MLOGIN", "UID='" & SqlText(sUserName) & "'", "LVL", "").ToString
+                        sLevelUser = GetFieldValue_MULTI(CONNECTION_STRING, "MLOGIN", "UID='" & SqlText(sUserName) & "'", "LVL", "").ToString
                         sLOGIN_DAERAH = GetFieldValue_MULTI(CONNECTION_STRING, "MLOGIN", "UID='" & SqlText(sUserName) & "'", "DAERAH", "").ToString
                         sLOGIN_DESA = GetFieldValue_MULTI(CONNECTION_STRING, "MLOGIN", "UID='" & SqlText(sUserName) & "'", "DESA", "").ToString
                         sLOGIN_NDESA = GetFieldValue_MULTI(CONNECTION_STRING, "MLOGIN", "UID='" & SqlText(sUserName) & "'", "NDESA", "").ToString

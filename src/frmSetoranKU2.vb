@@ -80,12 +80,12 @@ Public Class frmSetoranKU2
         ' either way.
         cboBulan.SelectedIndex = Now.Month - 1
         cboTahun.Properties.Items.Clear()
-        Dim sIndex As Integer = 0
+        Dim iIndex As Integer = 0
         ' The year list runs from 2020 to ten years past the current year.
         For i = 2020 To Now.Year + 10
-            cboTahun.Properties.Items.Add(i.ToString, sIndex, 0)
-            If Now.Year = i Then cboTahun.SelectedIndex = sIndex
-            sIndex += 1
+            cboTahun.Properties.Items.Add(i.ToString, iIndex, 0)
+            If Now.Year = i Then cboTahun.SelectedIndex = iIndex
+            iIndex += 1
         Next
 
         RefreshGrid()
@@ -123,11 +123,11 @@ Public Class frmSetoranKU2
         If bValidFieldValue_MULTI(CONNECTION_STRING, "TSETORAN_KU2", "DESA='" & EscSql(sLOGIN_DESA) & "' AND KLP='" & EscSql(sLOGIN_KLP) & "' AND " &
                                   "BULAN=MONTH(DATE_SUB('" & EscSql(cboTahun.Text) & "/" & cboBulan.SelectedIndex + 1 & "/01', INTERVAL 1 MONTH)) AND " &
                                   "TAHUN=YEAR(DATE_SUB('" & EscSql(cboTahun.Text) & "/" & cboBulan.SelectedIndex + 1 & "/01', INTERVAL 1 MONTH))") = False Then
-            Dim sDate As Date = DateSerial(CInt(cboTahun.Text), cboBulan.SelectedIndex + 1, 1)
+            Dim dStartDate As Date = DateSerial(CInt(cboTahun.Text), cboBulan.SelectedIndex + 1, 1)
             ' Day 0 in DateSerial gives the last day of the month before, e.g. 2024-01 gives
             ' 2023-12-31. This names the month that was checked.
-            Dim dt1 As DateTime = DateSerial(Year(sDate), Month(sDate), 0)
-            MsgBox("Data tidak ditemukan untuk Bulan : " & GetNamaBulan(dt1.Month) & " " & dt1.Year, MsgBoxStyle.Exclamation, "Setoran KU 2")
+            Dim dLastDate As Date = DateSerial(Year(dStartDate), Month(dStartDate), 0)
+            MsgBox("Data tidak ditemukan untuk Bulan : " & GetNamaBulan(dLastDate.Month) & " " & dLastDate.Year, MsgBoxStyle.Exclamation, "Setoran KU 2")
             Exit Sub
         End If
 
@@ -295,15 +295,15 @@ Public Class frmSetoranKU2
         If MsgBox("Apakah data ini ingin dihapus?" & vbCrLf & "" & GridView6.GetRowCellValue(GridView6.FocusedRowHandle, "KETERANGAN").ToString, vbYesNo + vbInformation, "Hapus Data") = vbYes Then
 
             Dim iNomor As Integer = CInt(GridView6.GetRowCellValue(GridView6.FocusedRowHandle, "NOMOR"))
-            Dim sKolom As Integer = 0
+            Dim iKolom As Integer = 0
 
             ' This turns the displayed label back into the stored KOLOM code 0–3 for the
             ' renumbering filter.
             Select Case GridView6.GetRowCellValue(GridView6.FocusedRowHandle, "KOLOM").ToString
-                Case "1. PUSAT" : sKolom = 0
-                Case "2. DAERAH" : sKolom = 1
-                Case "3. DESA" : sKolom = 2
-                Case "4. KELOMPOK" : sKolom = 3
+                Case "1. PUSAT" : iKolom = 0
+                Case "2. DAERAH" : iKolom = 1
+                Case "3. DESA" : iKolom = 2
+                Case "4. KELOMPOK" : iKolom = 3
             End Select
 
             ' Only the chosen row is removed, even where another row of the period has the same
@@ -313,7 +313,7 @@ Public Class frmSetoranKU2
 
             ' This closes the gap in numbering within the same level, e.g. deleting 3 from 1–5
             ' turns 4 and 5 into 3 and 4.
-            sSQL = "UPDATE TSETORAN_KU2 SET NOMOR=NOMOR-1 WHERE DESA='" & EscSql(sLOGIN_DESA) & "' AND KLP='" & EscSql(sLOGIN_KLP) & "' AND BULAN='" & cboBulan.SelectedIndex + 1 & "' AND TAHUN='" & EscSql(cboTahun.Text) & "' AND KOLOM='" & sKolom & "' AND NOMOR>'" & iNomor & "'"
+            sSQL = "UPDATE TSETORAN_KU2 SET NOMOR=NOMOR-1 WHERE DESA='" & EscSql(sLOGIN_DESA) & "' AND KLP='" & EscSql(sLOGIN_KLP) & "' AND BULAN='" & cboBulan.SelectedIndex + 1 & "' AND TAHUN='" & EscSql(cboTahun.Text) & "' AND KOLOM='" & iKolom & "' AND NOMOR>'" & iNomor & "'"
             ExecuteSQL_MULTI(CONNECTION_STRING, sSQL)
 
             RefreshGrid()

@@ -40,88 +40,88 @@ Partial Public Class frmSetoranKU3
                 Database.sSQL = "SELECT * FROM MTEMPLATE_IR WHERE DESA='" & SqlText(Database.sLOGIN_DESA) & "' AND KLP='" & SqlText(Database.sLOGIN_KLP) & "' AND BULAN='" & cboBulan.SelectedIndex + 1 & "' AND TAHUN='" & SqlText(cboTahun.Text) & "' AND KOLOM='0' ORDER BY KODE"
                 ' The template query does not depend on the member, so every member gets the same
                 ' category-to-column mapping.
-                Dim ds11 As New Data.DataSet
-                ds11 = Database.GetDataSet_MULTI(Database.CONNECTION_STRING, "IR", Database.sSQL)
-                If ds11.Tables("IR").Rows.Count > 0 Then
+                Dim dsPST As New Data.DataSet
+                dsPST = Database.GetDataSet_MULTI(Database.CONNECTION_STRING, "IR", Database.sSQL)
+                If dsPST.Tables("IR").Rows.Count > 0 Then
                     frmProgress.PB.Refresh()
                     ' The progress bar restarts for each category of each member. A category with
                     ' no template rows skips it entirely.
                     frmProgress.PB.Properties.Minimum = 1
-                    frmProgress.PB.Properties.Maximum = ds11.Tables("IR").Rows.Count
+                    frmProgress.PB.Properties.Maximum = dsPST.Tables("IR").Rows.Count
                     frmProgress.PB.Properties.Step = 1
                     frmProgress.PB.Position = 0
-                    For k = 0 To ds11.Tables("IR").Rows.Count - 1
-                        frmProgress.lblInfo.Text = ds11.Tables("IR").Rows(k)("NAMA").ToString
+                    For k = 0 To dsPST.Tables("IR").Rows.Count - 1
+                        frmProgress.lblInfo.Text = dsPST.Tables("IR").Rows(k)("NAMA").ToString
                         frmProgress.lblInfo.Update()
                         frmProgress.PB.PerformStep()
                         frmProgress.PB.Update()
                         ' The k-th template row, ordered by KODE, fills column PST(k+1). Adding or
                         ' reordering KODEs shifts which column each category lands in. The
                         ' member's summed NILAI is stored in thousands, so 25000 becomes 25.
-                        Database.sSQL = "UPDATE TSETORAN_KU3 SET PST" & k + 1 & "='" & CDbl(Database.GetFieldValue_MULTI(Database.CONNECTION_STRING, "TBULANAN_IR", "SETOR_BULAN='" & cboBulan.SelectedIndex + 1 & "' AND SETOR_TAHUN='" & SqlText(cboTahun.Text) & "' AND KODE='" & SqlText(ds11.Tables("IR").Rows(k)("KODE").ToString) & "' AND JAMAAH='" & SqlText(ds.Tables("JAMAAH").Rows(i)("RECNUM").ToString) & "'", "IFNULL(SUM(NILAI),0)", "") / 1000).ToString(Globalization.CultureInfo.InvariantCulture) & "' " & vbCrLf
+                        Database.sSQL = "UPDATE TSETORAN_KU3 SET PST" & k + 1 & "='" & CDbl(Database.GetFieldValue_MULTI(Database.CONNECTION_STRING, "TBULANAN_IR", "SETOR_BULAN='" & cboBulan.SelectedIndex + 1 & "' AND SETOR_TAHUN='" & SqlText(cboTahun.Text) & "' AND KODE='" & SqlText(dsPST.Tables("IR").Rows(k)("KODE").ToString) & "' AND JAMAAH='" & SqlText(ds.Tables("JAMAAH").Rows(i)("RECNUM").ToString) & "'", "IFNULL(SUM(NILAI),0)", "") / 1000).ToString(Globalization.CultureInfo.InvariantCulture) & "' " & vbCrLf
                         Database.sSQL = Database.sSQL & "WHERE UID='" & SqlText(Database.sUserName) & "' AND JAMAAH='" & SqlText(ds.Tables("JAMAAH").Rows(i)("RECNUM").ToString) & "' " & vbCrLf
                         Database.ExecuteSQL_MULTI(Database.CONNECTION_STRING, Database.sSQL)
                     Next
                 End If
                 '1	DARI SETOR ANGGOTA
                 Database.sSQL = "SELECT * FROM MTEMPLATE_IR WHERE DESA='" & SqlText(Database.sLOGIN_DESA) & "' AND KLP='" & SqlText(Database.sLOGIN_KLP) & "' AND BULAN='" & cboBulan.SelectedIndex + 1 & "' AND TAHUN='" & SqlText(cboTahun.Text) & "' AND KOLOM='1' ORDER BY KODE"
-                Dim ds12 As New Data.DataSet
-                ds12 = Database.GetDataSet_MULTI(Database.CONNECTION_STRING, "IR", Database.sSQL)
-                If ds12.Tables("IR").Rows.Count > 0 Then
+                Dim dsDRH As New Data.DataSet
+                dsDRH = Database.GetDataSet_MULTI(Database.CONNECTION_STRING, "IR", Database.sSQL)
+                If dsDRH.Tables("IR").Rows.Count > 0 Then
                     frmProgress.PB.Refresh()
                     frmProgress.PB.Properties.Minimum = 1
-                    frmProgress.PB.Properties.Maximum = ds12.Tables("IR").Rows.Count
+                    frmProgress.PB.Properties.Maximum = dsDRH.Tables("IR").Rows.Count
                     frmProgress.PB.Properties.Step = 1
                     frmProgress.PB.Position = 0
-                    For k = 0 To ds12.Tables("IR").Rows.Count - 1
-                        frmProgress.lblInfo.Text = ds12.Tables("IR").Rows(k)("NAMA").ToString
+                    For k = 0 To dsDRH.Tables("IR").Rows.Count - 1
+                        frmProgress.lblInfo.Text = dsDRH.Tables("IR").Rows(k)("NAMA").ToString
                         frmProgress.lblInfo.Update()
                         frmProgress.PB.PerformStep()
                         frmProgress.PB.Update()
                         ' Same scheme as PST, for KOLOM 1 into DRH1, DRH2 and so on.
-                        Database.sSQL = "UPDATE TSETORAN_KU3 SET DRH" & k + 1 & "='" & CDbl(Database.GetFieldValue_MULTI(Database.CONNECTION_STRING, "TBULANAN_IR", "SETOR_BULAN='" & cboBulan.SelectedIndex + 1 & "' AND SETOR_TAHUN='" & SqlText(cboTahun.Text) & "' AND KODE='" & SqlText(ds12.Tables("IR").Rows(k)("KODE").ToString) & "' AND JAMAAH='" & SqlText(ds.Tables("JAMAAH").Rows(i)("RECNUM").ToString) & "'", "IFNULL(SUM(NILAI),0)", "") / 1000).ToString(Globalization.CultureInfo.InvariantCulture) & "' " & vbCrLf
+                        Database.sSQL = "UPDATE TSETORAN_KU3 SET DRH" & k + 1 & "='" & CDbl(Database.GetFieldValue_MULTI(Database.CONNECTION_STRING, "TBULANAN_IR", "SETOR_BULAN='" & cboBulan.SelectedIndex + 1 & "' AND SETOR_TAHUN='" & SqlText(cboTahun.Text) & "' AND KODE='" & SqlText(dsDRH.Tables("IR").Rows(k)("KODE").ToString) & "' AND JAMAAH='" & SqlText(ds.Tables("JAMAAH").Rows(i)("RECNUM").ToString) & "'", "IFNULL(SUM(NILAI),0)", "") / 1000).ToString(Globalization.CultureInfo.InvariantCulture) & "' " & vbCrLf
                         Database.sSQL = Database.sSQL & "WHERE UID='" & SqlText(Database.sUserName) & "' AND JAMAAH='" & SqlText(ds.Tables("JAMAAH").Rows(i)("RECNUM").ToString) & "' " & vbCrLf
                         Database.ExecuteSQL_MULTI(Database.CONNECTION_STRING, Database.sSQL)
                     Next
                 End If
                 '2	SISA ANGGARAN
                 Database.sSQL = "SELECT * FROM MTEMPLATE_IR WHERE DESA='" & SqlText(Database.sLOGIN_DESA) & "' AND KLP='" & SqlText(Database.sLOGIN_KLP) & "' AND BULAN='" & cboBulan.SelectedIndex + 1 & "' AND TAHUN='" & SqlText(cboTahun.Text) & "' AND KOLOM='2' ORDER BY KODE"
-                Dim ds13 As New Data.DataSet
-                ds13 = Database.GetDataSet_MULTI(Database.CONNECTION_STRING, "IR", Database.sSQL)
-                If ds13.Tables("IR").Rows.Count > 0 Then
+                Dim dsDSA As New Data.DataSet
+                dsDSA = Database.GetDataSet_MULTI(Database.CONNECTION_STRING, "IR", Database.sSQL)
+                If dsDSA.Tables("IR").Rows.Count > 0 Then
                     frmProgress.PB.Refresh()
                     frmProgress.PB.Properties.Minimum = 1
-                    frmProgress.PB.Properties.Maximum = ds13.Tables("IR").Rows.Count
+                    frmProgress.PB.Properties.Maximum = dsDSA.Tables("IR").Rows.Count
                     frmProgress.PB.Properties.Step = 1
                     frmProgress.PB.Position = 0
-                    For k = 0 To ds13.Tables("IR").Rows.Count - 1
-                        frmProgress.lblInfo.Text = ds13.Tables("IR").Rows(k)("NAMA").ToString
+                    For k = 0 To dsDSA.Tables("IR").Rows.Count - 1
+                        frmProgress.lblInfo.Text = dsDSA.Tables("IR").Rows(k)("NAMA").ToString
                         frmProgress.lblInfo.Update()
                         frmProgress.PB.PerformStep()
                         frmProgress.PB.Update()
                         ' Same scheme as PST, for KOLOM 2 into DSA1, DSA2 and so on.
-                        Database.sSQL = "UPDATE TSETORAN_KU3 SET DSA" & k + 1 & "='" & CDbl(Database.GetFieldValue_MULTI(Database.CONNECTION_STRING, "TBULANAN_IR", "SETOR_BULAN='" & cboBulan.SelectedIndex + 1 & "' AND SETOR_TAHUN='" & SqlText(cboTahun.Text) & "' AND KODE='" & SqlText(ds13.Tables("IR").Rows(k)("KODE").ToString) & "' AND JAMAAH='" & SqlText(ds.Tables("JAMAAH").Rows(i)("RECNUM").ToString) & "'", "IFNULL(SUM(NILAI),0)", "") / 1000).ToString(Globalization.CultureInfo.InvariantCulture) & "' " & vbCrLf
+                        Database.sSQL = "UPDATE TSETORAN_KU3 SET DSA" & k + 1 & "='" & CDbl(Database.GetFieldValue_MULTI(Database.CONNECTION_STRING, "TBULANAN_IR", "SETOR_BULAN='" & cboBulan.SelectedIndex + 1 & "' AND SETOR_TAHUN='" & SqlText(cboTahun.Text) & "' AND KODE='" & SqlText(dsDSA.Tables("IR").Rows(k)("KODE").ToString) & "' AND JAMAAH='" & SqlText(ds.Tables("JAMAAH").Rows(i)("RECNUM").ToString) & "'", "IFNULL(SUM(NILAI),0)", "") / 1000).ToString(Globalization.CultureInfo.InvariantCulture) & "' " & vbCrLf
                         Database.sSQL = Database.sSQL & "WHERE UID='" & SqlText(Database.sUserName) & "' AND JAMAAH='" & SqlText(ds.Tables("JAMAAH").Rows(i)("RECNUM").ToString) & "' " & vbCrLf
                         Database.ExecuteSQL_MULTI(Database.CONNECTION_STRING, Database.sSQL)
                     Next
                 End If
                 '3	TOTAL ANGGARAN ATAU SISA ANGGARAN DARI KELOMPOK LAIN
                 Database.sSQL = "SELECT * FROM MTEMPLATE_IR WHERE DESA='" & SqlText(Database.sLOGIN_DESA) & "' AND KLP='" & SqlText(Database.sLOGIN_KLP) & "' AND BULAN='" & cboBulan.SelectedIndex + 1 & "' AND TAHUN='" & SqlText(cboTahun.Text) & "' AND KOLOM='3' ORDER BY KODE"
-                Dim ds14 As New Data.DataSet
-                ds14 = Database.GetDataSet_MULTI(Database.CONNECTION_STRING, "IR", Database.sSQL)
-                If ds14.Tables("IR").Rows.Count > 0 Then
+                Dim dsKLP As New Data.DataSet
+                dsKLP = Database.GetDataSet_MULTI(Database.CONNECTION_STRING, "IR", Database.sSQL)
+                If dsKLP.Tables("IR").Rows.Count > 0 Then
                     frmProgress.PB.Refresh()
                     frmProgress.PB.Properties.Minimum = 1
-                    frmProgress.PB.Properties.Maximum = ds14.Tables("IR").Rows.Count
+                    frmProgress.PB.Properties.Maximum = dsKLP.Tables("IR").Rows.Count
                     frmProgress.PB.Properties.Step = 1
                     frmProgress.PB.Position = 0
-                    For k = 0 To ds14.Tables("IR").Rows.Count - 1
-                        frmProgress.lblInfo.Text = ds14.Tables("IR").Rows(k)("NAMA").ToString
+                    For k = 0 To dsKLP.Tables("IR").Rows.Count - 1
+                        frmProgress.lblInfo.Text = dsKLP.Tables("IR").Rows(k)("NAMA").ToString
                         frmProgress.lblInfo.Update()
                         frmProgress.PB.PerformStep()
                         frmProgress.PB.Update()
                         ' Same scheme as PST, for KOLOM 3 into KLP1, KLP2 and so on.
-                        Database.sSQL = "UPDATE TSETORAN_KU3 SET KLP" & k + 1 & "='" & CDbl(Database.GetFieldValue_MULTI(Database.CONNECTION_STRING, "TBULANAN_IR", "SETOR_BULAN='" & cboBulan.SelectedIndex + 1 & "' AND SETOR_TAHUN='" & SqlText(cboTahun.Text) & "' AND KODE='" & SqlText(ds14.Tables("IR").Rows(k)("KODE").ToString) & "' AND JAMAAH='" & SqlText(ds.Tables("JAMAAH").Rows(i)("RECNUM").ToString) & "'", "IFNULL(SUM(NILAI),0)", "") / 1000).ToString(Globalization.CultureInfo.InvariantCulture) & "' " & vbCrLf
+                        Database.sSQL = "UPDATE TSETORAN_KU3 SET KLP" & k + 1 & "='" & CDbl(Database.GetFieldValue_MULTI(Database.CONNECTION_STRING, "TBULANAN_IR", "SETOR_BULAN='" & cboBulan.SelectedIndex + 1 & "' AND SETOR_TAHUN='" & SqlText(cboTahun.Text) & "' AND KODE='" & SqlText(dsKLP.Tables("IR").Rows(k)("KODE").ToString) & "' AND JAMAAH='" & SqlText(ds.Tables("JAMAAH").Rows(i)("RECNUM").ToString) & "'", "IFNULL(SUM(NILAI),0)", "") / 1000).ToString(Globalization.CultureInfo.InvariantCulture) & "' " & vbCrLf
                         Database.sSQL = Database.sSQL & "WHERE UID='" & SqlText(Database.sUserName) & "' AND JAMAAH='" & SqlText(ds.Tables("JAMAAH").Rows(i)("RECNUM").ToString) & "' " & vbCrLf
                         Database.ExecuteSQL_MULTI(Database.CONNECTION_STRING, Database.sSQL)
                     Next
@@ -153,12 +153,12 @@ Partial Public Class frmSetoranKU3
         Database.sSQL = "SELECT COUNT(T1.BULAN) AS BULAN FROM(" & vbCrLf
         Database.sSQL = Database.sSQL & "SELECT BULAN,TAHUN FROM TBULANAN_IR WHERE SETOR_BULAN='" & cboBulan.SelectedIndex + 1 & "' AND SETOR_TAHUN='" & SqlText(cboTahun.Text) & "' AND JAMAAH='" & SqlText(sJamaah) & "' GROUP BY BULAN,TAHUN,SETOR_BULAN,SETOR_TAHUN" & vbCrLf
         Database.sSQL = Database.sSQL & ") T1 " & vbCrLf
-        Dim ds2 As New Data.DataSet
-        ds2 = Database.GetDataSet_MULTI(Database.CONNECTION_STRING, "JUMLAH", Database.sSQL)
-        If ds2.Tables("JUMLAH").Rows.Count > 0 Then
+        Dim dsJumlah As New Data.DataSet
+        dsJumlah = Database.GetDataSet_MULTI(Database.CONNECTION_STRING, "JUMLAH", Database.sSQL)
+        If dsJumlah.Tables("JUMLAH").Rows.Count > 0 Then
             ' COUNT always yields one row, so this check only matters when the query returns no
             ' table rows at all.
-            iBulan = ds2.Tables("JUMLAH").Rows(0)("BULAN")
+            iBulan = dsJumlah.Tables("JUMLAH").Rows(0)("BULAN")
         End If
         If iBulan > 1 Then
             ' With several months, they are joined in year-then-month order without the year. For

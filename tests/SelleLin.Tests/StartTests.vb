@@ -32,7 +32,7 @@ Public Class StartTests
                End Sub)
         Assert.True(Ui.Run(Function() F.Form1.Visible))
         Assert.Equal("BUDI", sUserName)
-        Assert.Equal("KASIR", iLevelUser)
+        Assert.Equal("KASIR", sLevelUser)
         Assert.Equal("4", sLOGIN_DESA)
         Assert.Equal("KLP TUJUH", sLOGIN_NKLP)
         Assert.Equal(3, iTingkatUser)
