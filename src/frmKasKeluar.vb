@@ -61,18 +61,18 @@ Public Class frmKasKeluar
     Private Sub RefreshData(sKey As String)
         Try
             sSQL = "SELECT * FROM TKAS_KELUARA WHERE NO_KAS='" + MySqlHelper.EscapeString(sKey) + "'"
-            Dim cnTemp = New DataSet
-            cnTemp = GetDataSet_MULTI(CONNECTION_STRING, "TKAS", sSQL)
-            If cnTemp.Tables("TKAS").Rows.Count > 0 Then
-                txtFaktur.Text = cnTemp.Tables("TKAS").Rows(0)("NO_KAS").ToString
-                dtTgl.DateTime = CDate(cnTemp.Tables("TKAS").Rows(0)("TGL"))
-                txtTipeKas.Text = cnTemp.Tables("TKAS").Rows(0)("TIPE_KAS").ToString
+            Dim ds = New DataSet
+            ds = GetDataSet_MULTI(CONNECTION_STRING, "TKAS", sSQL)
+            If ds.Tables("TKAS").Rows.Count > 0 Then
+                txtFaktur.Text = ds.Tables("TKAS").Rows(0)("NO_KAS").ToString
+                dtTgl.DateTime = CDate(ds.Tables("TKAS").Rows(0)("TGL"))
+                txtTipeKas.Text = ds.Tables("TKAS").Rows(0)("TIPE_KAS").ToString
                 ' ADA_DETAIL holds the combo index (0 = Ya, 1 = Tidak). Setting it fires
                 ' SelectedIndexChanged, which zeroes txtNilai for 0, so NILAI must be loaded after
                 ' this line or the stored value is wiped.
-                cboAdaDetail.SelectedIndex = CInt(cnTemp.Tables("TKAS").Rows(0)("ADA_DETAIL"))
-                txtKeterangan.Text = cnTemp.Tables("TKAS").Rows(0)("KETERANGAN").ToString
-                txtNilai.Value = CDbl(cnTemp.Tables("TKAS").Rows(0)("NILAI"))
+                cboAdaDetail.SelectedIndex = CInt(ds.Tables("TKAS").Rows(0)("ADA_DETAIL"))
+                txtKeterangan.Text = ds.Tables("TKAS").Rows(0)("KETERANGAN").ToString
+                txtNilai.Value = CDbl(ds.Tables("TKAS").Rows(0)("NILAI"))
                 RefreshGrid(sKey)
                 cmdUbah.Enabled = True
                 cmdHapus.Enabled = True
@@ -341,26 +341,24 @@ Public Class frmKasKeluar
     End Sub
 
     Private Function SaveGridData() As Boolean
-        Dim Result As Boolean = False
         Try
-            Dim View_pu As DevExpress.XtraGrid.Views.Base.ColumnView = grdGrid.FocusedView
+            Dim View As DevExpress.XtraGrid.Views.Base.ColumnView = grdGrid.FocusedView
             ' Commits the cell being edited. UpdateCurrentRow then runs ValidateRow, which fills
             ' NO_KAS before the row reaches dtRetail.
-            View_pu.CloseEditor()
-            If View_pu.UpdateCurrentRow() Then
+            View.CloseEditor()
+            If View.UpdateCurrentRow() Then
                 Dim cb As New MySqlCommandBuilder(daRetail)
                 ' OverwriteChanges makes the generated update match on the key only, so the last
                 ' save wins.
                 cb.ConflictOption = ConflictOption.OverwriteChanges
                 daRetail.UpdateCommand = cb.GetUpdateCommand()
                 daRetail.Update(dtRetail)
-                Result = True
+                Return True
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
-            Result = False
         End Try
-        Return Result
+        Return False
     End Function
     ''' <summary>
     ''' Runs on every SelectedIndex change, including loads. With detail (0) the total comes from
@@ -377,13 +375,13 @@ Public Class frmKasKeluar
         End If
     End Sub
     Private Sub GridView1_ValidateRow(sender As Object, e As DevExpress.XtraGrid.Views.Base.ValidateRowEventArgs) Handles GridView1.ValidateRow
-        Dim Gridview As DevExpress.XtraGrid.Views.Base.ColumnView = CType(sender, DevExpress.XtraGrid.Views.Base.ColumnView)
+        Dim view As DevExpress.XtraGrid.Views.Base.ColumnView = CType(sender, DevExpress.XtraGrid.Views.Base.ColumnView)
         For Each column As DevExpress.XtraGrid.Columns.GridColumn In GridView1.Columns
             If column.FieldName = "NO_KAS" Then
-                If IsDBNull(Gridview.GetRowCellValue(e.RowHandle, "NO_KAS")) Then
+                If IsDBNull(view.GetRowCellValue(e.RowHandle, "NO_KAS")) Then
                     ' New detail rows get the current voucher number here so they link to the
                     ' header when saved.
-                    Gridview.SetRowCellValue(e.RowHandle, "NO_KAS", txtFaktur.Text)
+                    view.SetRowCellValue(e.RowHandle, "NO_KAS", txtFaktur.Text)
                 End If
             End If
         Next
@@ -395,8 +393,8 @@ Public Class frmKasKeluar
         If GridView1.RowCount <= 1 Then Exit Sub
         If GridView1.IsNewItemRow(GridView1.FocusedRowHandle) Then Exit Sub
         If MsgBox("Apakah anda yakin ingin data ini?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Perhatian") = vbYes Then
-            Dim sRv As String = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "RECNUM").ToString
-            sSQL = "DELETE FROM TKAS_KELUARB WHERE RECNUM='" + MySqlHelper.EscapeString(sRv) + "'"
+            Dim sKodeDetail As String = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "RECNUM").ToString
+            sSQL = "DELETE FROM TKAS_KELUARB WHERE RECNUM='" + MySqlHelper.EscapeString(sKodeDetail) + "'"
             ' The row is deleted directly in the database. The grid is then reloaded and the
             ' header total recalculated.
             Call ExecuteSQL_MULTI(CONNECTION_STRING, sSQL)

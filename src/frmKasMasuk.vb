@@ -106,13 +106,12 @@ Public Class frmKasMasuk
     End Function
 
     Private Sub dtTgl_KeyDown(sender As Object, e As KeyEventArgs) Handles dtTgl.KeyDown
-        Dim KeyCode As Keys = e.KeyCode
-        If KeyCode = Keys.Enter Then
+        If e.KeyCode = Keys.Enter Then
 
             txtTipeKas.Focus()
-        ElseIf KeyCode = Keys.Down Then
+        ElseIf e.KeyCode = Keys.Down Then
             e.Handled = True
-        ElseIf KeyCode = Keys.Up Then
+        ElseIf e.KeyCode = Keys.Up Then
             e.Handled = True
         End If
     End Sub
@@ -122,8 +121,7 @@ Public Class frmKasMasuk
         End If
     End Sub
     Private Sub txtTipeKas_KeyDown(sender As Object, e As KeyEventArgs) Handles txtTipeKas.KeyDown
-        Dim KeyCode As Keys = e.KeyCode
-        If KeyCode = Keys.Enter Then
+        If e.KeyCode = Keys.Enter Then
             If txtTipeKas.Text = "" Or bValidFieldValue_MULTI(CONNECTION_STRING, "MTIPE_KAS", "RECNUM='" & SqlText(txtTipeKas.Text) & "'") = False Then
                 If ShowPrompt("Prompt Tipe Kas", "SELECT NAMA,RECNUM FROM MTIPE_KAS", "MTIPE_KAS", New String() {"Nama", "Kode"}, False, New String() {"RECNUM"}, New Integer() {300, 100}, New Boolean() {True, True}, "", "") = True Then
                     txtTipeKas.Text = sValues(1)
@@ -131,7 +129,7 @@ Public Class frmKasMasuk
             Else
                 cboAdaDetail.Focus()
             End If
-        ElseIf KeyCode = Keys.F1 Then
+        ElseIf e.KeyCode = Keys.F1 Then
             If ShowPrompt("Prompt Tipe Kas", "SELECT NAMA,RECNUM FROM MTIPE_KAS", "MTIPE_KAS", New String() {"Nama", "Kode"}, False, New String() {"RECNUM"}, New Integer() {300, 100}, New Boolean() {True, True}, "", "") = True Then
                 txtTipeKas.Text = sValues(1)
             End If
@@ -336,11 +334,11 @@ Public Class frmKasMasuk
     End Sub
     Private Sub HitungTotalGrid()
         Try
-            Dim D As Double = GetFieldValue_MULTI(CONNECTION_STRING, "TKAS_MASUKB", "NO_KAS='" & SqlText(txtFaktur.Text) & "'", "IFNULL(SUM(NILAI),0)", "")
-            sSQL = "UPDATE TKAS_MASUKA SET NILAI='" & D.ToString(Globalization.CultureInfo.InvariantCulture) & "' WHERE NO_KAS='" & SqlText(txtFaktur.Text) & "'"
+            Dim dTotal As Double = GetFieldValue_MULTI(CONNECTION_STRING, "TKAS_MASUKB", "NO_KAS='" & SqlText(txtFaktur.Text) & "'", "IFNULL(SUM(NILAI),0)", "")
+            sSQL = "UPDATE TKAS_MASUKA SET NILAI='" & dTotal.ToString(Globalization.CultureInfo.InvariantCulture) & "' WHERE NO_KAS='" & SqlText(txtFaktur.Text) & "'"
             ExecuteSQL_MULTI(CONNECTION_STRING, sSQL)
 
-            txtNilai.Value = D
+            txtNilai.Value = dTotal
         Catch ex As Exception
         End Try
     End Sub
