@@ -15,8 +15,8 @@ Public Class frmMJamaah
     End Sub
 
     Private Sub frmMJamaah_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
-        ' 27 is the Escape key code. KeyPreview lets the form see keys before the grid.
-        If e.KeyCode = 27 Then       'ESC, EXIT
+        ' KeyPreview lets the form see keys before the grid.
+        If e.KeyCode = Keys.Escape Then       'ESC, EXIT
 
             Me.Close()
         ElseIf e.KeyCode = Keys.F4 Then

@@ -118,7 +118,7 @@ Public Class frmSetoranKU2Input
         If Me.cboLinkKe.SelectedIndex = 1 Then
             ' Sums every recorded amount for this village, group, deposit month and year under the
             ' chosen code.
-            Me.txtNilai.Value = CDec(CDbl(GetFieldValue_MULTI(CONNECTION_STRING, "TBULANAN_IR", "DESA='" & sLOGIN_DESA & "' AND KLP='" & sLOGIN_KLP & "' AND SETOR_BULAN='" & Me.txtBulan.Text & "' AND SETOR_TAHUN='" & Me.txtTahun.Text & "' AND KODE='" & SqlText(Me.txtTipe.Text) & "'", "IFNULL(SUM(NILAI),0)", "")))
+            Me.txtNilai.Value = CDec(GetFieldValue_MULTI(CONNECTION_STRING, "TBULANAN_IR", "DESA='" & sLOGIN_DESA & "' AND KLP='" & sLOGIN_KLP & "' AND SETOR_BULAN='" & Me.txtBulan.Text & "' AND SETOR_TAHUN='" & Me.txtTahun.Text & "' AND KODE='" & SqlText(Me.txtTipe.Text) & "'", "IFNULL(SUM(NILAI),0)", ""))
         End If
     End Sub
 

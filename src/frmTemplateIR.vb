@@ -25,7 +25,7 @@ Public Class frmTemplateIR
     Private Sub frmTemplateIR_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         Dim X As Integer = 0
 
-        If iTingkatUser = 3 Then 'Desa
+        If iTingkatUser = 3 Then 'Kelompok
             SimpleButton2.Visible = False
         End If
 
